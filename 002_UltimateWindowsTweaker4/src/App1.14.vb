@@ -1,0 +1,500 @@
+Imports Microsoft.Win32
+Imports System.IO
+Imports System.ComponentModel
+
+Partial Public Class App1
+    Inherits Form
+
+    ''' <summary>
+    ''' This first restores the check boxes through ImportFun. It then scans the same file for three
+    ''' numeric keys that drive the three bars.
+    ''' </summary>
+    Private Sub ImportNumericSettings()
+        ImportFun(RegistryNames.Jw(), GetAutoEndNonResponCheck())
+        ImportFun(RegistryNames.Jx(), GetDisableWinTime())
+        ImportFun(RegistryNames.Jy(), GetRestartShellAutoCheck())
+        ImportFun(RegistryNames.Jz(), GetDisableTabletInput())
+        ImportFun(RegistryNames.ja(), GetAlwaysUnloadDllsCheck())
+        ImportFun(RegistryNames.jb(), GetDisableSecurityCenterService())
+        ImportFun(RegistryNames.jc(), GetDisableAutomaticFolderViewCheck())
+        ImportFun(RegistryNames.jd(), GetDisablePrefetchService())
+        ImportFun(RegistryNames.je(), GetTurnOffSearchIndexer())
+        ImportFun(RegistryNames.jf(), get_DisableSuperFetch())
+        ImportFun(RegistryNames.jg(), GetIncreaseForegroundPriority())
+        ImportFun(RegistryNames.jh(), get_DisablePrinterSpool())
+        ImportFun(RegistryNames.ji(), GetDisableSmoothScrolling())
+
+        ' The file is re-read from _openFileDialog.FileName in each import method. That property
+        ' must already name the chosen settings file before any of these methods runs.
+        Dim ComputerMSLicensingImport = File.ReadAllLines(_openFileDialog.FileName)
+        Dim ComputerMSLicensing = RegistryNames.g()
+        Dim ComputerMSLicensingSPP = RegistryNames.g()
+        Dim ComputerMSLicensingOfflineActivation = RegistryNames.g()
+
+        For Each line In ComputerMSLicensingImport
+            If line.Contains(RegistryNames.jj()) Then
+                ' Matching uses Contains, so a key that appears anywhere in a line counts, even
+                ' inside a longer key. Only the text between the first and second '=' is kept.
+                ' When several lines match, the last one wins.
+                ComputerMSLicensing = line.Split("="c)(1)
+            End If
+            If line.Contains(RegistryNames.jK()) Then
+                ComputerMSLicensingSPP = line.Split("="c)(1)
+            End If
+            If line.Contains(RegistryNames.jk()) Then
+                ComputerMSLicensingOfflineActivation = line.Split("="c)(1)
+            End If
+        Next
+
+        ' The conversion runs only after the whole file has been scanned. Text that is not numeric
+        ' makes CInt throw InvalidCastException before the bar is touched.
+        GetFirstBar().Value = CInt(ComputerMSLicensing)
+        GetSecondBar().Value = CInt(ComputerMSLicensingSPP)
+        GetThirdBar().Value = CInt(ComputerMSLicensingOfflineActivation)
+    End Sub
+
+    ''' <summary>
+    ''' Text values are copied verbatim into the text boxes. Only the notifications value is
+    ''' converted to a number.
+    ''' </summary>
+    Private Sub ImportTextSettings2()
+        ImportFun(RegistryNames.JL(), get_FirstOptionCheckBox())
+        ImportFun(RegistryNames.JM(), get_SecondaryOptionCheckBox())
+        ImportFun(RegistryNames.JN(), get_PrimaryOptionCheckBox())
+        ImportFun(RegistryNames.JO(), GetDisableUpdatingGroupCheck())
+        ImportFun(RegistryNames.JP(), GetDisableSwitching())
+        ImportFun(RegistryNames.JQ(), GetEnableVirtualization())
+        ImportFun(RegistryNames.JR(), GetEnableAdminApproval())
+        ImportFun(RegistryNames.JS(), GetEnableDetectionOf())
+        ImportFun(RegistryNames.JT(), GetEnableVerbose())
+        ImportFun(RegistryNames.JU(), GetDisableCad())
+
+        Dim ComputerStartupDelayImport = File.ReadAllLines(_openFileDialog.FileName)
+        Dim ComputerStartupDelayValue = RegistryNames.g()
+        Dim ComputerStartupDelaySound = RegistryNames.g()
+        Dim ComputerStartupDelayVisualEffects = RegistryNames.g()
+
+        For Each line In ComputerStartupDelayImport
+            If line.Contains(RegistryNames.JV()) Then
+                Dim parts = line.Split("="c)
+                ' Only lines that split into exactly two parts are used. A matching line with no
+                ' '=' or with a second '=' is skipped, and the value from an earlier line is kept.
+                If parts.Length = 2 Then
+                    ComputerStartupDelayValue = parts(1)
+                End If
+            End If
+            If line.Contains(RegistryNames.Jv()) Then
+                Dim parts = line.Split("="c)
+                If parts.Length = 2 Then
+                    ComputerStartupDelaySound = parts(1)
+                End If
+            End If
+            If line.Contains(RegistryNames.Iv()) Then
+                Dim parts = line.Split("="c)
+                ComputerStartupDelayVisualEffects = parts(1)
+            End If
+        Next
+
+        get_InputTextBox().Text = ComputerStartupDelayValue
+        get_NotesRichTextBox().Text = ComputerStartupDelaySound
+        GetNotificationsDisplay().Value = CInt(ComputerStartupDelayVisualEffects)
+        ' The whole file is searched, not one key line, so this text can match anywhere in it. If
+        ' it is not found, dS is selected.
+        If My.Computer.FileSystem.ReadAllText(_openFileDialog.FileName).Contains(RegistryNames.ds()) Then
+            GetComboBox1().SelectedItem = RegistryNames.ds()
+        Else
+            GetComboBox1().SelectedItem = RegistryNames.dS()
+        End If
+    End Sub
+
+    Private Sub RegisterImportActions()
+        ImportFun(RegistryNames.iR(), GetSystemThisPcCheckBox())
+        ImportFun(RegistryNames.iS(), GetActionCenterThisPcCheckBox())
+        ImportFun(RegistryNames.iT(), GetPowerOptionsCheckBox())
+        ImportFun(RegistryNames.iU(), GetSysRestoreThisPcCheckBox())
+        ImportFun(RegistryNames.iV(), GetNetworkSharingCheckBox())
+        ImportFun(RegistryNames.iW(), GetDisplayThisPcCheckBox())
+        ImportFun(RegistryNames.iX(), GetFolderOptionsThisPcCheckBox())
+        ImportFun(RegistryNames.iY(), GetOneDriveCheckBox())
+        ImportFun(RegistryNames.iZ(), GetTroubleshootingThisPcCheckBox())
+        ImportFun(RegistryNames.JA(), GetControlPanelThisPcCheckBox())
+        ImportFun(RegistryNames.JB(), GetProgramsAndFeaturesThisPcCheckBox())
+        ImportFun(RegistryNames.JC(), GetUserAccountsThisPcCheckBox())
+        ImportFun(RegistryNames.JD(), GetRecycleBinThisPcCheckBox())
+        ImportFun(RegistryNames.JE(), GetPersonalizationThisPcCheckBox())
+        ImportFun(RegistryNames.JF(), GetDesktopThisPcCheckBox())
+        ImportFun(RegistryNames.JG(), get_DocumentsThisPc())
+        ImportFun(RegistryNames.JH(), GetDownloadsThisPcCheckBox())
+        ImportFun(RegistryNames.JI(), get_MusicThisPc())
+        ImportFun(RegistryNames.JJ(), get_PicturesThisPc())
+        ImportFun(RegistryNames.JK(), get_VideosThisPc())
+    End Sub
+
+    Public Sub ImportWindows10()
+        ImportFun(RegistryNames.IW(), GetShowHibernateCheckBox())
+        ImportFun(RegistryNames.IX(), GetShowSignOutCheckBox())
+        ImportFun(RegistryNames.IY(), GetShowSleepCheckBox())
+        ImportFun(RegistryNames.IZ(), GetHideAllCheckBox())
+        ImportFun(RegistryNames.iA(), GetShowLockCheckBox())
+        ImportFun(RegistryNames.iB(), GetAppsUseLightTheme())
+        ImportFun(RegistryNames.iC(), GetDontReplaceCmd())
+        ImportFun(RegistryNames.iD(), GetEnableAccessToCameraCheckBox())
+        ImportFun(RegistryNames.iE(), GetShowFrequentFolders())
+        ImportFun(RegistryNames.iF(), GetShowRecentFiles())
+        ImportFun(RegistryNames.iG(), GetUseNewBatteryFlyout())
+        ImportFun(RegistryNames.iH(), GetUseNewVolume())
+        ImportFun(RegistryNames.iI(), GetNarrowdown())
+        ImportFun(RegistryNames.iJ(), GetUseIncreasedTaskbarTransparency())
+        ImportFun(RegistryNames.iK(), GetDisableQuickAction())
+        ImportFun(RegistryNames.iL(), GetDisableEdgeTabPre())
+        ImportFun(RegistryNames.iM(), GetEnableSharePage())
+        ImportFun(RegistryNames.iN(), GetHideWinDefenderIcon())
+        ImportFun(RegistryNames.iO(), GetDisableInkWorkspace())
+        ImportFun(RegistryNames.iP(), GetDoYouWantToCloseAllTabs())
+
+        Dim ComputerMultimediaSystemResponsivenessImport = File.ReadAllLines(_openFileDialog.FileName)
+        Dim ComputerSystemResponsivenessValue = RegistryNames.g()
+        Dim ComputerNetworkThrottlingIndexValue = RegistryNames.g()
+
+        For Each line In ComputerMultimediaSystemResponsivenessImport
+            If line.Contains(RegistryNames.iq()) Then
+                ComputerSystemResponsivenessValue = line.Split("="c)(1)
+            End If
+            If line.Contains(RegistryNames.iQ()) Then
+                ComputerNetworkThrottlingIndexValue = line.Split("="c)(1)
+            End If
+        Next
+
+        ' Each parsed value feeds both controls of a pair. CInt rounds half to even and CDec keeps
+        ' the fraction, so "2.5" gives 2 on the bar and 2.5 in the number box. Values outside a
+        ' control's Minimum to Maximum raise ArgumentOutOfRangeException.
+        GetTabPreShowDelay().Value = CInt(ComputerNetworkThrottlingIndexValue)
+        GetTextShowDelay().Value = CDec(ComputerNetworkThrottlingIndexValue)
+        GetTabPreHideDelay().Value = CInt(ComputerSystemResponsivenessValue)
+        GetTextHideDelay().Value = CDec(ComputerSystemResponsivenessValue)
+    End Sub
+
+    Public Sub ImportUniversalUI()
+        ImportFun(RegistryNames.Ii(), GetDisableLockScreen())
+        ImportFun(RegistryNames.Ij(), GetDisableChangingLockScreenImage())
+        ImportFun(RegistryNames.Ik(), GetEnableUserSwitching())
+        ImportFun(RegistryNames.Il(), GetEnableSlideshow())
+        ImportFun(RegistryNames.Im(), GetSevenOnBattery())
+        ImportFun(RegistryNames.[In](), GetUseThosePicsWhich())
+        ImportFun(RegistryNames.Io(), GetEnableFirstSignIn())
+        ImportFun(RegistryNames.Ip(), GetTurnOnSmartScreenFilterStore())
+        ImportFun(RegistryNames.Iq(), GetDisableLookFor())
+        ImportFun(RegistryNames.Ir(), GetDisableYouHaveNewAlert())
+        ImportFun(RegistryNames.[Is](), GetDisableToastNotify())
+        ImportFun(RegistryNames.It(), GetEnableTileLock())
+        ImportFun(RegistryNames.Iu(), GetDisableLiveTiles())
+    End Sub
+
+    Private Sub ImportDisplaySettings()
+        ImportFun(RegistryNames.hB(), get_VolumeIcon())
+        ImportFun(RegistryNames.hC(), get_NotifyArea())
+        ImportFun(RegistryNames.hD(), get_NetworkIcon())
+        ImportFun(RegistryNames.hE(), GetRemoveActionCenterCheck())
+        ImportFun(RegistryNames.hG(), GetRemoveBattery())
+        ImportFun(RegistryNames.hF(), get_ClockForever())
+        ImportFun(RegistryNames.hH(), get_TaskbarCheckBox())
+        ImportFun(RegistryNames.hI(), get_TaskbarButtons())
+        ImportFun(RegistryNames.hJ(), GetShowSecondsInClock())
+        ' The file is searched for [do] first. If it contains both [do] and dO, [do] is selected.
+        ' If it contains neither, dn is used as the fallback.
+        If My.Computer.FileSystem.ReadAllText(_openFileDialog.FileName).Contains(RegistryNames.[do]()) Then
+            GetSecondComboBox().SelectedItem = RegistryNames.[do]()
+        ElseIf My.Computer.FileSystem.ReadAllText(_openFileDialog.FileName).Contains(RegistryNames.dO()) Then
+            GetSecondComboBox().SelectedItem = RegistryNames.dO()
+        Else : GetSecondComboBox().SelectedItem = RegistryNames.dn()
+        End If
+    End Sub
+
+    Public Sub ImportFileExplorer()
+        ImportFun(RegistryNames.hO(), GetShowWindowsVersionCheck())
+        ImportFun(RegistryNames.hP(), GetDisableAeroShake())
+        ImportFun(RegistryNames.hQ(), GetEnableAutoColorizationCheck())
+        ImportFun(RegistryNames.hR(), GetHidePreviewPane())
+        ImportFun(RegistryNames.hS(), GetDisableAeroPeek())
+        ImportFun(RegistryNames.hV(), GetShowStatusBar())
+        ImportFun(RegistryNames.hT(), GetDisableAeroSnap())
+        ImportFun(RegistryNames.hU(), GetDontShowLowDiskWarning())
+        ImportFun(RegistryNames.hW(), GetDisableInfoTips())
+        ImportFun(RegistryNames.hX(), GetLaunchFoldersInNewWindow())
+        ImportFun(RegistryNames.hY(), GetLastActiveWindow())
+        ImportFun(RegistryNames.hZ(), get_EnableCheckBox())
+        ImportFun(RegistryNames.IA(), get_RestoreLastOpened())
+        ImportFun(RegistryNames.IB(), get_DeletePageFile())
+        ImportFun(RegistryNames.IC(), GetCheckByDefaultDoForAllCurrent())
+        ImportFun(RegistryNames.ID(), GetEnableAutoComplete())
+        ImportFun(RegistryNames.IE(), GetDisableTaskbarAndStartJumplists())
+        If My.Computer.FileSystem.ReadAllText(_openFileDialog.FileName).Contains(RegistryNames.dM()) Then
+            GetThirdComboBox().SelectedItem = RegistryNames.dM()
+        ElseIf My.Computer.FileSystem.ReadAllText(_openFileDialog.FileName).Contains(RegistryNames.dl()) Then
+            GetThirdComboBox().SelectedItem = RegistryNames.dl()
+        Else
+            GetThirdComboBox().SelectedItem = RegistryNames.dm()
+        End If
+
+        Dim Readmetext = My.Computer.FileSystem.ReadAllText(_openFileDialog.FileName)
+
+        ' These are tested in a fixed order and only the first match is checked. If nothing
+        ' matches, the radio buttons keep their current state.
+        If Readmetext.Contains(RegistryNames.[If]()) Then
+            GetDDdef().Checked = True
+        ElseIf Readmetext.Contains(RegistryNames.IG()) Then
+            GetDDcreateshort().Checked = True
+        ElseIf Readmetext.Contains(RegistryNames.Ig()) Then
+            GetDDcopy().Checked = True
+        ElseIf Readmetext.Contains(RegistryNames.IH()) Then
+            GetDDmove().Checked = True
+        End If
+    End Sub
+
+    Private Sub SyncDecimalFromCn(ByVal sender As Object, ByVal e As EventArgs)
+        GetTextScrollWidth().Value = GetScrollBarWidth().Value
+    End Sub
+
+    Private Sub OpenWebLink(ByVal sender As Object, ByVal e As EventArgs)
+        Process.Start(RegistryNames.mv())
+    End Sub
+
+    Private Sub RunFirstCommand(ByVal sender As Object, ByVal e As EventArgs)
+        ' Wait is True and Timeout is -1, so the UI thread blocks until the hidden command exits.
+        ' Because of that, the balloon below appears only after the command has finished.
+        Shell(RegistryNames.mW(), AppWinStyle.Hide, True, Timeout:=-1)
+        GetNotifyIcon1().ShowBalloonTip(5000, RegistryNames.fP(), RegistryNames.mw(), ToolTipIcon.Info)
+    End Sub
+
+    Private Sub RunSecondCommand(ByVal sender As Object, ByVal e As EventArgs)
+        Shell(RegistryNames.mX(), AppWinStyle.Hide, True, Timeout:=-1)
+        GetNotifyIcon1().ShowBalloonTip(5000, RegistryNames.fP(), RegistryNames.mw(), ToolTipIcon.Info)
+    End Sub
+
+    Private Sub PullAUFromEw(ByVal sender As Object, ByVal e As EventArgs)
+        ' Convert.ToInt32 on a Decimal rounds half to even: 4.5 becomes 4 and 5.5 becomes 6. The
+        ' result must lie within the bar's Minimum to Maximum, otherwise setting Value throws
+        ' ArgumentOutOfRangeException.
+        GetFirstBar().Value = Convert.ToInt32(GetFirst().Value)
+    End Sub
+
+    Private Sub PullAVFromEW(ByVal sender As Object, ByVal e As EventArgs)
+        GetSecondBar().Value = Convert.ToInt32(GetSecond().Value)
+    End Sub
+
+    Private Sub PullAWFromEv(ByVal sender As Object, ByVal e As EventArgs)
+        GetThirdBar().Value = Convert.ToInt32(GetThird().Value)
+    End Sub
+
+    Private Sub ShowLinkWindowD(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs)
+        My.Forms.Ftokens.Show()
+    End Sub
+
+    Private Sub PullASFromEl(ByVal sender As Object, ByVal e As EventArgs)
+        GetMinThumbnailBar().Value = Convert.ToInt32(GetSlide1().Value)
+    End Sub
+
+    Private Sub PullAsFromEL2(ByVal sender As Object, ByVal e As EventArgs)
+        GetMaxThumbnailBar().Value = Convert.ToInt32(GetSlide11().Value)
+    End Sub
+
+    Private Sub PullAQFromEk(ByVal sender As Object, ByVal e As EventArgs)
+        GetTopMarginBar().Value = Convert.ToInt32(GetSlide2().Value)
+    End Sub
+
+    Private Sub PullAPFromEK(ByVal sender As Object, ByVal e As EventArgs)
+        get_BottomMarginTrackBar().Value = Convert.ToInt32(GetSlide3().Value)
+    End Sub
+
+    Private Sub PullAOFromEj(ByVal sender As Object, ByVal e As EventArgs)
+        get_LeftMarginTrackBar().Value = Convert.ToInt32(GetSlide4().Value)
+    End Sub
+
+    Private Sub PullANFromEJ(ByVal sender As Object, ByVal e As EventArgs)
+        get_RightMarginTrackBar().Value = Convert.ToInt32(GetSlide5().Value)
+    End Sub
+
+    Private Sub PullAMFromEi(ByVal sender As Object, ByVal e As EventArgs)
+        get_DelayTrackBar().Value = Convert.ToInt32(GetVal().Value)
+    End Sub
+
+    Private Sub ToggleDmGroup(ByVal sender As Object, ByVal e As EventArgs)
+        ' Unchecking "hide all" sets every individual option back to shown. Any mix of choices the
+        ' user had made before is not restored.
+        If GetHideAllCheckBox().Checked Then
+            GetDisableShutdown().Checked = True
+            GetShowHibernateCheckBox().Checked = False
+            GetShowSleepCheckBox().Checked = False
+            GetShowLockCheckBox().Checked = False
+            GetShowSignOutCheckBox().Checked = False
+        Else
+            GetDisableShutdown().Checked = False
+            GetShowHibernateCheckBox().Checked = True
+            GetShowSleepCheckBox().Checked = True
+            GetShowLockCheckBox().Checked = True
+            GetShowSignOutCheckBox().Checked = True
+        End If
+    End Sub
+
+    Private Sub ToggleBlFromDK(ByVal sender As Object, ByVal e As EventArgs)
+        ' DisableAbility always holds the inverse of the sign-out check box.
+        If GetShowSignOutCheckBox().Checked Then
+            GetDisableAbility().Checked = False
+        Else
+            GetDisableAbility().Checked = True
+        End If
+    End Sub
+
+    Private Sub PickColorToRegistry(ByVal sender As Object, ByVal e As EventArgs)
+        Dim colorPicker = New ColorDialog
+        If colorPicker.ShowDialog() = DialogResult.OK Then
+            Try
+                Dim selectedColor = colorPicker.Color
+                ' The colour parts are passed blue first, then green, then red, so the format
+                ' string alone decides where each byte lands in the stored DWORD. The resulting
+                ' text is read back as base-16. With eight hex digits and a high bit set,
+                ' Convert.ToInt32 gives a negative Integer, but the same 32 bits are stored.
+                Dim hexColor = String.Format(RegistryNames.mx(), selectedColor.B, selectedColor.G, selectedColor.R)
+                ' OpenSubKey returns Nothing when the key does not exist. Calling SetValue on that
+                ' raises NullReferenceException, which the Catch below shows in a message box. The
+                ' second argument True opens the key for writing.
+                My.Computer.Registry.CurrentUser.OpenSubKey(RegistryNames.mY(), True).
+                    SetValue(RegistryNames.my(), Convert.ToInt32(hexColor, 16),
+                        RegistryValueKind.DWord)
+                GetNotifyIcon1().ShowBalloonTip(3000, RegistryNames.Hj(), RegistryNames.mZ(), ToolTipIcon.Info)
+            Catch ex As Exception
+                MsgBox(ex.Message)
+            End Try
+        End If
+    End Sub
+
+    Private Sub PickFolderToRegistry(ByVal sender As Object, ByVal e As EventArgs)
+        Dim folderDialog = New FolderBrowserDialog
+        If folderDialog.ShowDialog() = DialogResult.OK Then
+            GetEdgeDownloadLocation().Text = folderDialog.SelectedPath
+            ' SetValue with a String and no value kind stores a REG_SZ value. The text box above
+            ' is updated first, before this write.
+            My.Computer.Registry.CurrentUser.OpenSubKey(RegistryNames.aY(), True).
+                SetValue(RegistryNames.ay(), folderDialog.SelectedPath)
+            GetNotifyIcon1().ShowBalloonTip(3000, RegistryNames.Hj(), RegistryNames.mz(), ToolTipIcon.Info)
+        End If
+    End Sub
+
+    Private Sub PullFirstSpinnerFromEr(ByVal sender As Object, ByVal e As EventArgs)
+        GetTabPreShowDelay().Value = Convert.ToInt32(GetTextShowDelay().Value)
+    End Sub
+
+    Private Sub PullSecondSpinnerFromEr(ByVal sender As Object, ByVal e As EventArgs)
+        GetTabPreHideDelay().Value = Convert.ToInt32(GetTextHideDelay().Value)
+    End Sub
+
+    ''' <summary>
+    ''' TrackBar and NumericUpDown raise ValueChanged only when the value actually changes. When
+    ''' this push and the matching pull handler feed each other, the second assignment sets an equal
+    ''' value and the chain stops there.
+    ''' </summary>
+    Private Sub PushDecimalFromEs(ByVal sender As Object, ByVal e As EventArgs)
+        GetTextShowDelay().Value = GetTabPreShowDelay().Value
+    End Sub
+
+    Private Sub PushDecimalFromES2(ByVal sender As Object, ByVal e As EventArgs)
+        GetTextHideDelay().Value = GetTabPreHideDelay().Value
+    End Sub
+
+    Private Sub PullCoFromEV(ByVal sender As Object, ByVal e As EventArgs)
+        GetNotificationsDisplay().Value = Convert.ToInt32(GetSetNotifDisplay().Value)
+    End Sub
+
+    Private Sub PullDEFromEX(ByVal sender As Object, ByVal e As EventArgs)
+        GetIconSizeTrackBar().Value = Convert.ToInt32(GetCurrenticonsize().Value)
+    End Sub
+
+    Private Sub PullCnFromEx(ByVal sender As Object, ByVal e As EventArgs)
+        GetScrollBarWidth().Value = Convert.ToInt32(GetTextScrollWidth().Value)
+    End Sub
+
+    Public Sub AddTab()
+        ' Pages appear in the order they are added here, so this sequence is the tab order the
+        ' user sees.
+        get_TabControl1().TabPages.Add(get_SysInfoPage())
+        get_TabControl1().TabPages.Add(get_UserAccountsPage())
+        get_TabControl1().TabPages.Add(get_TaskbarPage())
+        get_TabControl1().TabPages.Add(get_SecurityPage())
+        get_TabControl1().TabPages.Add(GetPerformanceTab())
+        get_TabControl1().TabPages.Add(GetFileExplorerTab())
+        get_TabControl1().TabPages.Add(GetAdditionalTab())
+        get_TabControl1().TabPages.Add(GetAboutPage())
+        get_TabControl1().TabPages.Add(GetUniversalUiTab())
+        get_TabControl1().TabPages.Add(GetInternetExplorerTab())
+        get_TabControl1().TabPages.Add(get_DesktopContextMenuTab())
+        get_TabControl1().TabPages.Add(get_DesktopContextMenu())
+        get_TabControl1().TabPages.Add(GetThisPcTabPage())
+        get_TabControl1().TabPages.Add(GetWindows10TabPage())
+        get_TabControl1().TabPages.Add(GetUniversalAppsTabPage())
+        get_TabControl1().TabPages.Add(GetFileExplorerTabPage())
+        get_TabControl1().TabPages.Add(get_OtherContextMenus())
+        get_TabControl1().TabPages.Add(get_PrivacyTab())
+    End Sub
+
+    Private Sub ShowLinkWindowC(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        My.Forms.FLinks.Show()
+    End Sub
+
+    Private Sub ShowWindowC(ByVal sender As Object, ByVal e As EventArgs)
+        My.Forms.FAbout.Show()
+    End Sub
+
+    Private Sub PaintGradientBackground(ByVal sender As Object, ByVal e As PaintEventArgs)
+        ' The gradient runs left to right from Gainsboro to SlateGray across the current client
+        ' area, so it is recomputed on each paint.
+        Dim LinearGradientBrush__ = New Drawing2D.LinearGradientBrush(ClientRectangle,
+                                                                      Color.Gainsboro, Color.SlateGray,
+                                                                      Drawing2D.LinearGradientMode.Horizontal)
+        e.Graphics.FillRectangle(LinearGradientBrush__, ClientRectangle)
+    End Sub
+
+    Private Sub ShowWindowB(ByVal sender As Object, ByVal e As EventArgs)
+        My.Forms.FADBPN.Show()
+    End Sub
+
+    Private Sub ToggleFmEnabled(ByVal sender As Object, ByVal e As EventArgs)
+        ' The companion control is enabled only while its check box is ticked.
+        If GetCharacterMap().Checked = False Then
+            GetCbCharacterMap().Enabled = False
+        Else
+            GetCbCharacterMap().Enabled = True
+        End If
+    End Sub
+
+    Private Sub ToggleFnEnabled(ByVal sender As Object, ByVal e As EventArgs)
+        If GetControlPanel().Checked = False Then
+            GetCbControlPanel().Enabled = False
+        Else
+            GetCbControlPanel().Enabled = True
+        End If
+    End Sub
+
+    Private Sub ToggleFoEnabled(ByVal sender As Object, ByVal e As EventArgs)
+        ' This follows the same rule as the two handlers above, with the test written the other
+        ' way round.
+        If GetWindowsUpdate().Checked = True Then
+            GetCbWindowsUpdate().Enabled = True
+        Else
+            GetCbWindowsUpdate().Enabled = False
+        End If
+    End Sub
+
+    <DebuggerNonUserCode()>
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            ' The Finally block makes sure the base form is disposed even if disposing _components
+            ' throws.
+            If disposing AndAlso _components IsNot Nothing Then
+                _components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+End Class

@@ -1,0 +1,75 @@
+Imports System.IO, System.Text, System.Threading, System.Text.RegularExpressions, System.Net, Microsoft.Win32, System.Runtime.InteropServices, System.Security.AccessControl, System.Xml
+Partial Public Class App1
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Because these fields are WithEvents, assigning a new control moves every Handles-bound
+    ''' method from the old control to the new one.
+    ''' </summary>
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents FolderBrowserDialog1 As System.Windows.Forms.FolderBrowserDialog
+    Friend WithEvents SysInfoPage As System.Windows.Forms.TabPage
+    Friend WithEvents OsLabel As System.Windows.Forms.Label
+    Friend WithEvents SplitContainer1 As System.Windows.Forms.SplitContainer
+    Friend WithEvents ProcessorLabel As System.Windows.Forms.Label
+    Friend WithEvents SystemTypeLabel As System.Windows.Forms.Label
+    Friend WithEvents RamLabel As System.Windows.Forms.Label
+    Friend WithEvents UsernameLabel As System.Windows.Forms.Label
+    Friend WithEvents UserAccountsPage As System.Windows.Forms.TabPage
+    Friend WithEvents ActionButton As System.Windows.Forms.Button
+    Friend WithEvents MainGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents PrimaryOptionCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents SecondaryOptionCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents FirstOptionCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents SecondaryGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents DescriptionLabel As System.Windows.Forms.Label
+    Friend WithEvents NotesRichTextBox As System.Windows.Forms.RichTextBox
+    Friend WithEvents InputTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DetailLabel As System.Windows.Forms.Label
+    Friend WithEvents DetailValueLabel As System.Windows.Forms.Label
+    Friend WithEvents SecurityPage As System.Windows.Forms.TabPage
+    Friend WithEvents SecurityGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents DisableRegistryEditing As System.Windows.Forms.CheckBox
+    Friend WithEvents DisableCommandPrompt As System.Windows.Forms.CheckBox
+    Friend WithEvents DisableWinKeyShortcuts As System.Windows.Forms.CheckBox
+    Friend WithEvents DisableTaskManager As System.Windows.Forms.CheckBox
+    Friend WithEvents DisableControlPanel As System.Windows.Forms.CheckBox
+    Friend WithEvents DisableSystemRestore As System.Windows.Forms.CheckBox
+    Friend WithEvents TaskbarPage As System.Windows.Forms.TabPage
+    Friend WithEvents TaskbarGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents ClockForever As System.Windows.Forms.CheckBox
+    Friend WithEvents TaskbarCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents TaskbarButtons As System.Windows.Forms.CheckBox
+    Friend WithEvents NetworkIcon As System.Windows.Forms.CheckBox
+    Friend WithEvents VolumeIcon As System.Windows.Forms.CheckBox
+    Friend WithEvents NotifyArea As System.Windows.Forms.CheckBox
+    Friend WithEvents NotificationGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents MarginGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents DelayLabel As System.Windows.Forms.Label
+    Friend WithEvents DelayTrackBar As System.Windows.Forms.TrackBar
+    Friend WithEvents RightMarginLabel As System.Windows.Forms.Label
+    Friend WithEvents RightMarginTrackBar As System.Windows.Forms.TrackBar
+    Friend WithEvents LeftMarginLabel As System.Windows.Forms.Label
+    Friend WithEvents LeftMarginTrackBar As System.Windows.Forms.TrackBar
+    Friend WithEvents BottomMarginLabel As System.Windows.Forms.Label
+    Friend WithEvents BottomMarginTrackBar As System.Windows.Forms.TrackBar
+
+    ''' <summary>
+    ''' p0 is the target window handle, p1 the message, p2 and p3 its two parameters. The return
+    ''' value depends on the message sent. ExactSpelling stops the runtime from trying A or W
+    ''' suffixes, so only an export named exactly SendMessage will bind.
+    ''' </summary>
+    <DllImport("USER32.DLL", CharSet:=CharSet.Ansi, SetLastError:=True, ExactSpelling:=True)> Private Shared Function SendMessage(ByVal p0 As IntPtr, ByVal p1 As Integer, ByVal p2 As Integer, ByVal p3 As IntPtr) As Integer
+    End Function
+
+    ''' <summary>
+    ''' The result reports whether the window was visible before the call, so zero is not an error.
+    ''' </summary>
+    Private Declare Auto Function ShowWindow Lib "user32" (ByVal hWnd As Integer, ByVal nCmdShow As Integer) As Integer
+    ''' <summary>
+    ''' Auto picks the ANSI or Unicode export by platform, so both strings are marshalled to match.
+    ''' A zero parent searches top-level windows. A zero hwndChildAfter starts at the first child.
+    ''' Nothing for a string matches any class or title. Zero means no window was found.
+    ''' </summary>
+    Private Declare Auto Function FindWindowEx Lib "user32" (ByVal hwndParent As Integer, ByVal hwndChildAfter As Integer, ByVal lpszClassName As String, ByVal lpszWindowName As String) As Integer
+End Class

@@ -1,0 +1,62 @@
+Partial Class App1
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' No Auto or Ansi modifier, so strings marshal as Ansi and the call binds to SendMessageA. The
+    ''' result's meaning depends on Msg.
+    ''' </summary>
+    Private Declare Function SendMessage Lib "USER32.DLL" Alias "SendMessage" (ByVal Hwnd As IntPtr, ByVal Msg As Integer, ByVal Param1 As Integer, ByVal Param2 As IntPtr) As Integer
+
+    Friend WithEvents label13 As System.Windows.Forms.Label
+    Friend WithEvents topMarginBar As System.Windows.Forms.TrackBar
+    Friend WithEvents label12 As System.Windows.Forms.Label
+    Friend WithEvents applyButton2 As System.Windows.Forms.Button
+    Friend WithEvents label11 As System.Windows.Forms.Label
+    Friend WithEvents minThumbnailBar As System.Windows.Forms.TrackBar
+    Friend WithEvents maxThumbnailBar As System.Windows.Forms.TrackBar
+    ''' <summary>
+    ''' Auto binds to FindWindowExW on Windows NT. A zero hWnd1 searches top-level windows, and
+    ''' hWnd2 is the child to start searching after. Nothing for a class or title matches any. Zero
+    ''' is returned when nothing matches.
+    ''' </summary>
+    Private Declare Auto Function FindWindowEx Lib "user32" Alias "FindWindowEx" (ByVal hWnd1 As Integer, ByVal hWnd2 As Integer, ByVal lpsz1 As String, ByVal lpsz2 As String) As Integer
+    ''' <summary>
+    ''' The return value is the window's visibility before the call (nonzero if it was visible), not
+    ''' a success flag.
+    ''' </summary>
+    Private Declare Auto Function ShowWindow Lib "user32" Alias "ShowWindow" (ByVal hWnd As Integer, ByVal nCmdShow As Integer) As Integer
+    Friend WithEvents openFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents performanceTab As System.Windows.Forms.TabPage
+    Friend WithEvents firstBar As System.Windows.Forms.TrackBar
+    Friend WithEvents firstBarLabel As System.Windows.Forms.Label
+    Friend WithEvents secondBar As System.Windows.Forms.TrackBar
+    Friend WithEvents label25 As System.Windows.Forms.Label
+    Friend WithEvents thirdBar As System.Windows.Forms.TrackBar
+    Friend WithEvents label26 As System.Windows.Forms.Label
+    Friend WithEvents autoEndNonResponCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents restartShellAutoCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents alwaysUnloadDllsCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents disableAutomaticFolderViewCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents explorerGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents comboBox1 As System.Windows.Forms.ComboBox
+    Friend WithEvents explorerLabel As System.Windows.Forms.Label
+    Friend WithEvents removeActionCenterCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents groupBox11 As System.Windows.Forms.GroupBox
+    Friend WithEvents disableUpdatingGroupCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents sidePerformanceLink As System.Windows.Forms.LinkLabel
+    Friend WithEvents sideUserLink As System.Windows.Forms.LinkLabel
+    Friend WithEvents sideCustomizaLink As System.Windows.Forms.LinkLabel
+    Friend WithEvents sideSecurityLink As System.Windows.Forms.LinkLabel
+    Friend WithEvents sideIeLink As System.Windows.Forms.LinkLabel
+    Friend WithEvents sideSysInfoLink As System.Windows.Forms.LinkLabel
+    Friend WithEvents fileExplorerTab As System.Windows.Forms.TabPage
+    Friend WithEvents showWindowsVersionCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents enableAutoColorizationCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents toolTip As System.Windows.Forms.ToolTip
+    Friend WithEvents disableExplorerContextMenuCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents disableFolderOptionsMenuCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents restrictAccessToTaskbarAndStartCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents disableAccessToTaskbarConCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents sideAdditionalLink As System.Windows.Forms.LinkLabel
+    Friend WithEvents additionalTab As System.Windows.Forms.TabPage
+End Class

@@ -1,0 +1,70 @@
+Partial Public Class App1
+
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Auto marshals the strings as Unicode on current Windows, so the runtime binds to
+    ''' FindWindowExW. A zero hWnd1 searches children of the desktop, and a zero result means no
+    ''' window matched.
+    ''' </summary>
+    Private Declare Auto Function FindWindowEx Lib "user32" Alias "FindWindowEx" (ByVal hWnd1 As Int32, ByVal hWnd2 As Int32, ByVal lpsz1 As String, ByVal lpsz2 As String) As Int32
+    ''' <summary>
+    ''' The return value tells whether the window was visible before the call. It does not report
+    ''' success, so zero is not an error.
+    ''' </summary>
+    Private Declare Auto Function ShowWindow Lib "user32" Alias "ShowWindow" (ByVal hwnd As Int32, ByVal nCmdShow As Int32) As Int32
+    ''' <summary>
+    ''' SendMessage waits until the target window has handled the message, so a window that stops
+    ''' responding also blocks this thread.
+    ''' </summary>
+    Private Declare Function SendMessage Lib "USER32.DLL" (ByVal hWnd As IntPtr, ByVal wMsg As Integer, ByVal wParam As Integer, ByVal lParam As IntPtr) As Integer
+
+    ''' <summary>
+    ''' WithEvents lets Handles clauses attach to these fields. Assigning a new control moves those
+    ''' handlers to it.
+    ''' </summary>
+    Friend WithEvents disableSmoothScrollCheck As CheckBox
+    Friend WithEvents disableAeroShake As CheckBox
+    Friend WithEvents lastActiveWindow As CheckBox
+    Friend WithEvents launchFoldersInNewWindow As CheckBox
+    Friend WithEvents disableAeroSnap As CheckBox
+    Friend WithEvents disableSwitching As CheckBox
+    Friend WithEvents choiceComboBox3 As ComboBox
+    Friend WithEvents choiceLabel20 As Label
+    Friend WithEvents enableVirtualization As CheckBox
+    Friend WithEvents enableAdminApproval As CheckBox
+    Friend WithEvents enableDetectionCheck As CheckBox
+    Friend WithEvents aboutLink As LinkLabel
+    Friend WithEvents enableVerbose As CheckBox
+    Friend WithEvents choiceComboBox2 As ComboBox
+    Friend WithEvents choiceLabel19 As Label
+    Friend WithEvents ieGroupBox3 As GroupBox
+    Friend WithEvents enableMenuBar As CheckBox
+    Friend WithEvents enableSuggestedSites As CheckBox
+    Friend WithEvents enableCaret As CheckBox
+    Friend WithEvents warnOnClosingMultipleCheck As CheckBox
+    Friend WithEvents speedUpIe As CheckBox
+    Friend WithEvents showTabsBelowAddressBar As CheckBox
+    Friend WithEvents useClearType As CheckBox
+    Friend WithEvents notifyWhenDownloadCompletes As CheckBox
+    Friend WithEvents autoHideTabBar As CheckBox
+    Friend WithEvents loadInFullScreen As CheckBox
+    Friend WithEvents disableScriptingJavaCheck As CheckBox
+    Friend WithEvents disableActiveScripting As CheckBox
+    Friend WithEvents clearCacheOnCheck As CheckBox
+    Friend WithEvents disableCompatibilityCheck As CheckBox
+    Friend WithEvents eighthGroupBox As GroupBox
+    Friend WithEvents enableThirdParty As CheckBox
+    Friend WithEvents enableDoNotTrack As CheckBox
+    Friend WithEvents fourteenthGroupBox As GroupBox
+    Friend WithEvents disableScriptDebugCheck As CheckBox
+    Friend WithEvents showHttpErrorCheck As CheckBox
+    Friend WithEvents useSoftwareRendering As CheckBox
+    Friend WithEvents enableSmoothCheck As CheckBox
+    Friend WithEvents enableDomCheck As CheckBox
+    Friend WithEvents enableAutoImCheck As CheckBox
+    Friend WithEvents checkExecSignCheck As CheckBox
+    Friend WithEvents allowRunningExecCheck As CheckBox
+    Friend WithEvents enableSmartScreen As CheckBox
+    Friend WithEvents disableYouHaveNewAlert As CheckBox
+End Class

@@ -1,0 +1,54 @@
+Partial Class App1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents RemoteDesktopCheckBox As CheckBox
+    Friend WithEvents ResmonComboBox As ComboBox
+    Friend WithEvents ResmonCheckBox As CheckBox
+    Friend WithEvents SnippingComboBox As ComboBox
+    Friend WithEvents SnippingCheckBox As CheckBox
+    Friend WithEvents SnippingCaptionLabel As Label
+    Friend WithEvents ResmonCaptionLabel As Label
+    Friend WithEvents TaskmgrComboBox As ComboBox
+    Friend WithEvents TaskmgrCheckBox As CheckBox
+    Friend WithEvents SystemRestoreComboBox As ComboBox
+    Friend WithEvents SystemRestoreCheckBox As CheckBox
+    Friend WithEvents WmpComboBox As ComboBox
+    Friend WithEvents WmpCheckBox As CheckBox
+    Friend WithEvents ThisPcTabPage As TabPage
+    Friend WithEvents SystemThisPcCheckBox As CheckBox
+    Friend WithEvents PowerOptionsCheckBox As CheckBox
+    Friend WithEvents FolderOptionsThisPcCheckBox As CheckBox
+    Friend WithEvents NetworkSharingCheckBox As CheckBox
+    Friend WithEvents ProgramsAndFeaturesThisPcCheckBox As CheckBox
+    Friend WithEvents TroubleshootingThisPcCheckBox As CheckBox
+    Friend WithEvents RecycleBinThisPcCheckBox As CheckBox
+    Friend WithEvents ControlPanelThisPcCheckBox As CheckBox
+    Friend WithEvents PersonalizationThisPcCheckBox As CheckBox
+    Friend WithEvents ClearClipboardCaptionLabel As Label
+    Friend WithEvents ClearClipboardCheckBox As CheckBox
+    Friend WithEvents ClearClipboardComboBox As ComboBox
+    Friend WithEvents RestartDesktopCheckBox As CheckBox
+    Friend WithEvents ShutdownDesktopCheckBox As CheckBox
+    Friend WithEvents RestartComboBox As ComboBox
+    Friend WithEvents ShutdownComboBox As ComboBox
+    Friend WithEvents GodModeCheckBox As CheckBox
+    Friend WithEvents GodModeComboBox As ComboBox
+    Friend WithEvents ActionCenterThisPcCheckBox As CheckBox
+    Friend WithEvents SysRestoreThisPcCheckBox As CheckBox
+    Friend WithEvents OneDriveCheckBox As CheckBox
+    Friend WithEvents DisplayThisPcCheckBox As CheckBox
+    Friend WithEvents UserAccountsThisPcCheckBox As CheckBox
+    Friend WithEvents Windows10TabPage As TabPage
+    Friend WithEvents EnableAccessToCameraCheckBox As CheckBox
+    Friend WithEvents GroupBox22 As GroupBox
+    Friend WithEvents ShowSignOutCheckBox As CheckBox
+    Friend WithEvents ShowLockCheckBox As CheckBox
+    Friend WithEvents ShowSleepCheckBox As CheckBox
+    Friend WithEvents ShowHibernateCheckBox As CheckBox
+    Friend WithEvents HideAllCheckBox As CheckBox
+    Friend WithEvents UniversalAppsTabPage As TabPage
+    Friend WithEvents SideUnnamedLinkLabel As LinkLabel
+    Friend WithEvents ModNewsCheckBox As CheckBox
+    Friend WithEvents ModNewsCaptionLabel As Label
+    Friend WithEvents NewsComboBox As ComboBox
+End Class

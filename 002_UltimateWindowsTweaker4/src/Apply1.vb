@@ -1,0 +1,36 @@
+Imports System.Diagnostics.Process
+Imports Microsoft.Win32
+Imports System.Security.AccessControl
+Public Class Apply1
+    Sub CheckForUpdates()
+        Try
+            If My.Computer.Network.IsAvailable = True Then
+                App1.NotifyIcon1.ShowBalloonTip(6000, $"{Language.T.UWTCheckForUpdates}", $"{Language.T.UWTCheckForUpdatesContext}", ToolTipIcon.Info)
+                ' This overload does not overwrite, so an existing Version file makes it throw;
+                ' the delete below clears it for the next check.
+                My.Computer.Network.DownloadFile("http://updates.example/?currentversion", Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\UWTNt\Version")
+                If My.Computer.FileSystem.ReadAllText(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\UWTNt\Version").Equals(My.Application.Info.Version.ToString) Then
+                    MsgBox($"{Language.T.UWTCheckForUpdatesContext1}", MsgBoxStyle.Information)
+                Else
+                    ' The file is read again here to show the offered version, so the delete must
+                    ' come after this.
+                    If MsgBox($"{Language.T.UWTCheckForUpdates}{CRLF}{Language.T.UWTCheckForUpdatesContext2}{My.Computer.FileSystem.ReadAllText(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\UWTNt\Version")}{Language.T.UWTCheckForUpdatesContext3}{Environment.NewLine}{Environment.NewLine}{Language.T.UWTCheckForUpdatesContext59}", MsgBoxStyle.YesNo Or MsgBoxStyle.Information) = MsgBoxResult.Yes Then
+                        Start($"http://updates.example/?p=126469")
+                    End If
+                End If
+                My.Computer.FileSystem.DeleteFile(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\UWTNt\Version")
+            Else
+                MsgBox($"{Language.T.UWTCheckForUpdates}{CRLF}{Language.T.OpcjeWifi}", MsgBoxStyle.Critical)
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+        End Try
+    End Sub
+    Sub CreateSystemRestorePoint()
+        On Error Resume Next
+        ' With Wait set to False this returns at once. The message below shows before the restore
+        ' point exists, whether or not it succeeds.
+        Shell($"powershell Checkpoint-Computer -Description {QUOTES}UWT{QUOTES}", AppWinStyle.Hide, False)
+        MsgBox($"{Language.T.SystemRestore}", MsgBoxStyle.Information)
+    End Sub
+End Class

@@ -1,0 +1,99 @@
+Imports System.IO
+Imports System.Drawing.Drawing2D
+
+Public Class WEIForm
+
+    Private Sub WEIForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        myFunction()
+    End Sub
+
+    Private Sub WEIForm_Paint(sender As Object, e As PaintEventArgs) Handles MyBase.Paint
+        Dim backBrush As LinearGradientBrush = _
+            New LinearGradientBrush(Me.ClientRectangle, Color.RoyalBlue, _
+                                    Color.DodgerBlue, LinearGradientMode.ForwardDiagonal)
+        e.Graphics.FillRectangle(backBrush, Me.ClientRectangle)
+    End Sub
+
+    Function myFunction()
+        On Error Resume Next
+
+        Dim mainPath As String = Environment.GetFolderPath(Environment.SpecialFolder.Windows) + RegistryNames.Xh()
+
+        Dim files As FileInfo() = (New DirectoryInfo(mainPath)).GetFiles(RegistryNames.XI())
+
+        Dim query As IOrderedEnumerable(Of FileInfo) = (From filename As FileInfo In files
+                                                        Order By filename.LastWriteTime Descending)
+
+        If query.Count = 0 Then
+            Return Nothing
+        End If
+
+        Dim lastest As FileInfo = query.First()
+        Label6.Text = RegistryNames.Xi() + lastest.CreationTime.ToString()
+
+        Dim xmlFile As XDocument = XDocument.Load(lastest.FullName)
+        Dim query1 As XElement = xmlFile.Descendants(RegistryNames.XJ()).First()
+
+        Dim ramSearchTerm As XElement = xmlFile.Descendants(RegistryNames.Xj()).First()
+
+        Memory.Text = ramSearchTerm.Value
+
+        Dim cpuSearchTerm As XElement = xmlFile.Descendants(RegistryNames.XK()).First()
+
+        Processor.Text = cpuSearchTerm.Value
+
+        Dim graphSearchTerm As XElement = xmlFile.Descendants(RegistryNames.Xk()).First()
+
+        Graphics.Text = graphSearchTerm.Value
+
+        Dim hdSearchTerm As XElement = xmlFile.Descendants(RegistryNames.XL()).First()
+
+        PrimaryHardDrive.Text = hdSearchTerm.Value
+
+        Dim graph1SearchTerm As XElement = xmlFile.Descendants(RegistryNames.Xl()).First()
+
+        DesktopGraphics.Text = graph1SearchTerm.Value
+
+        Dim cpu As Double = CDbl(Processor.Text)
+        Dim ram As Double = CDbl(Memory.Text)
+        Dim g2 As Double = CDbl(Graphics.Text)
+        Dim HDD As Double = CDbl(PrimaryHardDrive.Text)
+        Dim g1 As Double = CDbl(DesktopGraphics.Text)
+
+        Dim nums As New List(Of Double)
+        nums.Add(cpu)
+        nums.Add(ram)
+        nums.Add(g2)
+        nums.Add(HDD)
+        nums.Add(g1)
+        nums.Sort()
+
+        If nums.Item(0) = cpu Then
+            baseScore.Location = New Point(CInt(Processor.Location.X + CDbl(Processor.Size.Width.ToString) + 5), Processor.Location.Y)
+        ElseIf nums.Item(0) = ram Then
+            baseScore.Location = New Point(CInt(Memory.Location.X + CDbl(Memory.Size.Width.ToString) + 5), Memory.Location.Y)
+        ElseIf nums.Item(0) = g2 Then
+            baseScore.Location = New Point(CInt(Graphics.Location.X + CDbl(Graphics.Size.Width.ToString) + 5), Graphics.Location.Y)
+        ElseIf nums.Item(0) = HDD Then
+            baseScore.Location = New Point(CInt(PrimaryHardDrive.Location.X + CDbl(PrimaryHardDrive.Size.Width.ToString) + 5), PrimaryHardDrive.Location.Y)
+        ElseIf nums.Item(0) = g1 Then
+            baseScore.Location = New Point(CInt(DesktopGraphics.Location.X + CDbl(DesktopGraphics.Size.Width.ToString) + 5), DesktopGraphics.Location.Y)
+        End If
+        baseScore.Text = RegistryNames.XM()
+
+    End Function
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+
+        Dim powerStatus As PowerLineStatus = SystemInformation.PowerStatus.PowerLineStatus
+
+        If powerStatus = PowerLineStatus.Online Then
+            Shell(RegistryNames.HO(), vbNormalFocus, True, -1)
+            myFunction()
+        Else
+            MsgBox(RegistryNames.Ho(), MsgBoxStyle.Exclamation, RegistryNames.HP())
+        End If
+
+    End Sub
+
+End Class
