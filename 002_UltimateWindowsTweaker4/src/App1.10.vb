@@ -1,9 +1,6 @@
 Imports Microsoft.Win32
 Partial Public Class App1
     Inherits Form
-    Private Declare Auto Function FindWindowEx Lib "user32" (ByVal hWnd1 As Integer, ByVal hWnd2 As Integer, ByVal lpsz1 As String, ByVal lpsz2 As String) As Integer
-    Private Declare Auto Function ShowWindow Lib "user32" (ByVal hWnd As Integer, ByVal nCmdShow As Integer) As Integer
-    Private Declare Function SendMessage Lib "USER32.DLL" (ByVal hWnd As IntPtr, ByVal msg As Integer, ByVal wParam As Integer, ByVal lParam As IntPtr) As Integer
     ''' <summary>
     ''' All writes go under HKEY_CURRENT_USER, so the change applies to the signed-in account only.
     ''' </summary>

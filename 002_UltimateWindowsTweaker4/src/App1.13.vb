@@ -1,9 +1,6 @@
 Imports System.IO
 Partial Public Class App1
     Inherits Form
-    Private Declare Function SendMessage Lib "USER32.DLL" Alias "SendMessage" (ByVal P0 As IntPtr, ByVal P1 As Int32, ByVal P2 As Int32, ByVal P3 As IntPtr) As Int32
-    Private Declare Auto Function FindWindowEx Lib "user32" Alias "FindWindowEx" (ByVal P0 As Integer, ByVal P1 As Integer, ByVal P2 As String, ByVal P3 As String) As Integer
-    Private Declare Auto Function ShowWindow Lib "user32" Alias "ShowWindow" (ByVal P0 As Integer, ByVal P1 As Integer) As Integer
     ''' <summary>
     ''' Writes the app context-menu options: the checkboxes through ExportFun first, then one line
     ''' per dropdown. The dropdown keys here must match, as text, the keys ImportComboBoxes searches

@@ -14,15 +14,15 @@ Partial Public Class App1
         ImportFun(RegistryNames.Jx(), GetDisableWinTime())
         ImportFun(RegistryNames.Jy(), GetRestartShellAutoCheck())
         ImportFun(RegistryNames.Jz(), GetDisableTabletInput())
-        ImportFun(RegistryNames.ja(), GetAlwaysUnloadDllsCheck())
-        ImportFun(RegistryNames.jb(), GetDisableSecurityCenterService())
-        ImportFun(RegistryNames.jc(), GetDisableAutomaticFolderViewCheck())
-        ImportFun(RegistryNames.jd(), GetDisablePrefetchService())
-        ImportFun(RegistryNames.je(), GetTurnOffSearchIndexer())
-        ImportFun(RegistryNames.jf(), get_DisableSuperFetch())
-        ImportFun(RegistryNames.jg(), GetIncreaseForegroundPriority())
-        ImportFun(RegistryNames.jh(), get_DisablePrinterSpool())
-        ImportFun(RegistryNames.ji(), GetDisableSmoothScrolling())
+        ImportFun(RegistryNames.jaa(), GetAlwaysUnloadDllsCheck())
+        ImportFun(RegistryNames.jba(), GetDisableSecurityCenterService())
+        ImportFun(RegistryNames.jca(), GetDisableAutomaticFolderViewCheck())
+        ImportFun(RegistryNames.jda(), GetDisablePrefetchService())
+        ImportFun(RegistryNames.jea(), GetTurnOffSearchIndexer())
+        ImportFun(RegistryNames.jfa(), DisableSuperFetch)
+        ImportFun(RegistryNames.jga(), GetIncreaseForegroundPriority())
+        ImportFun(RegistryNames.jha(), DisablePrinterSpool)
+        ImportFun(RegistryNames.jia(), GetDisableSmoothScrolling())
 
         ' The file is re-read from _openFileDialog.FileName in each import method. That property
         ' must already name the chosen settings file before any of these methods runs.
@@ -32,16 +32,16 @@ Partial Public Class App1
         Dim ComputerMSLicensingOfflineActivation = RegistryNames.g()
 
         For Each line In ComputerMSLicensingImport
-            If line.Contains(RegistryNames.jj()) Then
+            If line.Contains(RegistryNames.jja()) Then
                 ' Matching uses Contains, so a key that appears anywhere in a line counts, even
                 ' inside a longer key. Only the text between the first and second '=' is kept.
                 ' When several lines match, the last one wins.
                 ComputerMSLicensing = line.Split("="c)(1)
             End If
-            If line.Contains(RegistryNames.jK()) Then
+            If line.Contains(RegistryNames.jKa()) Then
                 ComputerMSLicensingSPP = line.Split("="c)(1)
             End If
-            If line.Contains(RegistryNames.jk()) Then
+            If line.Contains(RegistryNames.jkb()) Then
                 ComputerMSLicensingOfflineActivation = line.Split("="c)(1)
             End If
         Next
@@ -58,9 +58,9 @@ Partial Public Class App1
     ''' converted to a number.
     ''' </summary>
     Private Sub ImportTextSettings2()
-        ImportFun(RegistryNames.JL(), get_FirstOptionCheckBox())
-        ImportFun(RegistryNames.JM(), get_SecondaryOptionCheckBox())
-        ImportFun(RegistryNames.JN(), get_PrimaryOptionCheckBox())
+        ImportFun(RegistryNames.JL(), FirstOptionCheckBox)
+        ImportFun(RegistryNames.JM(), SecondaryOptionCheckBox)
+        ImportFun(RegistryNames.JN(), PrimaryOptionCheckBox)
         ImportFun(RegistryNames.JO(), GetDisableUpdatingGroupCheck())
         ImportFun(RegistryNames.JP(), GetDisableSwitching())
         ImportFun(RegistryNames.JQ(), GetEnableVirtualization())
@@ -83,7 +83,7 @@ Partial Public Class App1
                     ComputerStartupDelayValue = parts(1)
                 End If
             End If
-            If line.Contains(RegistryNames.Jv()) Then
+            If line.Contains(RegistryNames.Jva()) Then
                 Dim parts = line.Split("="c)
                 If parts.Length = 2 Then
                     ComputerStartupDelaySound = parts(1)
@@ -95,39 +95,39 @@ Partial Public Class App1
             End If
         Next
 
-        get_InputTextBox().Text = ComputerStartupDelayValue
-        get_NotesRichTextBox().Text = ComputerStartupDelaySound
+        InputTextBox.Text = ComputerStartupDelayValue
+        NotesRichTextBox.Text = ComputerStartupDelaySound
         GetNotificationsDisplay().Value = CInt(ComputerStartupDelayVisualEffects)
         ' The whole file is searched, not one key line, so this text can match anywhere in it. If
         ' it is not found, dS is selected.
-        If My.Computer.FileSystem.ReadAllText(_openFileDialog.FileName).Contains(RegistryNames.ds()) Then
-            GetComboBox1().SelectedItem = RegistryNames.ds()
+        If My.Computer.FileSystem.ReadAllText(_openFileDialog.FileName).Contains(RegistryNames.dsa()) Then
+            GetComboBox1().SelectedItem = RegistryNames.dsa()
         Else
             GetComboBox1().SelectedItem = RegistryNames.dS()
         End If
     End Sub
 
     Private Sub RegisterImportActions()
-        ImportFun(RegistryNames.iR(), GetSystemThisPcCheckBox())
+        ImportFun(RegistryNames.iRa(), GetSystemThisPcCheckBox())
         ImportFun(RegistryNames.iS(), GetActionCenterThisPcCheckBox())
-        ImportFun(RegistryNames.iT(), GetPowerOptionsCheckBox())
-        ImportFun(RegistryNames.iU(), GetSysRestoreThisPcCheckBox())
-        ImportFun(RegistryNames.iV(), GetNetworkSharingCheckBox())
-        ImportFun(RegistryNames.iW(), GetDisplayThisPcCheckBox())
-        ImportFun(RegistryNames.iX(), GetFolderOptionsThisPcCheckBox())
-        ImportFun(RegistryNames.iY(), GetOneDriveCheckBox())
-        ImportFun(RegistryNames.iZ(), GetTroubleshootingThisPcCheckBox())
+        ImportFun(RegistryNames.iTa(), GetPowerOptionsCheckBox())
+        ImportFun(RegistryNames.iUa(), GetSysRestoreThisPcCheckBox())
+        ImportFun(RegistryNames.iVa(), GetNetworkSharingCheckBox())
+        ImportFun(RegistryNames.iWa(), GetDisplayThisPcCheckBox())
+        ImportFun(RegistryNames.iXa(), GetFolderOptionsThisPcCheckBox())
+        ImportFun(RegistryNames.iYa(), GetOneDriveCheckBox())
+        ImportFun(RegistryNames.iZa(), GetTroubleshootingThisPcCheckBox())
         ImportFun(RegistryNames.JA(), GetControlPanelThisPcCheckBox())
         ImportFun(RegistryNames.JB(), GetProgramsAndFeaturesThisPcCheckBox())
         ImportFun(RegistryNames.JC(), GetUserAccountsThisPcCheckBox())
         ImportFun(RegistryNames.JD(), GetRecycleBinThisPcCheckBox())
         ImportFun(RegistryNames.JE(), GetPersonalizationThisPcCheckBox())
         ImportFun(RegistryNames.JF(), GetDesktopThisPcCheckBox())
-        ImportFun(RegistryNames.JG(), get_DocumentsThisPc())
+        ImportFun(RegistryNames.JG(), DocumentsThisPc)
         ImportFun(RegistryNames.JH(), GetDownloadsThisPcCheckBox())
-        ImportFun(RegistryNames.JI(), get_MusicThisPc())
-        ImportFun(RegistryNames.JJ(), get_PicturesThisPc())
-        ImportFun(RegistryNames.JK(), get_VideosThisPc())
+        ImportFun(RegistryNames.JI(), MusicThisPc)
+        ImportFun(RegistryNames.JJ(), PicturesThisPc)
+        ImportFun(RegistryNames.JK(), VideosThisPc)
     End Sub
 
     Public Sub ImportWindows10()
@@ -135,32 +135,32 @@ Partial Public Class App1
         ImportFun(RegistryNames.IX(), GetShowSignOutCheckBox())
         ImportFun(RegistryNames.IY(), GetShowSleepCheckBox())
         ImportFun(RegistryNames.IZ(), GetHideAllCheckBox())
-        ImportFun(RegistryNames.iA(), GetShowLockCheckBox())
-        ImportFun(RegistryNames.iB(), GetAppsUseLightTheme())
-        ImportFun(RegistryNames.iC(), GetDontReplaceCmd())
-        ImportFun(RegistryNames.iD(), GetEnableAccessToCameraCheckBox())
-        ImportFun(RegistryNames.iE(), GetShowFrequentFolders())
+        ImportFun(RegistryNames.iAa(), GetShowLockCheckBox())
+        ImportFun(RegistryNames.iBa(), GetAppsUseLightTheme())
+        ImportFun(RegistryNames.iCa(), GetDontReplaceCmd())
+        ImportFun(RegistryNames.iDa(), GetEnableAccessToCameraCheckBox())
+        ImportFun(RegistryNames.iEa(), GetShowFrequentFolders())
         ImportFun(RegistryNames.iF(), GetShowRecentFiles())
-        ImportFun(RegistryNames.iG(), GetUseNewBatteryFlyout())
-        ImportFun(RegistryNames.iH(), GetUseNewVolume())
-        ImportFun(RegistryNames.iI(), GetNarrowdown())
-        ImportFun(RegistryNames.iJ(), GetUseIncreasedTaskbarTransparency())
-        ImportFun(RegistryNames.iK(), GetDisableQuickAction())
-        ImportFun(RegistryNames.iL(), GetDisableEdgeTabPre())
-        ImportFun(RegistryNames.iM(), GetEnableSharePage())
+        ImportFun(RegistryNames.iGb(), GetUseNewBatteryFlyout())
+        ImportFun(RegistryNames.iHa(), GetUseNewVolume())
+        ImportFun(RegistryNames.iIa(), GetNarrowdown())
+        ImportFun(RegistryNames.iJa(), GetUseIncreasedTaskbarTransparency())
+        ImportFun(RegistryNames.iKa(), GetDisableQuickAction())
+        ImportFun(RegistryNames.iLa(), GetDisableEdgeTabPre())
+        ImportFun(RegistryNames.iMa(), GetEnableSharePage())
         ImportFun(RegistryNames.iN(), GetHideWinDefenderIcon())
-        ImportFun(RegistryNames.iO(), GetDisableInkWorkspace())
-        ImportFun(RegistryNames.iP(), GetDoYouWantToCloseAllTabs())
+        ImportFun(RegistryNames.iOa(), GetDisableInkWorkspace())
+        ImportFun(RegistryNames.iPa(), GetDoYouWantToCloseAllTabs())
 
         Dim ComputerMultimediaSystemResponsivenessImport = File.ReadAllLines(_openFileDialog.FileName)
         Dim ComputerSystemResponsivenessValue = RegistryNames.g()
         Dim ComputerNetworkThrottlingIndexValue = RegistryNames.g()
 
         For Each line In ComputerMultimediaSystemResponsivenessImport
-            If line.Contains(RegistryNames.iq()) Then
+            If line.Contains(RegistryNames.iqb()) Then
                 ComputerSystemResponsivenessValue = line.Split("="c)(1)
             End If
-            If line.Contains(RegistryNames.iQ()) Then
+            If line.Contains(RegistryNames.iQa()) Then
                 ComputerNetworkThrottlingIndexValue = line.Split("="c)(1)
             End If
         Next
@@ -191,15 +191,15 @@ Partial Public Class App1
     End Sub
 
     Private Sub ImportDisplaySettings()
-        ImportFun(RegistryNames.hB(), get_VolumeIcon())
-        ImportFun(RegistryNames.hC(), get_NotifyArea())
-        ImportFun(RegistryNames.hD(), get_NetworkIcon())
+        ImportFun(RegistryNames.hB(), VolumeIcon)
+        ImportFun(RegistryNames.hC(), NotifyArea)
+        ImportFun(RegistryNames.hD(), NetworkIcon)
         ImportFun(RegistryNames.hE(), GetRemoveActionCenterCheck())
         ImportFun(RegistryNames.hG(), GetRemoveBattery())
-        ImportFun(RegistryNames.hF(), get_ClockForever())
-        ImportFun(RegistryNames.hH(), get_TaskbarCheckBox())
-        ImportFun(RegistryNames.hI(), get_TaskbarButtons())
-        ImportFun(RegistryNames.hJ(), GetShowSecondsInClock())
+        ImportFun(RegistryNames.hF(), ClockForever)
+        ImportFun(RegistryNames.hH(), TaskbarCheckBox)
+        ImportFun(RegistryNames.hI(), TaskbarButtons)
+        ImportFun(RegistryNames.hJa(), GetShowSecondsInClock())
         ' The file is searched for [do] first. If it contains both [do] and dO, [do] is selected.
         ' If it contains neither, dn is used as the fallback.
         If My.Computer.FileSystem.ReadAllText(_openFileDialog.FileName).Contains(RegistryNames.[do]()) Then
@@ -211,8 +211,8 @@ Partial Public Class App1
     End Sub
 
     Public Sub ImportFileExplorer()
-        ImportFun(RegistryNames.hO(), GetShowWindowsVersionCheck())
-        ImportFun(RegistryNames.hP(), GetDisableAeroShake())
+        ImportFun(RegistryNames.hOb(), GetShowWindowsVersionCheck())
+        ImportFun(RegistryNames.hPa(), GetDisableAeroShake())
         ImportFun(RegistryNames.hQ(), GetEnableAutoColorizationCheck())
         ImportFun(RegistryNames.hR(), GetHidePreviewPane())
         ImportFun(RegistryNames.hS(), GetDisableAeroPeek())
@@ -222,9 +222,9 @@ Partial Public Class App1
         ImportFun(RegistryNames.hW(), GetDisableInfoTips())
         ImportFun(RegistryNames.hX(), GetLaunchFoldersInNewWindow())
         ImportFun(RegistryNames.hY(), GetLastActiveWindow())
-        ImportFun(RegistryNames.hZ(), get_EnableCheckBox())
-        ImportFun(RegistryNames.IA(), get_RestoreLastOpened())
-        ImportFun(RegistryNames.IB(), get_DeletePageFile())
+        ImportFun(RegistryNames.hZ(), EnableCheckBox)
+        ImportFun(RegistryNames.IA(), RestoreLastOpened)
+        ImportFun(RegistryNames.IB(), DeletePageFile)
         ImportFun(RegistryNames.IC(), GetCheckByDefaultDoForAllCurrent())
         ImportFun(RegistryNames.ID(), GetEnableAutoComplete())
         ImportFun(RegistryNames.IE(), GetDisableTaskbarAndStartJumplists())
@@ -233,7 +233,7 @@ Partial Public Class App1
         ElseIf My.Computer.FileSystem.ReadAllText(_openFileDialog.FileName).Contains(RegistryNames.dl()) Then
             GetThirdComboBox().SelectedItem = RegistryNames.dl()
         Else
-            GetThirdComboBox().SelectedItem = RegistryNames.dm()
+            GetThirdComboBox().SelectedItem = RegistryNames.dma()
         End If
 
         Dim Readmetext = My.Computer.FileSystem.ReadAllText(_openFileDialog.FileName)
@@ -244,7 +244,7 @@ Partial Public Class App1
             GetDDdef().Checked = True
         ElseIf Readmetext.Contains(RegistryNames.IG()) Then
             GetDDcreateshort().Checked = True
-        ElseIf Readmetext.Contains(RegistryNames.Ig()) Then
+        ElseIf Readmetext.Contains(RegistryNames.Iga()) Then
             GetDDcopy().Checked = True
         ElseIf Readmetext.Contains(RegistryNames.IH()) Then
             GetDDmove().Checked = True
@@ -262,7 +262,7 @@ Partial Public Class App1
     Private Sub RunFirstCommand(ByVal sender As Object, ByVal e As EventArgs)
         ' Wait is True and Timeout is -1, so the UI thread blocks until the hidden command exits.
         ' Because of that, the balloon below appears only after the command has finished.
-        Shell(RegistryNames.mW(), AppWinStyle.Hide, True, Timeout:=-1)
+        Shell(RegistryNames.mWa(), AppWinStyle.Hide, True, Timeout:=-1)
         GetNotifyIcon1().ShowBalloonTip(5000, RegistryNames.fP(), RegistryNames.mw(), ToolTipIcon.Info)
     End Sub
 
@@ -303,19 +303,19 @@ Partial Public Class App1
     End Sub
 
     Private Sub PullAPFromEK(ByVal sender As Object, ByVal e As EventArgs)
-        get_BottomMarginTrackBar().Value = Convert.ToInt32(GetSlide3().Value)
+        BottomMarginTrackBar.Value = Convert.ToInt32(GetSlide3().Value)
     End Sub
 
     Private Sub PullAOFromEj(ByVal sender As Object, ByVal e As EventArgs)
-        get_LeftMarginTrackBar().Value = Convert.ToInt32(GetSlide4().Value)
+        LeftMarginTrackBar.Value = Convert.ToInt32(GetSlide4().Value)
     End Sub
 
     Private Sub PullANFromEJ(ByVal sender As Object, ByVal e As EventArgs)
-        get_RightMarginTrackBar().Value = Convert.ToInt32(GetSlide5().Value)
+        RightMarginTrackBar.Value = Convert.ToInt32(GetSlide5().Value)
     End Sub
 
     Private Sub PullAMFromEi(ByVal sender As Object, ByVal e As EventArgs)
-        get_DelayTrackBar().Value = Convert.ToInt32(GetVal().Value)
+        DelayTrackBar.Value = Convert.ToInt32(GetVal().Value)
     End Sub
 
     Private Sub ToggleDmGroup(ByVal sender As Object, ByVal e As EventArgs)
@@ -354,12 +354,12 @@ Partial Public Class App1
                 ' string alone decides where each byte lands in the stored DWORD. The resulting
                 ' text is read back as base-16. With eight hex digits and a high bit set,
                 ' Convert.ToInt32 gives a negative Integer, but the same 32 bits are stored.
-                Dim hexColor = String.Format(RegistryNames.mx(), selectedColor.B, selectedColor.G, selectedColor.R)
+                Dim hexColor = String.Format(RegistryNames.mxa(), selectedColor.B, selectedColor.G, selectedColor.R)
                 ' OpenSubKey returns Nothing when the key does not exist. Calling SetValue on that
                 ' raises NullReferenceException, which the Catch below shows in a message box. The
                 ' second argument True opens the key for writing.
                 My.Computer.Registry.CurrentUser.OpenSubKey(RegistryNames.mY(), True).
-                    SetValue(RegistryNames.my(), Convert.ToInt32(hexColor, 16),
+                    SetValue(RegistryNames.mya(), Convert.ToInt32(hexColor, 16),
                         RegistryValueKind.DWord)
                 GetNotifyIcon1().ShowBalloonTip(3000, RegistryNames.Hj(), RegistryNames.mZ(), ToolTipIcon.Info)
             Catch ex As Exception
@@ -375,8 +375,8 @@ Partial Public Class App1
             ' SetValue with a String and no value kind stores a REG_SZ value. The text box above
             ' is updated first, before this write.
             My.Computer.Registry.CurrentUser.OpenSubKey(RegistryNames.aY(), True).
-                SetValue(RegistryNames.ay(), folderDialog.SelectedPath)
-            GetNotifyIcon1().ShowBalloonTip(3000, RegistryNames.Hj(), RegistryNames.mz(), ToolTipIcon.Info)
+                SetValue(RegistryNames.aya(), folderDialog.SelectedPath)
+            GetNotifyIcon1().ShowBalloonTip(3000, RegistryNames.Hj(), RegistryNames.mza(), ToolTipIcon.Info)
         End If
     End Sub
 
@@ -416,24 +416,24 @@ Partial Public Class App1
     Public Sub AddTab()
         ' Pages appear in the order they are added here, so this sequence is the tab order the
         ' user sees.
-        get_TabControl1().TabPages.Add(get_SysInfoPage())
-        get_TabControl1().TabPages.Add(get_UserAccountsPage())
-        get_TabControl1().TabPages.Add(get_TaskbarPage())
-        get_TabControl1().TabPages.Add(get_SecurityPage())
-        get_TabControl1().TabPages.Add(GetPerformanceTab())
-        get_TabControl1().TabPages.Add(GetFileExplorerTab())
-        get_TabControl1().TabPages.Add(GetAdditionalTab())
-        get_TabControl1().TabPages.Add(GetAboutPage())
-        get_TabControl1().TabPages.Add(GetUniversalUiTab())
-        get_TabControl1().TabPages.Add(GetInternetExplorerTab())
-        get_TabControl1().TabPages.Add(get_DesktopContextMenuTab())
-        get_TabControl1().TabPages.Add(get_DesktopContextMenu())
-        get_TabControl1().TabPages.Add(GetThisPcTabPage())
-        get_TabControl1().TabPages.Add(GetWindows10TabPage())
-        get_TabControl1().TabPages.Add(GetUniversalAppsTabPage())
-        get_TabControl1().TabPages.Add(GetFileExplorerTabPage())
-        get_TabControl1().TabPages.Add(get_OtherContextMenus())
-        get_TabControl1().TabPages.Add(get_PrivacyTab())
+        TabControl1.TabPages.Add(SysInfoPage)
+        TabControl1.TabPages.Add(UserAccountsPage)
+        TabControl1.TabPages.Add(TaskbarPage)
+        TabControl1.TabPages.Add(SecurityPage)
+        TabControl1.TabPages.Add(GetPerformanceTab())
+        TabControl1.TabPages.Add(GetFileExplorerTab())
+        TabControl1.TabPages.Add(GetAdditionalTab())
+        TabControl1.TabPages.Add(GetAboutPage())
+        TabControl1.TabPages.Add(GetUniversalUiTab())
+        TabControl1.TabPages.Add(GetInternetExplorerTab())
+        TabControl1.TabPages.Add(DesktopContextMenuTab)
+        TabControl1.TabPages.Add(DesktopContextMenu)
+        TabControl1.TabPages.Add(GetThisPcTabPage())
+        TabControl1.TabPages.Add(GetWindows10TabPage())
+        TabControl1.TabPages.Add(GetUniversalAppsTabPage())
+        TabControl1.TabPages.Add(GetFileExplorerTabPage())
+        TabControl1.TabPages.Add(OtherContextMenus)
+        TabControl1.TabPages.Add(PrivacyTab)
     End Sub
 
     Private Sub ShowLinkWindowC(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)

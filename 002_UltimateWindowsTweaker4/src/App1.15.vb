@@ -59,17 +59,13 @@ Partial Public Class App1
     ''' value depends on the message sent. ExactSpelling stops the runtime from trying A or W
     ''' suffixes, so only an export named exactly SendMessage will bind.
     ''' </summary>
-    <DllImport("USER32.DLL", CharSet:=CharSet.Ansi, SetLastError:=True, ExactSpelling:=True)> Private Shared Function SendMessage(ByVal p0 As IntPtr, ByVal p1 As Integer, ByVal p2 As Integer, ByVal p3 As IntPtr) As Integer
-    End Function
 
     ''' <summary>
     ''' The result reports whether the window was visible before the call, so zero is not an error.
     ''' </summary>
-    Private Declare Auto Function ShowWindow Lib "user32" (ByVal hWnd As Integer, ByVal nCmdShow As Integer) As Integer
     ''' <summary>
     ''' Auto picks the ANSI or Unicode export by platform, so both strings are marshalled to match.
     ''' A zero parent searches top-level windows. A zero hwndChildAfter starts at the first child.
     ''' Nothing for a string matches any class or title. Zero means no window was found.
     ''' </summary>
-    Private Declare Auto Function FindWindowEx Lib "user32" (ByVal hwndParent As Integer, ByVal hwndChildAfter As Integer, ByVal lpszClassName As String, ByVal lpszWindowName As String) As Integer
 End Class

@@ -5,7 +5,6 @@ Partial Class App1
     ''' No Auto or Ansi modifier, so strings marshal as Ansi and the call binds to SendMessageA. The
     ''' result's meaning depends on Msg.
     ''' </summary>
-    Private Declare Function SendMessage Lib "USER32.DLL" Alias "SendMessage" (ByVal Hwnd As IntPtr, ByVal Msg As Integer, ByVal Param1 As Integer, ByVal Param2 As IntPtr) As Integer
 
     Friend WithEvents label13 As System.Windows.Forms.Label
     Friend WithEvents topMarginBar As System.Windows.Forms.TrackBar
@@ -19,12 +18,10 @@ Partial Class App1
     ''' hWnd2 is the child to start searching after. Nothing for a class or title matches any. Zero
     ''' is returned when nothing matches.
     ''' </summary>
-    Private Declare Auto Function FindWindowEx Lib "user32" Alias "FindWindowEx" (ByVal hWnd1 As Integer, ByVal hWnd2 As Integer, ByVal lpsz1 As String, ByVal lpsz2 As String) As Integer
     ''' <summary>
     ''' The return value is the window's visibility before the call (nonzero if it was visible), not
     ''' a success flag.
     ''' </summary>
-    Private Declare Auto Function ShowWindow Lib "user32" Alias "ShowWindow" (ByVal hWnd As Integer, ByVal nCmdShow As Integer) As Integer
     Friend WithEvents openFileDialog1 As System.Windows.Forms.OpenFileDialog
     Friend WithEvents performanceTab As System.Windows.Forms.TabPage
     Friend WithEvents firstBar As System.Windows.Forms.TrackBar
@@ -52,7 +49,7 @@ Partial Class App1
     Friend WithEvents fileExplorerTab As System.Windows.Forms.TabPage
     Friend WithEvents showWindowsVersionCheck As System.Windows.Forms.CheckBox
     Friend WithEvents enableAutoColorizationCheck As System.Windows.Forms.CheckBox
-    Friend WithEvents toolTip As System.Windows.Forms.ToolTip
+    Friend WithEvents toolTip As System.Windows.Forms.Label
     Friend WithEvents disableExplorerContextMenuCheck As System.Windows.Forms.CheckBox
     Friend WithEvents disableFolderOptionsMenuCheck As System.Windows.Forms.CheckBox
     Friend WithEvents restrictAccessToTaskbarAndStartCheck As System.Windows.Forms.CheckBox

@@ -1,3 +1,4 @@
+Imports System.Runtime.InteropServices
 Partial Public Class App1
     Inherits System.Windows.Forms.Form
 
@@ -9,11 +10,12 @@ Partial Public Class App1
     ''' <summary>
     ''' Auto binds to the Unicode entry point on current Windows. Returns zero when no match is
     ''' found. A zero parent searches the desktop's top-level windows, and a zero second handle
-    ''' starts from the first child. Nothing for either string matches any class or title.
+    ''' starts from the first child. Nothing for either string matches any class or title. LPTStr
+    ''' passes each string by value, so Nothing goes out as a null pointer.
     ''' </summary>
     Private Declare Auto Function FindWindowEx Lib "user32" (ByVal hWnd1 As Integer,
-      ByVal Hwnd As Integer, ByVal lpsz1 As String,
-      ByVal lpsz2 As String) As Integer
+      ByVal Hwnd As Integer, <MarshalAs(UnmanagedType.LPTStr)> ByVal lpsz1 As String,
+      <MarshalAs(UnmanagedType.LPTStr)> ByVal lpsz2 As String) As Integer
 
     ''' <summary>
     ''' Blocks until the target window has processed the message.

@@ -7,17 +7,14 @@ Partial Public Class App1
     ''' FindWindowExW. A zero hWnd1 searches children of the desktop, and a zero result means no
     ''' window matched.
     ''' </summary>
-    Private Declare Auto Function FindWindowEx Lib "user32" Alias "FindWindowEx" (ByVal hWnd1 As Int32, ByVal hWnd2 As Int32, ByVal lpsz1 As String, ByVal lpsz2 As String) As Int32
     ''' <summary>
     ''' The return value tells whether the window was visible before the call. It does not report
     ''' success, so zero is not an error.
     ''' </summary>
-    Private Declare Auto Function ShowWindow Lib "user32" Alias "ShowWindow" (ByVal hwnd As Int32, ByVal nCmdShow As Int32) As Int32
     ''' <summary>
     ''' SendMessage waits until the target window has handled the message, so a window that stops
     ''' responding also blocks this thread.
     ''' </summary>
-    Private Declare Function SendMessage Lib "USER32.DLL" (ByVal hWnd As IntPtr, ByVal wMsg As Integer, ByVal wParam As Integer, ByVal lParam As IntPtr) As Integer
 
     ''' <summary>
     ''' WithEvents lets Handles clauses attach to these fields. Assigning a new control moves those

@@ -53,16 +53,13 @@ Partial Class App1
     ''' With Ansi, the runtime binds this alias to SendMessageA, because user32 exports only the A
     ''' and W forms. The Integer result is whatever the window procedure returns for msg.
     ''' </summary>
-    Private Declare Ansi Function SendMessage Lib "USER32.DLL" Alias "SendMessage" (ByVal hWnd As IntPtr, ByVal msg As Integer, ByVal wParam As Integer, ByVal lParam As IntPtr) As Integer
 
     ''' <summary>
     ''' Auto binds to FindWindowExW on Unicode Windows. A zero parent searches top-level windows,
     ''' and a zero result means no match.
     ''' </summary>
-    Private Declare Auto Function FindWindowEx Lib "user32" Alias "FindWindowEx" (ByVal hWndParent As Integer, ByVal hWndChildAfter As Integer, ByRef className As String, ByRef windowName As String) As Integer
 
     ''' <summary>
     ''' Returns nonzero if the window was visible before the call, not whether this call succeeded.
     ''' </summary>
-    Private Declare Auto Function ShowWindow Lib "user32" Alias "ShowWindow" (ByVal hWnd As Integer, ByVal nCmdShow As Integer) As Integer
 End Class

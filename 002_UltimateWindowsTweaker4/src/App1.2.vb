@@ -5,9 +5,6 @@ Partial Public Class App1
     Inherits Form
 
 
-    Private Declare Function SendMessage Lib "USER32.DLL" (ByVal hWnd As IntPtr, ByVal msg As Integer, ByVal wParam As Integer, ByVal lParam As IntPtr) As Integer
-    Private Declare Auto Function FindWindowEx Lib "user32" (ByVal hwndParent As Integer, ByVal hwndChildAfter As Integer, ByVal lpszClass As String, ByVal lpszWindow As String) As Integer
-    Private Declare Auto Function ShowWindow Lib "user32" (ByVal hWnd As Integer, ByVal nCmdShow As Integer) As Integer
 
     Public Sub New()
         Me._selectedTabIndex = 15
@@ -15,25 +12,26 @@ Partial Public Class App1
         ' calls must stay in this order. A zero handle makes the next call search top-level
         ' windows instead.
         Me.FirstWindowHandle = FindWindowEx(Nothing, Nothing, RegistryNames.B(), Nothing)
-        Me.SecondWindowHandle = FindWindowEx(FirstWindowHandle, Nothing, RegistryNames.b(), Nothing)
+        Me.SecondWindowHandle = FindWindowEx(FirstWindowHandle, Nothing, RegistryNames.ba(), Nothing)
         Me._retryCount = FindWindowEx(SecondWindowHandle, Nothing, RegistryNames.C(), Nothing)
-        ' Substring(0, 3) keeps only the drive root of the system folder, so "C:\Windows\system32"
-        ' gives "C:\".
-        Me._installDirectory = Environment.GetFolderPath(Environment.SpecialFolder.System).Substring(0, 3)
-        Me.RegistryValueName = RegistryNames.c()
+        ' Mid keeps only the drive root of the system folder, so "C:\Windows\system32" gives
+        ' "C:\", and an empty system folder (under Mono) gives an empty string.
+        Me._installDirectory = Mid(Environment.GetFolderPath(Environment.SpecialFolder.System), 1, 3)
+        Me.RegistryValueName = RegistryNames.cg()
         Me._openFileDialog = New OpenFileDialog
         InitializeComponent()
+        JoinControls()
     End Sub
 
     Private Sub HandleFormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         ' A missing value reads as 0, so the message shows only when the value is stored as 1.
         ' Both branches reset it to 0, so it shows once until something sets it again.
-        If My.Computer.Registry.CurrentUser.OpenSubKey(RegistryNames.D(), True).CreateSubKey(RegistryNames.d()).GetValue(RegistryNames.E(), 0) = 1 Then
-            MsgBox(RegistryNames.e(), MsgBoxStyle.Information)
-            My.Computer.Registry.CurrentUser.OpenSubKey(RegistryNames.D(), True).CreateSubKey(RegistryNames.d()).SetValue(RegistryNames.E(), 0)
+        If My.Computer.Registry.CurrentUser.OpenSubKey(RegistryNames.D(), True).CreateSubKey(RegistryNames.db()).GetValue(RegistryNames.E(), 0) = 1 Then
+            MsgBox(RegistryNames.em(), MsgBoxStyle.Information)
+            My.Computer.Registry.CurrentUser.OpenSubKey(RegistryNames.D(), True).CreateSubKey(RegistryNames.db()).SetValue(RegistryNames.E(), 0)
         Else
-            My.Computer.Registry.CurrentUser.OpenSubKey(RegistryNames.D(), True).CreateSubKey(RegistryNames.d()).SetValue(RegistryNames.E(), 0)
+            My.Computer.Registry.CurrentUser.OpenSubKey(RegistryNames.D(), True).CreateSubKey(RegistryNames.db()).SetValue(RegistryNames.E(), 0)
         End If
     End Sub
     Private Sub LoadXmlTitles()
@@ -43,12 +41,12 @@ Partial Public Class App1
         Try
             ' Only files directly in this folder are read. Each match overwrites the label, so the
             ' last file loaded wins.
-            For Each Sub1File In Directory.GetFiles(Me._installDirectory & RegistryNames.F(), RegistryNames.f(), SearchOption.TopDirectoryOnly)
+            For Each Sub1File In Directory.GetFiles(Me._installDirectory & RegistryNames.F(), RegistryNames.fab(), SearchOption.TopDirectoryOnly)
                 fileCount += 1
                 Dim newDoc As XDocument = XDocument.Load(Sub1File, LoadOptions.SetBaseUri)
                 ' With no matching element or attribute this yields Nothing, and the label then
                 ' shows only the suffix.
-                Dim result1 = (From x In newDoc.Descendants(XName.Get(RegistryNames.G(), RegistryNames.g()))
+                Dim result1 = (From x In newDoc.Descendants(XName.Get(RegistryNames.Ga(), RegistryNames.g()))
                 Select CStr(x.Attribute("value"))).FirstOrDefault()
                 WeiLabel.Text = result1 + RegistryNames.H()
             Next
@@ -56,10 +54,10 @@ Partial Public Class App1
             ' The second pattern is tried only when the first matched no file.
             If fileCount = Nothing Then
 
-                For Each Sub1File In Directory.GetFiles(Me._installDirectory & RegistryNames.F(), RegistryNames.h(), SearchOption.TopDirectoryOnly)
+                For Each Sub1File In Directory.GetFiles(Me._installDirectory & RegistryNames.F(), RegistryNames.ha(), SearchOption.TopDirectoryOnly)
                     fileCount = Nothing
                     Dim newDoc As XDocument = XDocument.Load(Sub1File, LoadOptions.SetBaseUri)
-                    Dim result2 = (From x In newDoc.Descendants(XName.Get(RegistryNames.G(), RegistryNames.g()))
+                    Dim result2 = (From x In newDoc.Descendants(XName.Get(RegistryNames.Ga(), RegistryNames.g()))
                     Select CStr(x.Attribute("value"))).FirstOrDefault()
                     WeiLabel.Text = result2 + RegistryNames.H()
                 Next
@@ -73,23 +71,23 @@ Partial Public Class App1
     Private Sub ClearRegistryFlag()
 
         Dim keyName = RegistryNames.I()
-        Dim valueName = RegistryNames.i()
+        Dim valueName = RegistryNames.iab()
         Dim data = CType(My.Computer.Registry.GetValue(keyName, valueName, Nothing), Byte())
         ' Only bit &H2 of byte 4 is cleared, so &H13 becomes &H11. The stored value must have at
         ' least five bytes.
         data(4) = CByte(data(4) And Not &H2)
-        My.Computer.Registry.SetValue(RegistryNames.I(), RegistryNames.i(), data)
+        My.Computer.Registry.SetValue(RegistryNames.I(), RegistryNames.iab(), data)
 
     End Sub
 
     Private Sub SetRegistryFlag()
 
         Dim keyName = RegistryNames.I()
-        Dim valueName = RegistryNames.i()
+        Dim valueName = RegistryNames.iab()
         Dim data = CType(My.Computer.Registry.GetValue(keyName, valueName, Nothing), Byte())
         ' Only bit &H2 of byte 4 is set, so &H11 becomes &H13.
         data(4) = CByte(data(4) Or &H2)
-        My.Computer.Registry.SetValue(RegistryNames.I(), RegistryNames.i(), data)
+        My.Computer.Registry.SetValue(RegistryNames.I(), RegistryNames.iab(), data)
 
     End Sub
 

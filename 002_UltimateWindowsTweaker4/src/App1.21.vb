@@ -62,15 +62,12 @@ Partial Public Class App1
     ''' With no character-set modifier this binds the ANSI entry point. No parameter is a string, so
     ''' that choice does not change marshaling.
     ''' </summary>
-    Private Declare Function SendMessage Lib "USER32.DLL" Alias "SendMessage" (ByVal hwnd As IntPtr, ByVal wMsg As Integer, ByVal wParam As Integer, ByVal lParam As IntPtr) As Integer
     ''' <summary>
     ''' Auto marshals both strings as Unicode. Handles here are Integer while SendMessage takes
     ''' IntPtr, so values passed between them need conversion. Returns zero when no window matches.
     ''' </summary>
-    Private Declare Auto Function FindWindowEx Lib "user32" Alias "FindWindowEx" (ByVal hWnd1 As Integer, ByVal hWnd2 As Integer, ByVal lpsz1 As String, ByVal lpsz2 As String) As Integer
     ''' <summary>
     ''' The return value says whether the window was visible before the call, not whether the call
     ''' succeeded.
     ''' </summary>
-    Private Declare Auto Function ShowWindow Lib "user32" Alias "ShowWindow" (ByVal hWnd As Integer, ByVal nCmdShow As Integer) As Integer
 End Class

@@ -53,16 +53,13 @@ Partial Class App1
     ''' SendMessage does not return until the receiving window has handled the message, and its
     ''' result is whatever that window returns, so the meaning depends on msg.
     ''' </summary>
-    Private Declare Function SendMessage Lib "USER32.DLL" (ByVal hWnd As IntPtr, ByVal msg As Integer, ByVal wParam As Integer, ByVal lParam As IntPtr) As Integer
     ''' <summary>
     ''' With Auto, strings marshal as Unicode on Windows NT. A zero parent searches top-level
     ''' windows, a zero child-after starts from the first window, and Nothing for class or title
     ''' matches any. Zero comes back when nothing matches.
     ''' </summary>
-    Private Declare Auto Function FindWindowEx Lib "user32" (ByVal hWndParent As Integer, ByVal hWndChildAfter As Integer, ByVal lpszClass As String, ByVal lpszWindow As String) As Integer
     ''' <summary>
     ''' The result is nonzero only if the window was visible before the call; it does not report
     ''' whether the call succeeded.
     ''' </summary>
-    Private Declare Auto Function ShowWindow Lib "user32" (ByVal hwnd As Integer, ByVal nCmdShow As Integer) As Integer
 End Class

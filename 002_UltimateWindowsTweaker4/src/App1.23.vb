@@ -5,13 +5,10 @@ Partial Public Class App1
     ''' Auto picks the Unicode or ANSI entry point at run time, and lpsz1 and lpsz2 are marshalled
     ''' to match.
     ''' </summary>
-    Private Declare Auto Function FindWindowEx Lib "user32" Alias "FindWindowEx" (ByVal hWnd1 As Integer, ByVal hWnd2 As Integer, ByVal lpsz1 As String, ByVal lpsz2 As String) As Integer
-    Private Declare Auto Function ShowWindow Lib "user32" Alias "ShowWindow" (ByVal hWnd As Integer, ByVal nCmdShow As Integer) As Integer
     ''' <summary>
     ''' Without Auto this binds the ANSI entry point, but it takes no strings, so lParam goes
     ''' through as a raw pointer.
     ''' </summary>
-    Private Declare Function SendMessage Lib "USER32.DLL" Alias "SendMessage" (ByVal hWnd As IntPtr, ByVal msg As Integer, ByVal wParam As Integer, ByVal lParam As IntPtr) As Integer
 
 #End Region
     Friend WithEvents DisableAppAccessCalender As CheckBox

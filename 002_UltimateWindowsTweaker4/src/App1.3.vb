@@ -161,10 +161,9 @@ Partial Public Class App1
             ' The nine sync checks below all read through CreateSubKey(TextBD11), so that key
             ' exists after this point even if it did not before.
             If Registry.ClassesRoot.OpenSubKey(RegistryNames.TextT1(), True).CreateSubKey(RegistryNames.TextBD11()).GetSubKeyNames.Contains(RegistryNames.TextBD10()) Then
-                ' In this class the name System refers to this checkbox. Any fully qualified
-                ' System. type name used here would resolve against the control, so framework
-                ' types need Global.System.
-                System.Checked = True
+                ' GetSystem() is the System check box: a member named System would hide the
+                ' System namespace in this class.
+                GetSystem().Checked = True
             End If
             If Registry.ClassesRoot.OpenSubKey(RegistryNames.TextT1(), True).CreateSubKey(RegistryNames.TextBD11()).GetSubKeyNames.Contains(RegistryNames.TextBE11()) Then SyncDevices.Checked = True
             If Registry.ClassesRoot.OpenSubKey(RegistryNames.TextT1(), True).CreateSubKey(RegistryNames.TextBD11()).GetSubKeyNames.Contains(RegistryNames.TextBE10()) Then
@@ -183,7 +182,7 @@ Partial Public Class App1
             ' This must run after all nine sync reads. When none of them is checked, the
             ' TextBI11 tree is deleted. The False argument means an already-missing tree
             ' raises no error.
-            If Not System.Checked And Not SyncDevices.Checked And Not SyncNetworkInternet.Checked And Not Personalization.Checked And Not SyncAccounts.Checked And Not SyncTimeLanguage.Checked And Not SyncEaseOfAccess.Checked And Not SyncPrivacy.Checked And Not SyncUpdateSecurity.Checked Then Registry.ClassesRoot.OpenSubKey(RegistryNames.TextT1(), True).DeleteSubKeyTree(RegistryNames.TextBI11(), False)
+            If Not GetSystem().Checked And Not SyncDevices.Checked And Not SyncNetworkInternet.Checked And Not Personalization.Checked And Not SyncAccounts.Checked And Not SyncTimeLanguage.Checked And Not SyncEaseOfAccess.Checked And Not SyncPrivacy.Checked And Not SyncUpdateSecurity.Checked Then Registry.ClassesRoot.OpenSubKey(RegistryNames.TextT1(), True).DeleteSubKeyTree(RegistryNames.TextBI11(), False)
             If Registry.CurrentUser.OpenSubKey(RegistryNames.TextD1(), True).CreateSubKey(RegistryNames.TextD0()).GetValue(RegistryNames.TextBI10(), 1) = 1 Then RestartExplorerAfter.Checked = True
             ' The default is False, which converts to 0 in the comparison, so a missing value
             ' never equals 5 and the box stays unchecked.

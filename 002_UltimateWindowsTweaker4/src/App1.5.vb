@@ -3,12 +3,9 @@ Imports Microsoft.Win32
 Partial Public Class App1
     Inherits Form
 
-    Private Declare Function SendMessage Lib "USER32.DLL" (ByVal hWnd As IntPtr, ByVal wMsg As Integer, ByVal wParam As Integer, ByVal lParam As IntPtr) As Integer
     ''' <summary>
     ''' Auto lets the runtime pick the ANSI or Unicode entry point and marshal the strings to match.
     ''' </summary>
-    Private Declare Auto Function FindWindowEx Lib "user32" (ByVal hWndParent As Integer, ByVal hWndChildAfter As Integer, ByRef lpszClass As String, ByRef lpszWindow As String) As Integer
-    Private Declare Auto Function ShowWindow Lib "user32" (ByVal hWnd As Integer, ByVal nCmdShow As Integer) As Integer
 
 #Region "Tweaks"
     ''' <summary>

@@ -13,68 +13,68 @@ Partial Public Class App1
     Private Sub ApplyRegistryTweaks2()
         On Error Resume Next
         If GetCastToDevice().Checked = True Then
-            Registry.LocalMachine.OpenSubKey(RegistryNames.ab, True).CreateSubKey(RegistryNames.aC).SetValue(RegistryValueName, RegistryNames.g)
+            Registry.LocalMachine.OpenSubKey(RegistryNames.ab, True).CreateSubKey(RegistryNames.aCa).SetValue(RegistryValueName, RegistryNames.g)
         Else
-            Registry.LocalMachine.OpenSubKey(RegistryNames.ab, True).CreateSubKey(RegistryNames.aC).DeleteValue(RegistryValueName, False)
+            Registry.LocalMachine.OpenSubKey(RegistryNames.ab, True).CreateSubKey(RegistryNames.aCa).DeleteValue(RegistryValueName, False)
         End If
         Dim shexreg As String = RegistryNames.FR
-        Dim shexregico As String = RegistryNames.Fr
+        Dim shexregico As String = RegistryNames.Fra
         ' Inverted sense: checking the box removes the aD subtree. DeleteSubKeyTree with False
         ' does nothing when aD is already gone. Unchecking rebuilds aD and its FS and FU subkeys.
         If GetScanWithWindowsDef().Checked = True Then
-            Registry.ClassesRoot.OpenSubKey(RegistryNames.ac, True).DeleteSubKeyTree(RegistryNames.aD, False)
+            Registry.ClassesRoot.OpenSubKey(RegistryNames.ac, True).DeleteSubKeyTree(RegistryNames.aDa, False)
         Else
-            Registry.ClassesRoot.OpenSubKey(RegistryNames.ac, True).CreateSubKey(RegistryNames.aD)
+            Registry.ClassesRoot.OpenSubKey(RegistryNames.ac, True).CreateSubKey(RegistryNames.aDa)
             ' CreateSubKey above guarantees aD exists. It is then opened writable so the FS and FU
             ' subkeys and their values can be written beneath it.
-            Dim valuers As Microsoft.Win32.RegistryKey = Registry.ClassesRoot.OpenSubKey(RegistryNames.ac, True).OpenSubKey(RegistryNames.aD, True)
-            valuers.CreateSubKey(RegistryNames.FS).SetValue(RegistryNames.g, RegistryNames.Fs)
+            Dim valuers As Microsoft.Win32.RegistryKey = Registry.ClassesRoot.OpenSubKey(RegistryNames.ac, True).OpenSubKey(RegistryNames.aDa, True)
+            valuers.CreateSubKey(RegistryNames.FSa).SetValue(RegistryNames.g, RegistryNames.Fsb)
             ' Reopens FS, created on the line above, to add a second value beside its default
             ' value.
-            valuers.OpenSubKey(RegistryNames.FS, True).SetValue(RegistryNames.FT, RegistryNames.Ft)
-            valuers.CreateSubKey(RegistryNames.FU).SetValue(RegistryNames.g, RegistryNames.Fu)
+            valuers.OpenSubKey(RegistryNames.FSa, True).SetValue(RegistryNames.FT, RegistryNames.Fta)
+            valuers.CreateSubKey(RegistryNames.FU).SetValue(RegistryNames.g, RegistryNames.Fua)
         End If
         ' Checked deletes ae from four ClassesRoot keys. Unchecked recreates ae and Fy under four
         ' LocalMachine keys. The keys are visited in a different order in each half, which changes
         ' nothing because every write is independent.
         If GetRemove3DBuilder().Checked = True Then
-            Registry.ClassesRoot.OpenSubKey(RegistryNames.FV, True).DeleteSubKeyTree(RegistryNames.ae, False)
-            Registry.ClassesRoot.OpenSubKey(RegistryNames.Fv, True).DeleteSubKeyTree(RegistryNames.ae, False)
-            Registry.ClassesRoot.OpenSubKey(RegistryNames.FW, True).DeleteSubKeyTree(RegistryNames.ae, False)
-            Registry.ClassesRoot.OpenSubKey(RegistryNames.Fw, True).DeleteSubKeyTree(RegistryNames.ae, False)
+            Registry.ClassesRoot.OpenSubKey(RegistryNames.FV, True).DeleteSubKeyTree(RegistryNames.aea, False)
+            Registry.ClassesRoot.OpenSubKey(RegistryNames.Fva, True).DeleteSubKeyTree(RegistryNames.aea, False)
+            Registry.ClassesRoot.OpenSubKey(RegistryNames.FW, True).DeleteSubKeyTree(RegistryNames.aea, False)
+            Registry.ClassesRoot.OpenSubKey(RegistryNames.Fwa, True).DeleteSubKeyTree(RegistryNames.aea, False)
         Else
-            Registry.LocalMachine.OpenSubKey(RegistryNames.FX, True).CreateSubKey(RegistryNames.ae).SetValue(RegistryNames.g, shexreg)
-            Registry.LocalMachine.OpenSubKey(RegistryNames.Fx, True).CreateSubKey(RegistryNames.ae).SetValue(RegistryNames.g, shexreg)
-            Registry.LocalMachine.OpenSubKey(RegistryNames.ad, True).CreateSubKey(RegistryNames.ae).SetValue(RegistryNames.g, shexreg)
-            Registry.LocalMachine.OpenSubKey(RegistryNames.FY, True).CreateSubKey(RegistryNames.ae).SetValue(RegistryNames.g, shexreg)
+            Registry.LocalMachine.OpenSubKey(RegistryNames.FX, True).CreateSubKey(RegistryNames.aea).SetValue(RegistryNames.g, shexreg)
+            Registry.LocalMachine.OpenSubKey(RegistryNames.Fxa, True).CreateSubKey(RegistryNames.aea).SetValue(RegistryNames.g, shexreg)
+            Registry.LocalMachine.OpenSubKey(RegistryNames.ad, True).CreateSubKey(RegistryNames.aea).SetValue(RegistryNames.g, shexreg)
+            Registry.LocalMachine.OpenSubKey(RegistryNames.FY, True).CreateSubKey(RegistryNames.aea).SetValue(RegistryNames.g, shexreg)
 
 
-            Registry.LocalMachine.OpenSubKey(RegistryNames.FY, True).CreateSubKey(RegistryNames.Fy).SetValue(RegistryNames.FZ, shexregico)
-            Registry.LocalMachine.OpenSubKey(RegistryNames.ad, True).CreateSubKey(RegistryNames.Fy).SetValue(RegistryNames.FZ, shexregico)
-            Registry.LocalMachine.OpenSubKey(RegistryNames.Fx, True).CreateSubKey(RegistryNames.Fy).SetValue(RegistryNames.FZ, shexregico)
-            Registry.LocalMachine.OpenSubKey(RegistryNames.FX, True).CreateSubKey(RegistryNames.Fy).SetValue(RegistryNames.FZ, shexregico)
+            Registry.LocalMachine.OpenSubKey(RegistryNames.FY, True).CreateSubKey(RegistryNames.Fya).SetValue(RegistryNames.FZ, shexregico)
+            Registry.LocalMachine.OpenSubKey(RegistryNames.ad, True).CreateSubKey(RegistryNames.Fya).SetValue(RegistryNames.FZ, shexregico)
+            Registry.LocalMachine.OpenSubKey(RegistryNames.Fxa, True).CreateSubKey(RegistryNames.Fya).SetValue(RegistryNames.FZ, shexregico)
+            Registry.LocalMachine.OpenSubKey(RegistryNames.FX, True).CreateSubKey(RegistryNames.Fya).SetValue(RegistryNames.FZ, shexregico)
         End If
         ' Both path variables are reused with new contents for the next block. This reassignment
         ' must stay ahead of the GetEdit3DPaint branch, or that branch would write the previous
         ' block's strings.
-        shexreg = RegistryNames.Fz
-        shexregico = RegistryNames.fA
+        shexreg = RegistryNames.Fza
+        shexregico = RegistryNames.fAa
         ' Checked deletes the aE subtree from eleven LocalMachine keys. Unchecked writes aE and fE
         ' under the same eleven keys, so adding a key to one branch means adding it to the other
         ' as well.
         If GetEdit3DPaint().Checked = True Then
             Registry.LocalMachine.OpenSubKey(RegistryNames.FX, True).DeleteSubKeyTree(RegistryNames.aE, False)
-            Registry.LocalMachine.OpenSubKey(RegistryNames.Fx, True).DeleteSubKeyTree(RegistryNames.aE, False)
+            Registry.LocalMachine.OpenSubKey(RegistryNames.Fxa, True).DeleteSubKeyTree(RegistryNames.aE, False)
             Registry.LocalMachine.OpenSubKey(RegistryNames.ad, True).DeleteSubKeyTree(RegistryNames.aE, False)
             Registry.LocalMachine.OpenSubKey(RegistryNames.FY, True).DeleteSubKeyTree(RegistryNames.aE, False)
 
             Registry.LocalMachine.OpenSubKey(RegistryNames.fa, True).DeleteSubKeyTree(RegistryNames.aE, False)
             Registry.LocalMachine.OpenSubKey(RegistryNames.fB, True).DeleteSubKeyTree(RegistryNames.aE, False)
-            Registry.LocalMachine.OpenSubKey(RegistryNames.fb, True).DeleteSubKeyTree(RegistryNames.aE, False)
+            Registry.LocalMachine.OpenSubKey(RegistryNames.fba, True).DeleteSubKeyTree(RegistryNames.aE, False)
             Registry.LocalMachine.OpenSubKey(RegistryNames.fC, True).DeleteSubKeyTree(RegistryNames.aE, False)
-            Registry.LocalMachine.OpenSubKey(RegistryNames.fc, True).DeleteSubKeyTree(RegistryNames.aE, False)
+            Registry.LocalMachine.OpenSubKey(RegistryNames.fca, True).DeleteSubKeyTree(RegistryNames.aE, False)
             Registry.LocalMachine.OpenSubKey(RegistryNames.fD, True).DeleteSubKeyTree(RegistryNames.aE, False)
-            Registry.LocalMachine.OpenSubKey(RegistryNames.fd, True).DeleteSubKeyTree(RegistryNames.aE, False)
+            Registry.LocalMachine.OpenSubKey(RegistryNames.fda, True).DeleteSubKeyTree(RegistryNames.aE, False)
         Else
             Registry.LocalMachine.OpenSubKey(RegistryNames.FY, True).CreateSubKey(RegistryNames.aE).SetValue(RegistryNames.g, shexreg)
             ' ExpandString stores the value as REG_EXPAND_SZ, so environment-variable references
@@ -82,8 +82,8 @@ Partial Public Class App1
             ' same kind.
             Registry.LocalMachine.OpenSubKey(RegistryNames.FY, True).CreateSubKey(RegistryNames.fE).SetValue(RegistryNames.g, shexregico, RegistryValueKind.ExpandString)
 
-            Registry.LocalMachine.OpenSubKey(RegistryNames.Fx, True).CreateSubKey(RegistryNames.aE).SetValue(RegistryNames.g, shexreg)
-            Registry.LocalMachine.OpenSubKey(RegistryNames.Fx, True).CreateSubKey(RegistryNames.fE).SetValue(RegistryNames.g, shexregico, RegistryValueKind.ExpandString)
+            Registry.LocalMachine.OpenSubKey(RegistryNames.Fxa, True).CreateSubKey(RegistryNames.aE).SetValue(RegistryNames.g, shexreg)
+            Registry.LocalMachine.OpenSubKey(RegistryNames.Fxa, True).CreateSubKey(RegistryNames.fE).SetValue(RegistryNames.g, shexregico, RegistryValueKind.ExpandString)
 
             Registry.LocalMachine.OpenSubKey(RegistryNames.ad, True).CreateSubKey(RegistryNames.aE).SetValue(RegistryNames.g, shexreg)
             Registry.LocalMachine.OpenSubKey(RegistryNames.ad, True).CreateSubKey(RegistryNames.fE).SetValue(RegistryNames.g, shexregico, RegistryValueKind.ExpandString)
@@ -98,20 +98,20 @@ Partial Public Class App1
             Registry.LocalMachine.OpenSubKey(RegistryNames.fB, True).CreateSubKey(RegistryNames.aE).SetValue(RegistryNames.g, shexreg)
             Registry.LocalMachine.OpenSubKey(RegistryNames.fB, True).CreateSubKey(RegistryNames.fE).SetValue(RegistryNames.g, shexregico, RegistryValueKind.ExpandString)
 
-            Registry.LocalMachine.OpenSubKey(RegistryNames.fb, True).CreateSubKey(RegistryNames.aE).SetValue(RegistryNames.g, shexreg)
-            Registry.LocalMachine.OpenSubKey(RegistryNames.fb, True).CreateSubKey(RegistryNames.fE).SetValue(RegistryNames.g, shexregico, RegistryValueKind.ExpandString)
+            Registry.LocalMachine.OpenSubKey(RegistryNames.fba, True).CreateSubKey(RegistryNames.aE).SetValue(RegistryNames.g, shexreg)
+            Registry.LocalMachine.OpenSubKey(RegistryNames.fba, True).CreateSubKey(RegistryNames.fE).SetValue(RegistryNames.g, shexregico, RegistryValueKind.ExpandString)
 
             Registry.LocalMachine.OpenSubKey(RegistryNames.fC, True).CreateSubKey(RegistryNames.aE).SetValue(RegistryNames.g, shexreg)
             Registry.LocalMachine.OpenSubKey(RegistryNames.fC, True).CreateSubKey(RegistryNames.fE).SetValue(RegistryNames.g, shexregico, RegistryValueKind.ExpandString)
 
-            Registry.LocalMachine.OpenSubKey(RegistryNames.fc, True).CreateSubKey(RegistryNames.aE).SetValue(RegistryNames.g, shexreg)
-            Registry.LocalMachine.OpenSubKey(RegistryNames.fc, True).CreateSubKey(RegistryNames.fE).SetValue(RegistryNames.g, shexregico, RegistryValueKind.ExpandString)
+            Registry.LocalMachine.OpenSubKey(RegistryNames.fca, True).CreateSubKey(RegistryNames.aE).SetValue(RegistryNames.g, shexreg)
+            Registry.LocalMachine.OpenSubKey(RegistryNames.fca, True).CreateSubKey(RegistryNames.fE).SetValue(RegistryNames.g, shexregico, RegistryValueKind.ExpandString)
 
             Registry.LocalMachine.OpenSubKey(RegistryNames.fD, True).CreateSubKey(RegistryNames.aE).SetValue(RegistryNames.g, shexreg)
             Registry.LocalMachine.OpenSubKey(RegistryNames.fD, True).CreateSubKey(RegistryNames.fE).SetValue(RegistryNames.g, shexregico, RegistryValueKind.ExpandString)
 
-            Registry.LocalMachine.OpenSubKey(RegistryNames.fd, True).CreateSubKey(RegistryNames.aE).SetValue(RegistryNames.g, shexreg)
-            Registry.LocalMachine.OpenSubKey(RegistryNames.fd, True).CreateSubKey(RegistryNames.fE).SetValue(RegistryNames.g, shexregico, RegistryValueKind.ExpandString)
+            Registry.LocalMachine.OpenSubKey(RegistryNames.fda, True).CreateSubKey(RegistryNames.aE).SetValue(RegistryNames.g, shexreg)
+            Registry.LocalMachine.OpenSubKey(RegistryNames.fda, True).CreateSubKey(RegistryNames.fE).SetValue(RegistryNames.g, shexregico, RegistryValueKind.ExpandString)
 
         End If
     End Sub
@@ -121,20 +121,20 @@ Partial Public Class App1
     ''' </summary>
     Sub IETab()
         On Error Resume Next
-        Registry.CurrentUser.OpenSubKey(RegistryNames.EU, True).SetValue(RegistryNames.Eu, GetHomePageTextBox().Text, RegistryValueKind.String)
+        Registry.CurrentUser.OpenSubKey(RegistryNames.EU, True).SetValue(RegistryNames.Eua, GetHomePageTextBox().Text, RegistryValueKind.String)
 
         ' CreateSubKey opens a key that already exists instead of replacing it. These calls only
         ' ensure eG and fe are present, and the returned keys are not used.
-        Registry.CurrentUser.OpenSubKey(RegistryNames.Ev, True).CreateSubKey(RegistryNames.eG)
-        Registry.CurrentUser.OpenSubKey(RegistryNames.Bb, True).CreateSubKey(RegistryNames.fe)
+        Registry.CurrentUser.OpenSubKey(RegistryNames.Ev, True).CreateSubKey(RegistryNames.eGa)
+        Registry.CurrentUser.OpenSubKey(RegistryNames.Bb, True).CreateSubKey(RegistryNames.fea)
         If GetSpeedUpIe().Checked = True Then
             ' The DWord kind makes SetValue convert fF to a 32-bit integer, so fF must hold an
             ' integer in text form. If it does not, the conversion throws, On Error Resume Next
             ' skips the write, and the box appears to have no effect. Unchecking deletes the value
             ' instead of writing 0.
-            Registry.CurrentUser.OpenSubKey(RegistryNames.cf, True).SetValue(RegistryNames.ef, RegistryNames.fF, RegistryValueKind.DWord)
+            Registry.CurrentUser.OpenSubKey(RegistryNames.cf, True).SetValue(RegistryNames.efa, RegistryNames.fFa, RegistryValueKind.DWord)
         Else
-            Registry.CurrentUser.OpenSubKey(RegistryNames.cf, True).DeleteValue(RegistryNames.ef, False)
+            Registry.CurrentUser.OpenSubKey(RegistryNames.cf, True).DeleteValue(RegistryNames.efa, False)
         End If
         If GetShowTabsBelowAddressBar().Checked = True Then
             Registry.CurrentUser.OpenSubKey(RegistryNames.ff, True).SetValue(RegistryNames.eg, 1, RegistryValueKind.DWord)
@@ -145,35 +145,35 @@ Partial Public Class App1
         ' Text settings use the al and aL pair for checked and unchecked. Numeric settings use
         ' DWord 1 and 0.
         If GetUseClearType().Checked = True Then
-            Registry.CurrentUser.OpenSubKey(RegistryNames.EU, True).SetValue(RegistryNames.eH, RegistryNames.al, RegistryValueKind.String)
+            Registry.CurrentUser.OpenSubKey(RegistryNames.EU, True).SetValue(RegistryNames.eH, RegistryNames.ala, RegistryValueKind.String)
         Else
             Registry.CurrentUser.OpenSubKey(RegistryNames.EU, True).SetValue(RegistryNames.eH, RegistryNames.aL, RegistryValueKind.String)
         End If
         If GetNotifyWhenDownloadCompletes().Checked = True Then
-            Registry.CurrentUser.OpenSubKey(RegistryNames.EU, True).SetValue(RegistryNames.eh, RegistryNames.al, RegistryValueKind.String)
+            Registry.CurrentUser.OpenSubKey(RegistryNames.EU, True).SetValue(RegistryNames.eha, RegistryNames.ala, RegistryValueKind.String)
         Else
-            Registry.CurrentUser.OpenSubKey(RegistryNames.EU, True).SetValue(RegistryNames.eh, RegistryNames.aL, RegistryValueKind.String)
+            Registry.CurrentUser.OpenSubKey(RegistryNames.EU, True).SetValue(RegistryNames.eha, RegistryNames.aL, RegistryValueKind.String)
         End If
         If GetAutoHideTabBar().Checked = True Then
-            Registry.CurrentUser.OpenSubKey(RegistryNames.EU, True).SetValue(RegistryNames.eI, RegistryNames.al, RegistryValueKind.String)
+            Registry.CurrentUser.OpenSubKey(RegistryNames.EU, True).SetValue(RegistryNames.eI, RegistryNames.ala, RegistryValueKind.String)
         Else
             Registry.CurrentUser.OpenSubKey(RegistryNames.EU, True).SetValue(RegistryNames.eI, RegistryNames.aL, RegistryValueKind.String)
         End If
         If GetLoadInFullScreen().Checked = True Then
-            Registry.CurrentUser.OpenSubKey(RegistryNames.EU, True).SetValue(RegistryNames.ei, RegistryNames.al, RegistryValueKind.String)
+            Registry.CurrentUser.OpenSubKey(RegistryNames.EU, True).SetValue(RegistryNames.eia, RegistryNames.ala, RegistryValueKind.String)
         Else
-            Registry.CurrentUser.OpenSubKey(RegistryNames.EU, True).SetValue(RegistryNames.ei, RegistryNames.aL, RegistryValueKind.String)
+            Registry.CurrentUser.OpenSubKey(RegistryNames.EU, True).SetValue(RegistryNames.eia, RegistryNames.aL, RegistryValueKind.String)
         End If
 
 
         ' Creates the nested path fG, then fg, under cf in one chain. Each level is created only
         ' if absent.
-        Registry.CurrentUser.OpenSubKey(RegistryNames.cf, True).CreateSubKey(RegistryNames.fG).CreateSubKey(RegistryNames.fg)
+        Registry.CurrentUser.OpenSubKey(RegistryNames.cf, True).CreateSubKey(RegistryNames.fG).CreateSubKey(RegistryNames.fga)
         If GetDisableScriptingOfJava().Checked = True Then
             ' The two scripting options store 3 when checked and 0 when unchecked, not 1 and 0.
-            Registry.CurrentUser.OpenSubKey(RegistryNames.eJ, True).SetValue(RegistryNames.ej, 3, RegistryValueKind.DWord)
+            Registry.CurrentUser.OpenSubKey(RegistryNames.eJ, True).SetValue(RegistryNames.eja, 3, RegistryValueKind.DWord)
         Else
-            Registry.CurrentUser.OpenSubKey(RegistryNames.eJ, True).SetValue(RegistryNames.ej, 0, RegistryValueKind.DWord)
+            Registry.CurrentUser.OpenSubKey(RegistryNames.eJ, True).SetValue(RegistryNames.eja, 0, RegistryValueKind.DWord)
         End If
         If GetDisableActiveScripting().Checked = True Then
             Registry.CurrentUser.OpenSubKey(RegistryNames.eJ, True).SetValue(RegistryNames.eK, 3, RegistryValueKind.DWord)
@@ -181,21 +181,21 @@ Partial Public Class App1
             Registry.CurrentUser.OpenSubKey(RegistryNames.eJ, True).SetValue(RegistryNames.eK, 0, RegistryValueKind.DWord)
         End If
 
-        Registry.CurrentUser.OpenSubKey(RegistryNames.cf, True).CreateSubKey(RegistryNames.fH)
+        Registry.CurrentUser.OpenSubKey(RegistryNames.cf, True).CreateSubKey(RegistryNames.fHa)
 
         ' Inverted sense: checked writes 0 and unchecked writes 1.
         If GetClearCacheOnExit().Checked = True Then
-            Registry.CurrentUser.OpenSubKey(RegistryNames.ek, True).SetValue(RegistryNames.eL, 0, RegistryValueKind.DWord)
+            Registry.CurrentUser.OpenSubKey(RegistryNames.eka, True).SetValue(RegistryNames.eL, 0, RegistryValueKind.DWord)
         Else
-            Registry.CurrentUser.OpenSubKey(RegistryNames.ek, True).SetValue(RegistryNames.eL, 1, RegistryValueKind.DWord)
+            Registry.CurrentUser.OpenSubKey(RegistryNames.eka, True).SetValue(RegistryNames.eL, 1, RegistryValueKind.DWord)
         End If
 
         If GetEnableSmartScreen().Checked = True Then
             ' CreateSubKey before each SetValue lets the write succeed whether or not the subkey
             ' existed beforehand.
-            Registry.CurrentUser.OpenSubKey(RegistryNames.Ev, True).CreateSubKey(RegistryNames.EX).SetValue(RegistryNames.Ex, 1, RegistryValueKind.DWord)
+            Registry.CurrentUser.OpenSubKey(RegistryNames.Ev, True).CreateSubKey(RegistryNames.EX).SetValue(RegistryNames.Exa, 1, RegistryValueKind.DWord)
         Else
-            Registry.CurrentUser.OpenSubKey(RegistryNames.Ev, True).CreateSubKey(RegistryNames.EX).SetValue(RegistryNames.Ex, 0, RegistryValueKind.DWord)
+            Registry.CurrentUser.OpenSubKey(RegistryNames.Ev, True).CreateSubKey(RegistryNames.EX).SetValue(RegistryNames.Exa, 0, RegistryValueKind.DWord)
         End If
         If GetAllowRunningExecutables().Checked = True Then
             Registry.CurrentUser.OpenSubKey(RegistryNames.Ev, True).CreateSubKey(RegistryNames.Ey).SetValue(RegistryNames.EZ, 1, RegistryValueKind.DWord)
@@ -203,19 +203,19 @@ Partial Public Class App1
             Registry.CurrentUser.OpenSubKey(RegistryNames.Ev, True).CreateSubKey(RegistryNames.Ey).SetValue(RegistryNames.EZ, 0, RegistryValueKind.DWord)
         End If
         If GetCheckExecSignatures().Checked = True Then
-            Registry.CurrentUser.OpenSubKey(RegistryNames.Ev, True).CreateSubKey(RegistryNames.Ey).SetValue(RegistryNames.Ez, RegistryNames.al, RegistryValueKind.String)
+            Registry.CurrentUser.OpenSubKey(RegistryNames.Ev, True).CreateSubKey(RegistryNames.Ey).SetValue(RegistryNames.Eza, RegistryNames.ala, RegistryValueKind.String)
         Else
-            Registry.CurrentUser.OpenSubKey(RegistryNames.Ev, True).CreateSubKey(RegistryNames.Ey).SetValue(RegistryNames.Ez, RegistryNames.aL, RegistryValueKind.String)
+            Registry.CurrentUser.OpenSubKey(RegistryNames.Ev, True).CreateSubKey(RegistryNames.Ey).SetValue(RegistryNames.Eza, RegistryNames.aL, RegistryValueKind.String)
         End If
         If GetEnableAutoImageResize().Checked = True Then
-            Registry.CurrentUser.OpenSubKey(RegistryNames.EU, True).SetValue(RegistryNames.EY, RegistryNames.al, RegistryValueKind.String)
+            Registry.CurrentUser.OpenSubKey(RegistryNames.EU, True).SetValue(RegistryNames.EYa, RegistryNames.ala, RegistryValueKind.String)
         Else
-            Registry.CurrentUser.OpenSubKey(RegistryNames.EU, True).SetValue(RegistryNames.EY, RegistryNames.aL, RegistryValueKind.String)
+            Registry.CurrentUser.OpenSubKey(RegistryNames.EU, True).SetValue(RegistryNames.EYa, RegistryNames.aL, RegistryValueKind.String)
         End If
         If GetEnableDomStorage().Checked = True Then
-            Registry.CurrentUser.OpenSubKey(RegistryNames.EU, True).SetValue(RegistryNames.ea, 1, RegistryValueKind.DWord)
+            Registry.CurrentUser.OpenSubKey(RegistryNames.EU, True).SetValue(RegistryNames.eaa, 1, RegistryValueKind.DWord)
         Else
-            Registry.CurrentUser.OpenSubKey(RegistryNames.EU, True).SetValue(RegistryNames.ea, 0, RegistryValueKind.DWord)
+            Registry.CurrentUser.OpenSubKey(RegistryNames.EU, True).SetValue(RegistryNames.eaa, 0, RegistryValueKind.DWord)
         End If
         If GetEnableSmoothScrolling().Checked = True Then
             Registry.CurrentUser.OpenSubKey(RegistryNames.EU, True).SetValue(RegistryNames.DF, 1, RegistryValueKind.DWord)
@@ -230,39 +230,39 @@ Partial Public Class App1
         End If
 
         If GetShowHttpErrors().Checked = True Then
-            Registry.CurrentUser.OpenSubKey(RegistryNames.EU, True).SetValue(RegistryNames.eB, RegistryNames.al, RegistryValueKind.String)
+            Registry.CurrentUser.OpenSubKey(RegistryNames.EU, True).SetValue(RegistryNames.eB, RegistryNames.ala, RegistryValueKind.String)
         Else
             Registry.CurrentUser.OpenSubKey(RegistryNames.EU, True).SetValue(RegistryNames.eB, RegistryNames.aL, RegistryValueKind.String)
         End If
 
         If GetDisableScriptDebugging().Checked = True Then
-            Registry.CurrentUser.OpenSubKey(RegistryNames.EU, True).SetValue(RegistryNames.eC, RegistryNames.al, RegistryValueKind.String)
+            Registry.CurrentUser.OpenSubKey(RegistryNames.EU, True).SetValue(RegistryNames.eC, RegistryNames.ala, RegistryValueKind.String)
         Else
             Registry.CurrentUser.OpenSubKey(RegistryNames.EU, True).SetValue(RegistryNames.eC, RegistryNames.aL, RegistryValueKind.String)
         End If
 
         If GetEnableDoNotTrack().Checked = True Then
-            Registry.CurrentUser.OpenSubKey(RegistryNames.EU, True).SetValue(RegistryNames.eb, 1, RegistryValueKind.DWord)
+            Registry.CurrentUser.OpenSubKey(RegistryNames.EU, True).SetValue(RegistryNames.eba, 1, RegistryValueKind.DWord)
         Else
-            Registry.CurrentUser.OpenSubKey(RegistryNames.EU, True).SetValue(RegistryNames.eb, 0, RegistryValueKind.DWord)
+            Registry.CurrentUser.OpenSubKey(RegistryNames.EU, True).SetValue(RegistryNames.eba, 0, RegistryValueKind.DWord)
         End If
         If GetEnableThirdParty().Checked = True Then
-            Registry.CurrentUser.OpenSubKey(RegistryNames.EU, True).SetValue(RegistryNames.ec, RegistryNames.al, RegistryValueKind.String)
+            Registry.CurrentUser.OpenSubKey(RegistryNames.EU, True).SetValue(RegistryNames.eca, RegistryNames.ala, RegistryValueKind.String)
         Else
-            Registry.CurrentUser.OpenSubKey(RegistryNames.EU, True).SetValue(RegistryNames.ec, RegistryNames.aL, RegistryValueKind.String)
+            Registry.CurrentUser.OpenSubKey(RegistryNames.EU, True).SetValue(RegistryNames.eca, RegistryNames.aL, RegistryValueKind.String)
         End If
 
         ' Inverted sense: checking the box writes 0.
         If GetDisableCompatibilityView().Checked = True Then
-            Registry.CurrentUser.OpenSubKey(RegistryNames.Ev, True).CreateSubKey(RegistryNames.eD).SetValue(RegistryNames.ed, 0, RegistryValueKind.DWord)
+            Registry.CurrentUser.OpenSubKey(RegistryNames.Ev, True).CreateSubKey(RegistryNames.eD).SetValue(RegistryNames.eda, 0, RegistryValueKind.DWord)
         Else
-            Registry.CurrentUser.OpenSubKey(RegistryNames.Ev, True).CreateSubKey(RegistryNames.eD).SetValue(RegistryNames.ed, 1, RegistryValueKind.DWord)
+            Registry.CurrentUser.OpenSubKey(RegistryNames.Ev, True).CreateSubKey(RegistryNames.eD).SetValue(RegistryNames.eda, 1, RegistryValueKind.DWord)
         End If
 
         If GetEnableCaret().Checked = True Then
-            Registry.CurrentUser.OpenSubKey(RegistryNames.Ev, True).CreateSubKey(RegistryNames.EW).SetValue(RegistryNames.Ew, 1, RegistryValueKind.DWord)
+            Registry.CurrentUser.OpenSubKey(RegistryNames.Ev, True).CreateSubKey(RegistryNames.EWa).SetValue(RegistryNames.Ewb, 1, RegistryValueKind.DWord)
         Else
-            Registry.CurrentUser.OpenSubKey(RegistryNames.Ev, True).CreateSubKey(RegistryNames.EW).SetValue(RegistryNames.Ew, 0, RegistryValueKind.DWord)
+            Registry.CurrentUser.OpenSubKey(RegistryNames.Ev, True).CreateSubKey(RegistryNames.EWa).SetValue(RegistryNames.Ewb, 0, RegistryValueKind.DWord)
         End If
 
         If GetWarnOnClosingMultipleTabs().Checked = True Then
@@ -279,7 +279,7 @@ Partial Public Class App1
         End If
 
         ' Ensures the three-level path am, CV, eE exists.
-        Registry.CurrentUser.OpenSubKey(RegistryNames.am, True).CreateSubKey(RegistryNames.CV).CreateSubKey(RegistryNames.eE)
+        Registry.CurrentUser.OpenSubKey(RegistryNames.am, True).CreateSubKey(RegistryNames.CV).CreateSubKey(RegistryNames.eEa)
         If GetEnableMenuBar().Checked = True Then
             Registry.CurrentUser.OpenSubKey(RegistryNames.fI, True).SetValue(RegistryNames.ee, 1, RegistryValueKind.DWord)
         Else
@@ -335,7 +335,7 @@ Partial Public Class App1
         GetSlide5().Text = RegistryNames.ES
         GetVal().Text = RegistryNames.EP
 
-        GetNotifyIcon1().ShowBalloonTip(7000, RegistryNames.fi, RegistryNames.fJ, ToolTipIcon.Info)
+        GetNotifyIcon1().ShowBalloonTip(7000, RegistryNames.fia, RegistryNames.fJ, ToolTipIcon.Info)
 
     End Sub
 

@@ -6,12 +6,8 @@ Partial Public Class App1
     ''' <summary>
     ''' Auto lets the runtime choose the ANSI or Unicode export to match the string parameters.
     ''' </summary>
-    Private Declare Auto Function FindWindowEx Lib "user32" Alias "FindWindowEx" (ByVal hWnd1 As Integer, ByVal hWnd2 As Integer, ByVal lpsz1 As String, ByVal lpsz2 As String) As Integer
 
-    Private Declare Auto Function ShowWindow Lib "user32" Alias "ShowWindow" (ByVal hwnd As Integer, ByVal nCmdShow As Integer) As Integer
 
-    Private Declare Function SendMessage Lib "USER32.DLL" (ByVal hWnd As IntPtr,
-        ByVal msg As Integer, ByVal wParam As Integer, ByVal lParam As IntPtr) As Integer
 
     ''' <summary>
     ''' Switches to the Additional page and shows the action buttons and info bar. Every side link
@@ -86,7 +82,7 @@ Partial Public Class App1
     ''' the system. Choosing No leaves both the controls and the registry untouched.
     ''' </summary>
     Private Sub ResetAllSettings(ByVal sender As Object, ByVal e As EventArgs)
-        If MsgBox(RegistryNames.fj(), MsgBoxStyle.Information + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+        If MsgBox(RegistryNames.fja(), MsgBoxStyle.Information + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
             ' From here on, a statement that throws is skipped and the reset carries on, so one
             ' bad control or registry key never stops the rest. This includes an out-of-range
             ' TrackBar value or a key that OpenSubKey can't find. A skipped statement fails
@@ -126,7 +122,7 @@ Partial Public Class App1
             ' The reset sets this to True, and the restart step at the end reads it again. Unless
             ' something in between clears it, that step runs.
             RestartExplorerAfter.Checked = True
-            Me.System.Checked = False
+            GetSystem().Checked = False
             SyncDevices.Checked = False
             SyncNetworkInternet.Checked = False
             Personalization.Checked = False
@@ -381,14 +377,14 @@ Partial Public Class App1
             ApplyEnableSettings(sender, e)
             ' SetValue with an Integer writes a DWORD. A subkey passed to CreateSubKey is opened
             ' if it already exists, so running the reset twice is harmless.
-            My.Computer.Registry.CurrentUser.OpenSubKey(RegistryNames.D(), True).CreateSubKey(RegistryNames.d()).SetValue(RegistryNames.E(), 1)
+            My.Computer.Registry.CurrentUser.OpenSubKey(RegistryNames.D(), True).CreateSubKey(RegistryNames.db()).SetValue(RegistryNames.E(), 1)
             ' If OpenSubKey returns Nothing for a missing parent key, the chained call throws.
             ' Under Resume Next the whole statement is skipped and that subkey is not created.
             My.Computer.Registry.CurrentUser.OpenSubKey(RegistryNames.Da(), True).CreateSubKey(RegistryNames.en())
             My.Computer.Registry.CurrentUser.OpenSubKey(RegistryNames.eO(), True).CreateSubKey(RegistryNames.Cr())
             ' Each link in this chain needs the previous key to exist and be writable. The first
             ' one missing skips the entire statement.
-            My.Computer.Registry.CurrentUser.OpenSubKey(RegistryNames.D(), True).OpenSubKey(RegistryNames.P(), True).OpenSubKey(RegistryNames.cx(), True).OpenSubKey(RegistryNames.Q(), True).CreateSubKey(RegistryNames.eo())
+            My.Computer.Registry.CurrentUser.OpenSubKey(RegistryNames.D(), True).OpenSubKey(RegistryNames.P(), True).OpenSubKey(RegistryNames.cx(), True).OpenSubKey(RegistryNames.Q(), True).CreateSubKey(RegistryNames.eoa())
             ' The Tab methods run after the controls and keys above are in place, in this order,
             ' so each one applies the reset values.
             TabTaskbar()
@@ -408,13 +404,13 @@ Partial Public Class App1
             ' Runs the same command as ToggleRegistryOption, hidden, and only while
             ' RestartExplorerAfter is checked.
             If RestartExplorerAfter.Checked = True Then
-                Shell(RegistryNames.eW(), AppWinStyle.Hide)
+                Shell(RegistryNames.eWc(), AppWinStyle.Hide)
             End If
         End If
     End Sub
     Private Sub ConfirmAndRunWorker(ByVal sender As Object, ByVal e As EventArgs)
         ' Runs the worker only after the user answers Yes.
-        If MsgBox(RegistryNames.fk() + Environment.NewLine + Environment.NewLine + RegistryNames.fL(), MsgBoxStyle.Information + MsgBoxStyle.YesNo, RegistryNames.fl()) = MsgBoxResult.Yes Then
+        If MsgBox(RegistryNames.fka() + Environment.NewLine + Environment.NewLine + RegistryNames.fL(), MsgBoxStyle.Information + MsgBoxStyle.YesNo, RegistryNames.fla()) = MsgBoxResult.Yes Then
             ' If SecondBackgroundWorker is still busy, RunWorkerAsync throws
             ' InvalidOperationException. That error is skipped here, so a second click during a
             ' run does nothing.
@@ -458,7 +454,7 @@ Partial Public Class App1
         Process.Start(RegistryNames.fM())
     End Sub
     Private Sub OpenDonationLink(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs)
-        Process.Start(RegistryNames.fm())
+        Process.Start(RegistryNames.fma())
     End Sub
     ''' <summary>
     ''' The icon has to be visible before ShowBalloonTip, or no balloon appears. The 5000 is the
@@ -466,7 +462,7 @@ Partial Public Class App1
     ''' </summary>
     Private Sub ShowTrayNotice(ByVal sender As Object, ByVal e As EventArgs)
         NotifyIcon1.Visible = True
-        NotifyIcon1.ShowBalloonTip(5000, RegistryNames.ew(), RegistryNames.eX(), ToolTipIcon.Info)
+        NotifyIcon1.ShowBalloonTip(5000, RegistryNames.ew(), RegistryNames.eXb(), ToolTipIcon.Info)
     End Sub
     Private Sub StopTimer(ByVal sender As Object, ByVal e As EventArgs)
         Timer1.Stop()
@@ -487,7 +483,7 @@ Partial Public Class App1
         SetNotifDisplay.Value = NotificationsDisplay.Value
     End Sub
     Private Sub OpenHelpLink(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs)
-        Process.Start(RegistryNames.fn())
+        Process.Start(RegistryNames.fna())
     End Sub
     ''' <summary>
     ''' FirstBackgroundWorker must not already be running. Otherwise RunWorkerAsync throws
@@ -500,7 +496,7 @@ Partial Public Class App1
         Process.Start(RegistryNames.fO())
     End Sub
     Private Sub OpenContactLink(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs)
-        Process.Start(RegistryNames.fo())
+        Process.Start(RegistryNames.foa())
     End Sub
     ''' <summary>
     ''' The button caption holds the state. When it equals RegistryNames.Ct the value is deleted,
@@ -514,21 +510,21 @@ Partial Public Class App1
             ' Passing False to DeleteValue means a value that is already absent does not throw.
             ' The key must still open writable under LocalMachine, which needs administrative
             ' rights.
-            My.Computer.Registry.LocalMachine.OpenSubKey(RegistryNames.CR(), True).OpenSubKey(RegistryNames.Q(), True).OpenSubKey(RegistryNames.Cr(), True).CreateSubKey(RegistryNames.CS()).DeleteValue(RegistryNames.Cs(), False)
+            My.Computer.Registry.LocalMachine.OpenSubKey(RegistryNames.CRa(), True).OpenSubKey(RegistryNames.Q(), True).OpenSubKey(RegistryNames.Cr(), True).CreateSubKey(RegistryNames.CS()).DeleteValue(RegistryNames.Csa(), False)
         Else
             RemoveShortArrows.Text = RegistryNames.Ct()
             ' Writes a string made of _installDirectory followed by RegistryNames.O. CreateSubKey
             ' creates the last key if it is missing, but the three keys before it must already
             ' exist.
-            My.Computer.Registry.LocalMachine.OpenSubKey(RegistryNames.CR(), True).OpenSubKey(RegistryNames.Q(), True).OpenSubKey(RegistryNames.Cr(), True).CreateSubKey(RegistryNames.CS()).SetValue(RegistryNames.Cs(), _installDirectory & RegistryNames.O(), RegistryValueKind.String)
+            My.Computer.Registry.LocalMachine.OpenSubKey(RegistryNames.CRa(), True).OpenSubKey(RegistryNames.Q(), True).OpenSubKey(RegistryNames.Cr(), True).CreateSubKey(RegistryNames.CS()).SetValue(RegistryNames.Csa(), _installDirectory & RegistryNames.O(), RegistryValueKind.String)
         End If
         ' This is set only after the registry writes, so a failure above propagates from this
         ' handler. In that case the restart and the notice below are skipped.
         On Error Resume Next
         If RestartExplorerAfter.Checked = True Then
-            Shell(RegistryNames.eW(), AppWinStyle.Hide)
+            Shell(RegistryNames.eWc(), AppWinStyle.Hide)
         End If
-        NotifyIcon1.ShowBalloonTip(5000, RegistryNames.fP(), RegistryNames.fp(), ToolTipIcon.Info)
+        NotifyIcon1.ShowBalloonTip(5000, RegistryNames.fP(), RegistryNames.fpa(), ToolTipIcon.Info)
     End Sub
     ''' <summary>
     ''' Has no error handler, so a command that fails to start throws from this click handler.
@@ -541,7 +537,7 @@ Partial Public Class App1
     ''' seen while the tool opens with focus.
     ''' </summary>
     Private Sub NotifyAndRunTool(ByVal sender As Object, ByVal e As EventArgs)
-        NotifyIcon1.ShowBalloonTip(15000, RegistryNames.fP(), RegistryNames.fq(), ToolTipIcon.Info)
-        Shell(RegistryNames.fR(), AppWinStyle.NormalFocus)
+        NotifyIcon1.ShowBalloonTip(15000, RegistryNames.fP(), RegistryNames.fqa(), ToolTipIcon.Info)
+        Shell(RegistryNames.fRb(), AppWinStyle.NormalFocus)
     End Sub
 End Class

@@ -8,13 +8,10 @@ Partial Public Class App1
 
 #Region " Declarations "
     'External Procedures
-    Private Declare Function SendMessage Lib "USER32.DLL" Alias "SendMessage" (hWnd As IntPtr, Msg As Integer, wParam As Integer, lParam As IntPtr) As Integer
     ''' <summary>
     ''' With Declare Auto, the ANSI or Unicode entry point for the string parameters is chosen by
     ''' platform.
     ''' </summary>
-    Private Declare Auto Function FindWindowEx Lib "user32" Alias "FindWindowEx" (ByVal p0 As Integer, ByVal p1 As Integer, ByVal p2 As String, ByVal p3 As String) As Integer
-    Private Declare Auto Function ShowWindow Lib "user32" Alias "ShowWindow" (ByVal p0 As Integer, ByVal p1 As Integer) As Integer
 #End Region
 
 
@@ -36,8 +33,8 @@ Partial Public Class App1
             ' bV, so both parent keys exist after every run. DeleteSubKey gets False, so a missing
             ' key is not an error. It removes only a key with no subkeys, and a key with children
             ' raises an error that Resume Next skips.
-            Registry.LocalMachine.OpenSubKey(RegistryNames.ah(), True).CreateSubKey(RegistryNames.bu()).CreateSubKey(RegistryNames.bV()).CreateSubKey(RegistryNames.bv())
-        Else : Registry.LocalMachine.OpenSubKey(RegistryNames.ah(), True).CreateSubKey(RegistryNames.bu()).CreateSubKey(RegistryNames.bV()).DeleteSubKey(RegistryNames.bv(), False)
+            Registry.LocalMachine.OpenSubKey(RegistryNames.ah(), True).CreateSubKey(RegistryNames.bu()).CreateSubKey(RegistryNames.bV()).CreateSubKey(RegistryNames.bva())
+        Else : Registry.LocalMachine.OpenSubKey(RegistryNames.ah(), True).CreateSubKey(RegistryNames.bu()).CreateSubKey(RegistryNames.bV()).DeleteSubKey(RegistryNames.bva(), False)
         End If
 
         If GetOneDriveCheckBox().Checked = True Then
@@ -46,8 +43,8 @@ Partial Public Class App1
         End If
 
         If GetDisplayThisPcCheckBox().Checked = True Then
-            Registry.LocalMachine.OpenSubKey(RegistryNames.ah(), True).CreateSubKey(RegistryNames.bu()).CreateSubKey(RegistryNames.bV()).CreateSubKey(RegistryNames.bw())
-        Else : Registry.LocalMachine.OpenSubKey(RegistryNames.ah(), True).CreateSubKey(RegistryNames.bu()).CreateSubKey(RegistryNames.bV()).DeleteSubKey(RegistryNames.bw(), False)
+            Registry.LocalMachine.OpenSubKey(RegistryNames.ah(), True).CreateSubKey(RegistryNames.bu()).CreateSubKey(RegistryNames.bV()).CreateSubKey(RegistryNames.bwa())
+        Else : Registry.LocalMachine.OpenSubKey(RegistryNames.ah(), True).CreateSubKey(RegistryNames.bu()).CreateSubKey(RegistryNames.bV()).DeleteSubKey(RegistryNames.bwa(), False)
         End If
 
         If GetSysRestoreThisPcCheckBox().Checked = True Then
@@ -56,8 +53,8 @@ Partial Public Class App1
         End If
 
         If GetActionCenterThisPcCheckBox().Checked = True Then
-            Registry.LocalMachine.OpenSubKey(RegistryNames.ah(), True).CreateSubKey(RegistryNames.bu()).CreateSubKey(RegistryNames.bV()).CreateSubKey(RegistryNames.bx())
-        Else : Registry.LocalMachine.OpenSubKey(RegistryNames.ah(), True).CreateSubKey(RegistryNames.bu()).CreateSubKey(RegistryNames.bV()).DeleteSubKey(RegistryNames.bx(), False)
+            Registry.LocalMachine.OpenSubKey(RegistryNames.ah(), True).CreateSubKey(RegistryNames.bu()).CreateSubKey(RegistryNames.bV()).CreateSubKey(RegistryNames.bxa())
+        Else : Registry.LocalMachine.OpenSubKey(RegistryNames.ah(), True).CreateSubKey(RegistryNames.bu()).CreateSubKey(RegistryNames.bV()).DeleteSubKey(RegistryNames.bxa(), False)
         End If
 
         If GetControlPanelThisPcCheckBox().Checked = True Then
@@ -66,19 +63,19 @@ Partial Public Class App1
         End If
 
         If GetPersonalizationThisPcCheckBox().Checked = True Then
-            Registry.LocalMachine.OpenSubKey(RegistryNames.ah(), True).CreateSubKey(RegistryNames.bu()).CreateSubKey(RegistryNames.bV()).CreateSubKey(RegistryNames.by())
-        Else : Registry.LocalMachine.OpenSubKey(RegistryNames.ah(), True).CreateSubKey(RegistryNames.bu()).CreateSubKey(RegistryNames.bV()).DeleteSubKey(RegistryNames.by(), False)
+            Registry.LocalMachine.OpenSubKey(RegistryNames.ah(), True).CreateSubKey(RegistryNames.bu()).CreateSubKey(RegistryNames.bV()).CreateSubKey(RegistryNames.bya())
+        Else : Registry.LocalMachine.OpenSubKey(RegistryNames.ah(), True).CreateSubKey(RegistryNames.bu()).CreateSubKey(RegistryNames.bV()).DeleteSubKey(RegistryNames.bya(), False)
         End If
 
         If GetRecycleBinThisPcCheckBox().Checked = True Then
-            Registry.LocalMachine.OpenSubKey(RegistryNames.ah(), True).CreateSubKey(RegistryNames.bu()).CreateSubKey(RegistryNames.bV()).CreateSubKey(RegistryNames.bZ())
-        Else : Registry.LocalMachine.OpenSubKey(RegistryNames.ah(), True).CreateSubKey(RegistryNames.bu()).CreateSubKey(RegistryNames.bV()).DeleteSubKey(RegistryNames.bZ(), False)
+            Registry.LocalMachine.OpenSubKey(RegistryNames.ah(), True).CreateSubKey(RegistryNames.bu()).CreateSubKey(RegistryNames.bV()).CreateSubKey(RegistryNames.bZa())
+        Else : Registry.LocalMachine.OpenSubKey(RegistryNames.ah(), True).CreateSubKey(RegistryNames.bu()).CreateSubKey(RegistryNames.bV()).DeleteSubKey(RegistryNames.bZa(), False)
         End If
 
 
         If GetProgramsAndFeaturesThisPcCheckBox().Checked = True Then
-            Registry.LocalMachine.OpenSubKey(RegistryNames.ah(), True).CreateSubKey(RegistryNames.bu()).CreateSubKey(RegistryNames.bV()).CreateSubKey(RegistryNames.bz())
-        Else : Registry.LocalMachine.OpenSubKey(RegistryNames.ah(), True).CreateSubKey(RegistryNames.bu()).CreateSubKey(RegistryNames.bV()).DeleteSubKey(RegistryNames.bz(), False)
+            Registry.LocalMachine.OpenSubKey(RegistryNames.ah(), True).CreateSubKey(RegistryNames.bu()).CreateSubKey(RegistryNames.bV()).CreateSubKey(RegistryNames.bzb())
+        Else : Registry.LocalMachine.OpenSubKey(RegistryNames.ah(), True).CreateSubKey(RegistryNames.bu()).CreateSubKey(RegistryNames.bV()).DeleteSubKey(RegistryNames.bzb(), False)
         End If
 
         If GetTroubleshootingThisPcCheckBox().Checked = True Then
@@ -87,8 +84,8 @@ Partial Public Class App1
         End If
 
         If GetFolderOptionsThisPcCheckBox().Checked = True Then
-            Registry.LocalMachine.OpenSubKey(RegistryNames.ah(), True).CreateSubKey(RegistryNames.bu()).CreateSubKey(RegistryNames.bV()).CreateSubKey(RegistryNames.Ca())
-        Else : Registry.LocalMachine.OpenSubKey(RegistryNames.ah(), True).CreateSubKey(RegistryNames.bu()).CreateSubKey(RegistryNames.bV()).DeleteSubKey(RegistryNames.Ca(), False)
+            Registry.LocalMachine.OpenSubKey(RegistryNames.ah(), True).CreateSubKey(RegistryNames.bu()).CreateSubKey(RegistryNames.bV()).CreateSubKey(RegistryNames.Caa())
+        Else : Registry.LocalMachine.OpenSubKey(RegistryNames.ah(), True).CreateSubKey(RegistryNames.bu()).CreateSubKey(RegistryNames.bV()).DeleteSubKey(RegistryNames.Caa(), False)
         End If
 
         If GetSystemThisPcCheckBox().Checked = True Then
@@ -97,8 +94,8 @@ Partial Public Class App1
         End If
 
         If GetPowerOptionsCheckBox().Checked = True Then
-            Registry.LocalMachine.OpenSubKey(RegistryNames.ah(), True).CreateSubKey(RegistryNames.bu()).CreateSubKey(RegistryNames.bV()).CreateSubKey(RegistryNames.Cb())
-        Else : Registry.LocalMachine.OpenSubKey(RegistryNames.ah(), True).CreateSubKey(RegistryNames.bu()).CreateSubKey(RegistryNames.bV()).DeleteSubKey(RegistryNames.Cb(), False)
+            Registry.LocalMachine.OpenSubKey(RegistryNames.ah(), True).CreateSubKey(RegistryNames.bu()).CreateSubKey(RegistryNames.bV()).CreateSubKey(RegistryNames.Cba())
+        Else : Registry.LocalMachine.OpenSubKey(RegistryNames.ah(), True).CreateSubKey(RegistryNames.bu()).CreateSubKey(RegistryNames.bV()).DeleteSubKey(RegistryNames.Cba(), False)
         End If
 
         If GetNetworkSharingCheckBox().Checked = True Then
@@ -109,9 +106,9 @@ Partial Public Class App1
         ' Same create-or-delete rule as the other toggles. The key name is only held in a local
         ' before the call.
         If GetDesktopThisPcCheckBox().Checked = True Then
-            Dim items As String = RegistryNames.Cc()
+            Dim items As String = RegistryNames.Cca()
             Registry.LocalMachine.OpenSubKey(RegistryNames.ah(), True).CreateSubKey(RegistryNames.bu()).CreateSubKey(RegistryNames.bV()).CreateSubKey(items)
-        Else : Registry.LocalMachine.OpenSubKey(RegistryNames.ah(), True).CreateSubKey(RegistryNames.bu()).CreateSubKey(RegistryNames.bV()).DeleteSubKey(RegistryNames.Cc(), False)
+        Else : Registry.LocalMachine.OpenSubKey(RegistryNames.ah(), True).CreateSubKey(RegistryNames.bu()).CreateSubKey(RegistryNames.bV()).DeleteSubKey(RegistryNames.Cca(), False)
         End If
 
         If DocumentsThisPc.Checked = True Then
@@ -120,8 +117,8 @@ Partial Public Class App1
         End If
 
         If GetDownloadsThisPcCheckBox().Checked = True Then
-            Registry.LocalMachine.OpenSubKey(RegistryNames.ah(), True).CreateSubKey(RegistryNames.bu()).CreateSubKey(RegistryNames.bV()).CreateSubKey(RegistryNames.Cd())
-        Else : Registry.LocalMachine.OpenSubKey(RegistryNames.ah(), True).CreateSubKey(RegistryNames.bu()).CreateSubKey(RegistryNames.bV()).DeleteSubKey(RegistryNames.Cd(), False)
+            Registry.LocalMachine.OpenSubKey(RegistryNames.ah(), True).CreateSubKey(RegistryNames.bu()).CreateSubKey(RegistryNames.bV()).CreateSubKey(RegistryNames.Cda())
+        Else : Registry.LocalMachine.OpenSubKey(RegistryNames.ah(), True).CreateSubKey(RegistryNames.bu()).CreateSubKey(RegistryNames.bV()).DeleteSubKey(RegistryNames.Cda(), False)
         End If
 
         If PicturesThisPc.Checked = True Then
@@ -130,13 +127,13 @@ Partial Public Class App1
         End If
 
         If MusicThisPc.Checked = True Then
-            Registry.LocalMachine.OpenSubKey(RegistryNames.ah(), True).CreateSubKey(RegistryNames.bu()).CreateSubKey(RegistryNames.bV()).CreateSubKey(RegistryNames.Ce())
-        Else : Registry.LocalMachine.OpenSubKey(RegistryNames.ah(), True).CreateSubKey(RegistryNames.bu()).CreateSubKey(RegistryNames.bV()).DeleteSubKey(RegistryNames.Ce(), False)
+            Registry.LocalMachine.OpenSubKey(RegistryNames.ah(), True).CreateSubKey(RegistryNames.bu()).CreateSubKey(RegistryNames.bV()).CreateSubKey(RegistryNames.Cea())
+        Else : Registry.LocalMachine.OpenSubKey(RegistryNames.ah(), True).CreateSubKey(RegistryNames.bu()).CreateSubKey(RegistryNames.bV()).DeleteSubKey(RegistryNames.Cea(), False)
         End If
 
         If VideosThisPc.Checked = True Then
-            Registry.LocalMachine.OpenSubKey(RegistryNames.ah(), True).CreateSubKey(RegistryNames.bu()).CreateSubKey(RegistryNames.bV()).CreateSubKey(RegistryNames.CF())
-        Else : Registry.LocalMachine.OpenSubKey(RegistryNames.ah(), True).CreateSubKey(RegistryNames.bu()).CreateSubKey(RegistryNames.bV()).DeleteSubKey(RegistryNames.CF(), False)
+            Registry.LocalMachine.OpenSubKey(RegistryNames.ah(), True).CreateSubKey(RegistryNames.bu()).CreateSubKey(RegistryNames.bV()).CreateSubKey(RegistryNames.CFa())
+        Else : Registry.LocalMachine.OpenSubKey(RegistryNames.ah(), True).CreateSubKey(RegistryNames.bu()).CreateSubKey(RegistryNames.bV()).DeleteSubKey(RegistryNames.CFa(), False)
         End If
 
         ' A NotifyIcon shows a balloon only while it is visible, so visibility is set first. The
@@ -226,30 +223,30 @@ Partial Public Class App1
         ' The same value name bG is written under two keys, GP\Gp and bf: 2 when checked, 3 when
         ' not. Both writes sit in the same branch, so the two keys always receive the same number.
         If GetConvertToTilesCheckBox().Checked = True Then
-            Registry.CurrentUser.OpenSubKey(RegistryNames.GP(), True).CreateSubKey(RegistryNames.Gp()).SetValue(RegistryNames.bG(), 2, RegistryValueKind.DWord)
+            Registry.CurrentUser.OpenSubKey(RegistryNames.GP(), True).CreateSubKey(RegistryNames.Gpa()).SetValue(RegistryNames.bG(), 2, RegistryValueKind.DWord)
             Registry.CurrentUser.OpenSubKey(RegistryNames.bf(), True).SetValue(RegistryNames.bG(), 2, RegistryValueKind.DWord)
         Else
-            Registry.CurrentUser.OpenSubKey(RegistryNames.GP(), True).CreateSubKey(RegistryNames.Gp()).SetValue(RegistryNames.bG(), 3, RegistryValueKind.DWord)
+            Registry.CurrentUser.OpenSubKey(RegistryNames.GP(), True).CreateSubKey(RegistryNames.Gpa()).SetValue(RegistryNames.bG(), 3, RegistryValueKind.DWord)
             Registry.CurrentUser.OpenSubKey(RegistryNames.bf(), True).SetValue(RegistryNames.bG(), 3, RegistryValueKind.DWord)
         End If
 
         ' This runs whatever the tile check box says. The stored DWord is the raw track bar
         ' position, so its range is the track bar's Minimum to Maximum.
-        Registry.CurrentUser.OpenSubKey(RegistryNames.bf(), True).SetValue(RegistryNames.bg(), GetIconSizeTrackBar().Value, RegistryValueKind.DWord)
+        Registry.CurrentUser.OpenSubKey(RegistryNames.bf(), True).SetValue(RegistryNames.bga(), GetIconSizeTrackBar().Value, RegistryValueKind.DWord)
 
         If ModOneNote.Checked = True Then
             ' The value U takes the display text of the selected combo box item, not its index.
-            Registry.ClassesRoot.OpenSubKey(RegistryNames.T(), True).CreateSubKey(RegistryNames.bp()).CreateSubKey(RegistryNames.fS()).SetValue(RegistryNames.g(), RegistryNames.GQ(), RegistryValueKind.String)
-            Registry.ClassesRoot.OpenSubKey(RegistryNames.T(), True).CreateSubKey(RegistryNames.bp()).SetValue(RegistryNames.U(), CbOneNote.SelectedItem.ToString(), RegistryValueKind.String)
+            Registry.ClassesRoot.OpenSubKey(RegistryNames.T(), True).CreateSubKey(RegistryNames.bpa()).CreateSubKey(RegistryNames.fS()).SetValue(RegistryNames.g(), RegistryNames.GQ(), RegistryValueKind.String)
+            Registry.ClassesRoot.OpenSubKey(RegistryNames.T(), True).CreateSubKey(RegistryNames.bpa()).SetValue(RegistryNames.U(), CbOneNote.SelectedItem.ToString(), RegistryValueKind.String)
         Else
             ' DeleteSubKeyTree removes the entry together with its fS child in one call.
             ' DeleteSubKey would raise an error because of that child. False means an entry that
             ' is already absent is not an error.
-            Registry.ClassesRoot.OpenSubKey(RegistryNames.T(), True).DeleteSubKeyTree(RegistryNames.bp(), False)
+            Registry.ClassesRoot.OpenSubKey(RegistryNames.T(), True).DeleteSubKeyTree(RegistryNames.bpa(), False)
         End If
 
         If ModAlarmsClock.Checked = True Then
-            Registry.ClassesRoot.OpenSubKey(RegistryNames.T(), True).CreateSubKey(RegistryNames.bP()).CreateSubKey(RegistryNames.fS()).SetValue(RegistryNames.g(), RegistryNames.Gq(), RegistryValueKind.String)
+            Registry.ClassesRoot.OpenSubKey(RegistryNames.T(), True).CreateSubKey(RegistryNames.bP()).CreateSubKey(RegistryNames.fS()).SetValue(RegistryNames.g(), RegistryNames.Gqa(), RegistryValueKind.String)
             Registry.ClassesRoot.OpenSubKey(RegistryNames.T(), True).CreateSubKey(RegistryNames.bP()).SetValue(RegistryNames.U(), CbAlarmsClock.SelectedItem.ToString(), RegistryValueKind.String)
         Else
             Registry.ClassesRoot.OpenSubKey(RegistryNames.T(), True).DeleteSubKeyTree(RegistryNames.bP(), False)
@@ -257,14 +254,14 @@ Partial Public Class App1
 
 
         If ModSettings.Checked = True Then
-            Registry.ClassesRoot.OpenSubKey(RegistryNames.T(), True).CreateSubKey(RegistryNames.bo()).CreateSubKey(RegistryNames.fS()).SetValue(RegistryNames.g(), RegistryNames.GR(), RegistryValueKind.String)
-            Registry.ClassesRoot.OpenSubKey(RegistryNames.T(), True).CreateSubKey(RegistryNames.bo()).SetValue(RegistryNames.U(), CbSettings.SelectedItem.ToString(), RegistryValueKind.String)
+            Registry.ClassesRoot.OpenSubKey(RegistryNames.T(), True).CreateSubKey(RegistryNames.boa()).CreateSubKey(RegistryNames.fS()).SetValue(RegistryNames.g(), RegistryNames.GR(), RegistryValueKind.String)
+            Registry.ClassesRoot.OpenSubKey(RegistryNames.T(), True).CreateSubKey(RegistryNames.boa()).SetValue(RegistryNames.U(), CbSettings.SelectedItem.ToString(), RegistryValueKind.String)
         Else
-            Registry.ClassesRoot.OpenSubKey(RegistryNames.T(), True).DeleteSubKeyTree(RegistryNames.bo(), False)
+            Registry.ClassesRoot.OpenSubKey(RegistryNames.T(), True).DeleteSubKeyTree(RegistryNames.boa(), False)
         End If
 
         If ModEdge.Checked = True Then
-            Registry.ClassesRoot.OpenSubKey(RegistryNames.T(), True).CreateSubKey(RegistryNames.bO()).CreateSubKey(RegistryNames.fS()).SetValue(RegistryNames.g(), RegistryNames.Gr(), RegistryValueKind.String)
+            Registry.ClassesRoot.OpenSubKey(RegistryNames.T(), True).CreateSubKey(RegistryNames.bO()).CreateSubKey(RegistryNames.fS()).SetValue(RegistryNames.g(), RegistryNames.Gra(), RegistryValueKind.String)
             Registry.ClassesRoot.OpenSubKey(RegistryNames.T(), True).CreateSubKey(RegistryNames.bO()).SetValue(RegistryNames.U(), CbEdge.SelectedItem.ToString(), RegistryValueKind.String)
         Else
             Registry.ClassesRoot.OpenSubKey(RegistryNames.T(), True).DeleteSubKeyTree(RegistryNames.bO(), False)
@@ -278,10 +275,10 @@ Partial Public Class App1
         End If
 
         If GetStoreCheckBox().Checked = True Then
-            Registry.ClassesRoot.OpenSubKey(RegistryNames.T(), True).CreateSubKey(RegistryNames.bh()).CreateSubKey(RegistryNames.fS()).SetValue(RegistryNames.g(), RegistryNames.Gs(), RegistryValueKind.String)
-            Registry.ClassesRoot.OpenSubKey(RegistryNames.T(), True).CreateSubKey(RegistryNames.bh()).SetValue(RegistryNames.U(), GetStoreComboBox().SelectedItem.ToString(), RegistryValueKind.String)
+            Registry.ClassesRoot.OpenSubKey(RegistryNames.T(), True).CreateSubKey(RegistryNames.bha()).CreateSubKey(RegistryNames.fS()).SetValue(RegistryNames.g(), RegistryNames.Gsa(), RegistryValueKind.String)
+            Registry.ClassesRoot.OpenSubKey(RegistryNames.T(), True).CreateSubKey(RegistryNames.bha()).SetValue(RegistryNames.U(), GetStoreComboBox().SelectedItem.ToString(), RegistryValueKind.String)
         Else
-            Registry.ClassesRoot.OpenSubKey(RegistryNames.T(), True).DeleteSubKeyTree(RegistryNames.bh(), False)
+            Registry.ClassesRoot.OpenSubKey(RegistryNames.T(), True).DeleteSubKeyTree(RegistryNames.bha(), False)
         End If
 
         If GetVideoCheckBox().Checked = True Then
@@ -292,10 +289,10 @@ Partial Public Class App1
         End If
 
         If GetCalendarCheckBox().Checked = True Then
-            Registry.ClassesRoot.OpenSubKey(RegistryNames.T(), True).CreateSubKey(RegistryNames.bi()).CreateSubKey(RegistryNames.fS()).SetValue(RegistryNames.g(), RegistryNames.Gt(), RegistryValueKind.String)
-            Registry.ClassesRoot.OpenSubKey(RegistryNames.T(), True).CreateSubKey(RegistryNames.bi()).SetValue(RegistryNames.U(), GetCalendarComboBox().SelectedItem.ToString(), RegistryValueKind.String)
+            Registry.ClassesRoot.OpenSubKey(RegistryNames.T(), True).CreateSubKey(RegistryNames.bia()).CreateSubKey(RegistryNames.fS()).SetValue(RegistryNames.g(), RegistryNames.Gta(), RegistryValueKind.String)
+            Registry.ClassesRoot.OpenSubKey(RegistryNames.T(), True).CreateSubKey(RegistryNames.bia()).SetValue(RegistryNames.U(), GetCalendarComboBox().SelectedItem.ToString(), RegistryValueKind.String)
         Else
-            Registry.ClassesRoot.OpenSubKey(RegistryNames.T(), True).DeleteSubKeyTree(RegistryNames.bi(), False)
+            Registry.ClassesRoot.OpenSubKey(RegistryNames.T(), True).DeleteSubKeyTree(RegistryNames.bia(), False)
         End If
 
         If GetSportsCheckBox().Checked = True Then
@@ -306,10 +303,10 @@ Partial Public Class App1
         End If
 
         If GetWeatherCheckBox().Checked = True Then
-            Registry.ClassesRoot.OpenSubKey(RegistryNames.T(), True).CreateSubKey(RegistryNames.bj()).CreateSubKey(RegistryNames.fS()).SetValue(RegistryNames.g(), RegistryNames.Gu(), RegistryValueKind.String)
-            Registry.ClassesRoot.OpenSubKey(RegistryNames.T(), True).CreateSubKey(RegistryNames.bj()).SetValue(RegistryNames.U(), GetWeatherComboBox().SelectedItem.ToString(), RegistryValueKind.String)
+            Registry.ClassesRoot.OpenSubKey(RegistryNames.T(), True).CreateSubKey(RegistryNames.bja()).CreateSubKey(RegistryNames.fS()).SetValue(RegistryNames.g(), RegistryNames.Gua(), RegistryValueKind.String)
+            Registry.ClassesRoot.OpenSubKey(RegistryNames.T(), True).CreateSubKey(RegistryNames.bja()).SetValue(RegistryNames.U(), GetWeatherComboBox().SelectedItem.ToString(), RegistryValueKind.String)
         Else
-            Registry.ClassesRoot.OpenSubKey(RegistryNames.T(), True).DeleteSubKeyTree(RegistryNames.bj(), False)
+            Registry.ClassesRoot.OpenSubKey(RegistryNames.T(), True).DeleteSubKeyTree(RegistryNames.bja(), False)
         End If
 
         If GetGamesCheckBox().Checked = True Then
@@ -320,10 +317,10 @@ Partial Public Class App1
         End If
 
         If GetFinanceCheckBox().Checked = True Then
-            Registry.ClassesRoot.OpenSubKey(RegistryNames.T(), True).CreateSubKey(RegistryNames.bk()).CreateSubKey(RegistryNames.fS()).SetValue(RegistryNames.g(), RegistryNames.Gv(), RegistryValueKind.String)
-            Registry.ClassesRoot.OpenSubKey(RegistryNames.T(), True).CreateSubKey(RegistryNames.bk()).SetValue(RegistryNames.U(), GetFinanceComboBox().SelectedItem.ToString(), RegistryValueKind.String)
+            Registry.ClassesRoot.OpenSubKey(RegistryNames.T(), True).CreateSubKey(RegistryNames.bka()).CreateSubKey(RegistryNames.fS()).SetValue(RegistryNames.g(), RegistryNames.Gva(), RegistryValueKind.String)
+            Registry.ClassesRoot.OpenSubKey(RegistryNames.T(), True).CreateSubKey(RegistryNames.bka()).SetValue(RegistryNames.U(), GetFinanceComboBox().SelectedItem.ToString(), RegistryValueKind.String)
         Else
-            Registry.ClassesRoot.OpenSubKey(RegistryNames.T(), True).DeleteSubKeyTree(RegistryNames.bk(), False)
+            Registry.ClassesRoot.OpenSubKey(RegistryNames.T(), True).DeleteSubKeyTree(RegistryNames.bka(), False)
         End If
 
         If GetMusicCheckBox().Checked = True Then
@@ -334,10 +331,10 @@ Partial Public Class App1
         End If
 
         If GetMailCheckBox().Checked = True Then
-            Registry.ClassesRoot.OpenSubKey(RegistryNames.T(), True).CreateSubKey(RegistryNames.bl()).CreateSubKey(RegistryNames.fS()).SetValue(RegistryNames.g(), RegistryNames.Gw(), RegistryValueKind.String)
-            Registry.ClassesRoot.OpenSubKey(RegistryNames.T(), True).CreateSubKey(RegistryNames.bl()).SetValue(RegistryNames.U(), GetMailComboBox().SelectedItem.ToString(), RegistryValueKind.String)
+            Registry.ClassesRoot.OpenSubKey(RegistryNames.T(), True).CreateSubKey(RegistryNames.bla()).CreateSubKey(RegistryNames.fS()).SetValue(RegistryNames.g(), RegistryNames.Gwa(), RegistryValueKind.String)
+            Registry.ClassesRoot.OpenSubKey(RegistryNames.T(), True).CreateSubKey(RegistryNames.bla()).SetValue(RegistryNames.U(), GetMailComboBox().SelectedItem.ToString(), RegistryValueKind.String)
         Else
-            Registry.ClassesRoot.OpenSubKey(RegistryNames.T(), True).DeleteSubKeyTree(RegistryNames.bl(), False)
+            Registry.ClassesRoot.OpenSubKey(RegistryNames.T(), True).DeleteSubKeyTree(RegistryNames.bla(), False)
         End If
 
         If GetPeopleCheckBox().Checked = True Then
@@ -348,10 +345,10 @@ Partial Public Class App1
         End If
 
         If GetMapsCheckBox().Checked = True Then
-            Registry.ClassesRoot.OpenSubKey(RegistryNames.T(), True).CreateSubKey(RegistryNames.bm()).CreateSubKey(RegistryNames.fS()).SetValue(RegistryNames.g(), RegistryNames.Gx(), RegistryValueKind.String)
-            Registry.ClassesRoot.OpenSubKey(RegistryNames.T(), True).CreateSubKey(RegistryNames.bm()).SetValue(RegistryNames.U(), GetMapsComboBox().SelectedItem.ToString(), RegistryValueKind.String)
+            Registry.ClassesRoot.OpenSubKey(RegistryNames.T(), True).CreateSubKey(RegistryNames.bma()).CreateSubKey(RegistryNames.fS()).SetValue(RegistryNames.g(), RegistryNames.Gxa(), RegistryValueKind.String)
+            Registry.ClassesRoot.OpenSubKey(RegistryNames.T(), True).CreateSubKey(RegistryNames.bma()).SetValue(RegistryNames.U(), GetMapsComboBox().SelectedItem.ToString(), RegistryValueKind.String)
         Else
-            Registry.ClassesRoot.OpenSubKey(RegistryNames.T(), True).DeleteSubKeyTree(RegistryNames.bm(), False)
+            Registry.ClassesRoot.OpenSubKey(RegistryNames.T(), True).DeleteSubKeyTree(RegistryNames.bma(), False)
         End If
 
         If GetTravelCheckBox().Checked = True Then
@@ -362,10 +359,10 @@ Partial Public Class App1
         End If
 
         If GetModNewsCheckBox().Checked = True Then
-            Registry.ClassesRoot.OpenSubKey(RegistryNames.T(), True).CreateSubKey(RegistryNames.bn()).CreateSubKey(RegistryNames.fS()).SetValue(RegistryNames.g(), RegistryNames.Gy(), RegistryValueKind.String)
-            Registry.ClassesRoot.OpenSubKey(RegistryNames.T(), True).CreateSubKey(RegistryNames.bn()).SetValue(RegistryNames.U(), GetNewsComboBox().SelectedItem.ToString(), RegistryValueKind.String)
+            Registry.ClassesRoot.OpenSubKey(RegistryNames.T(), True).CreateSubKey(RegistryNames.bna()).CreateSubKey(RegistryNames.fS()).SetValue(RegistryNames.g(), RegistryNames.Gya(), RegistryValueKind.String)
+            Registry.ClassesRoot.OpenSubKey(RegistryNames.T(), True).CreateSubKey(RegistryNames.bna()).SetValue(RegistryNames.U(), GetNewsComboBox().SelectedItem.ToString(), RegistryValueKind.String)
         Else
-            Registry.ClassesRoot.OpenSubKey(RegistryNames.T(), True).DeleteSubKeyTree(RegistryNames.bn(), False)
+            Registry.ClassesRoot.OpenSubKey(RegistryNames.T(), True).DeleteSubKeyTree(RegistryNames.bna(), False)
         End If
 
         ' Same rule as the other notifications: the icon must be visible before ShowBalloonTip.

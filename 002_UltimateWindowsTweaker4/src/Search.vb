@@ -152,7 +152,7 @@ Public Class Search
     ''' </summary>
     Sub showApproTab(ByVal ctrl As Control, ByVal tab As String)
         Select Case tab
-            Case System
+            Case Tweaks.SYSTEM
                 frmMain.sidesysinfo_LinkClicked()
             Case Tweaks.SYSTEMAPPEARP
                 frmMain.sidecustomiza_LinkClicked()
@@ -227,7 +227,7 @@ Public Class Search
     Function GetSection(ByVal x As String)
         Dim Section As Object
         Select Case x
-            Case System
+            Case Tweaks.SYSTEM
                 Section = x
             Case Tweaks.LOGANDLOG, Tweaks.SYSTEMAPPEARP, Tweaks.SYSTEMAPPEAR, Tweaks.DESKTOP, Tweaks.FONTSCLEAR
                 Section = Appearance + x
@@ -247,7 +247,7 @@ Public Class Search
     Private Sub Search_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
         clearAll()
         Select Case frmMain.sectionTab.SelectedTab.Text
-            Case System
+            Case Tweaks.SYSTEM
                 frmMain.sidesysinfo_LinkClicked()
             Case Tweaks.SYSTEMAPPEARP
                 frmMain.sidecustomiza_LinkClicked()

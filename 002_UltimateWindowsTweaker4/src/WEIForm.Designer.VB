@@ -73,7 +73,7 @@ Partial Class WEIForm
         Me.Label3.Name = RegistryNames.rW()
         Me.Label3.Size = New System.Drawing.Size(120, 17)
         Me.Label3.TabIndex = 0
-        Me.Label3.Text = RegistryNames.wz()
+        Me.Label3.Text = RegistryNames.wza()
         '
         'Label4
         '
@@ -97,7 +97,7 @@ Partial Class WEIForm
         Me.Label5.Name = RegistryNames.wi()
         Me.Label5.Size = New System.Drawing.Size(132, 17)
         Me.Label5.TabIndex = 0
-        Me.Label5.Text = RegistryNames.Xa()
+        Me.Label5.Text = RegistryNames.Xaa()
         '
         'Processor
         '
@@ -105,7 +105,7 @@ Partial Class WEIForm
         Me.Processor.BackColor = System.Drawing.Color.Transparent
         Me.Processor.ForeColor = System.Drawing.Color.White
         Me.Processor.Location = New System.Drawing.Point(230, 70)
-        Me.Processor.Name = RegistryNames.XB()
+        Me.Processor.Name = RegistryNames.XBa()
         Me.Processor.Size = New System.Drawing.Size(55, 17)
         Me.Processor.TabIndex = 0
         Me.Processor.Text = RegistryNames.Xb()
@@ -127,7 +127,7 @@ Partial Class WEIForm
         Me.DesktopGraphics.BackColor = System.Drawing.Color.Transparent
         Me.DesktopGraphics.ForeColor = System.Drawing.Color.White
         Me.DesktopGraphics.Location = New System.Drawing.Point(230, 134)
-        Me.DesktopGraphics.Name = RegistryNames.Xc()
+        Me.DesktopGraphics.Name = RegistryNames.Xca()
         Me.DesktopGraphics.Size = New System.Drawing.Size(55, 17)
         Me.DesktopGraphics.TabIndex = 0
         Me.DesktopGraphics.Text = RegistryNames.Xb()
@@ -149,7 +149,7 @@ Partial Class WEIForm
         Me.PrimaryHardDrive.BackColor = System.Drawing.Color.Transparent
         Me.PrimaryHardDrive.ForeColor = System.Drawing.Color.White
         Me.PrimaryHardDrive.Location = New System.Drawing.Point(230, 198)
-        Me.PrimaryHardDrive.Name = RegistryNames.Xd()
+        Me.PrimaryHardDrive.Name = RegistryNames.Xda()
         Me.PrimaryHardDrive.Size = New System.Drawing.Size(55, 17)
         Me.PrimaryHardDrive.TabIndex = 0
         Me.PrimaryHardDrive.Text = RegistryNames.Xb()
@@ -172,7 +172,7 @@ Partial Class WEIForm
         Me.baseScore.Font = New System.Drawing.Font(RegistryNames.Na(), 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.baseScore.ForeColor = System.Drawing.Color.White
         Me.baseScore.Location = New System.Drawing.Point(305, 134)
-        Me.baseScore.Name = RegistryNames.Xe()
+        Me.baseScore.Name = RegistryNames.Xea()
         Me.baseScore.Size = New System.Drawing.Size(95, 17)
         Me.baseScore.TabIndex = 2
         Me.baseScore.Text = RegistryNames.XF()
@@ -183,10 +183,10 @@ Partial Class WEIForm
         Me.Label7.BackColor = System.Drawing.Color.Transparent
         Me.Label7.ForeColor = System.Drawing.Color.White
         Me.Label7.Location = New System.Drawing.Point(28, 235)
-        Me.Label7.Name = RegistryNames.pN()
+        Me.Label7.Name = RegistryNames.pNa()
         Me.Label7.Size = New System.Drawing.Size(293, 17)
         Me.Label7.TabIndex = 1
-        Me.Label7.Text = RegistryNames.Xf()
+        Me.Label7.Text = RegistryNames.Xfa()
         '
         'Label8
         '
@@ -238,7 +238,7 @@ Partial Class WEIForm
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.MaximizeBox = False
-        Me.Name = RegistryNames.Xg()
+        Me.Name = RegistryNames.Xga()
         Me.ShowIcon = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = RegistryNames.XH()

@@ -17,7 +17,7 @@ Public Class WEIForm
     Function myFunction()
         On Error Resume Next
 
-        Dim mainPath As String = Environment.GetFolderPath(Environment.SpecialFolder.Windows) + RegistryNames.Xh()
+        Dim mainPath As String = Environment.GetFolderPath(Environment.SpecialFolder.Windows) + RegistryNames.Xha()
 
         Dim files As FileInfo() = (New DirectoryInfo(mainPath)).GetFiles(RegistryNames.XI())
 
@@ -29,12 +29,12 @@ Public Class WEIForm
         End If
 
         Dim lastest As FileInfo = query.First()
-        Label6.Text = RegistryNames.Xi() + lastest.CreationTime.ToString()
+        Label6.Text = RegistryNames.Xia() + lastest.CreationTime.ToString()
 
         Dim xmlFile As XDocument = XDocument.Load(lastest.FullName)
         Dim query1 As XElement = xmlFile.Descendants(RegistryNames.XJ()).First()
 
-        Dim ramSearchTerm As XElement = xmlFile.Descendants(RegistryNames.Xj()).First()
+        Dim ramSearchTerm As XElement = xmlFile.Descendants(RegistryNames.Xja()).First()
 
         Memory.Text = ramSearchTerm.Value
 
@@ -42,7 +42,7 @@ Public Class WEIForm
 
         Processor.Text = cpuSearchTerm.Value
 
-        Dim graphSearchTerm As XElement = xmlFile.Descendants(RegistryNames.Xk()).First()
+        Dim graphSearchTerm As XElement = xmlFile.Descendants(RegistryNames.Xka()).First()
 
         Graphics.Text = graphSearchTerm.Value
 
@@ -50,7 +50,7 @@ Public Class WEIForm
 
         PrimaryHardDrive.Text = hdSearchTerm.Value
 
-        Dim graph1SearchTerm As XElement = xmlFile.Descendants(RegistryNames.Xl()).First()
+        Dim graph1SearchTerm As XElement = xmlFile.Descendants(RegistryNames.Xla()).First()
 
         DesktopGraphics.Text = graph1SearchTerm.Value
 
@@ -91,7 +91,7 @@ Public Class WEIForm
             Shell(RegistryNames.HO(), vbNormalFocus, True, -1)
             myFunction()
         Else
-            MsgBox(RegistryNames.Ho(), MsgBoxStyle.Exclamation, RegistryNames.HP())
+            MsgBox(RegistryNames.Hoa(), MsgBoxStyle.Exclamation, RegistryNames.HP())
         End If
 
     End Sub

@@ -62,7 +62,7 @@ Partial Class WhatNew
         Me.Label1.Name = RegistryNames.VU()
         Me.Label1.Size = New System.Drawing.Size(149, 37)
         Me.Label1.TabIndex = 3
-        Me.Label1.Text = RegistryNames.wt()
+        Me.Label1.Text = RegistryNames.wta()
         '
         'WhatNew
         '

@@ -1,0 +1,10 @@
+#!/usr/bin/env bash
+# Builds the program and its tests, then runs the tests under Mono in a virtual display, on a
+# registry of the run's own seeded from stubs/.
+set -euo pipefail
+cd "$(dirname "$0")"
+dotnet build tests/UltimateWindowsTweaker4.Tests/UltimateWindowsTweaker4.Tests.vbproj -c Release -nologo -v q
+exe="$PWD/tests/UltimateWindowsTweaker4.Tests/bin/Release/net48/UltimateWindowsTweaker4.Tests.exe"
+export RUN_DIR="${RUN_DIR:-$PWD/run/tests}"
+source stubs/environment.sh
+xvfb-run -a -s "-screen 0 1280x900x24" mono "$exe" "$@"
