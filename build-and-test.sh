@@ -7,4 +7,5 @@ dotnet build tests/UltimateWindowsTweaker4.Tests/UltimateWindowsTweaker4.Tests.v
 exe="$PWD/tests/UltimateWindowsTweaker4.Tests/bin/Release/net48/UltimateWindowsTweaker4.Tests.exe"
 export RUN_DIR="${RUN_DIR:-$PWD/run/tests}"
 source stubs/environment.sh
-xvfb-run -a -s "-screen 0 1280x900x24" mono "$exe" "$@"
+# Mono's stand-in for user32 notes each call on the console; those notes are left out.
+xvfb-run -a -s "-screen 0 1280x900x24" mono "$exe" "$@" 2>&1 | grep -v "^supportw.c"

@@ -6,6 +6,7 @@ dotnet build 002_UltimateWindowsTweaker4/src/UltimateWindowsTweaker4.vbproj -c R
 exe="$PWD/002_UltimateWindowsTweaker4/src/bin/Release/net48/UltimateWindowsTweaker4.exe"
 source stubs/environment.sh
 if [ -z "${DISPLAY:-}" ]; then
-  exec xvfb-run -a -s "-screen 0 1280x900x24" mono "$exe" "$@"
+  xvfb-run -a -s "-screen 0 1280x900x24" mono "$exe" "$@"
+  exit
 fi
-exec mono "$exe" "$@"
+mono "$exe" "$@"

@@ -287,7 +287,7 @@ Partial Public Class App1
     End Sub
 
     Private Sub ShowLinkWindowD(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs)
-        My.Forms.Ftokens.Show()
+        My.Forms.WhatNew.Show()
     End Sub
 
     Private Sub PullASFromEl(ByVal sender As Object, ByVal e As EventArgs)
@@ -437,11 +437,11 @@ Partial Public Class App1
     End Sub
 
     Private Sub ShowLinkWindowC(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
-        My.Forms.FLinks.Show()
+        My.Forms.Search.Show()
     End Sub
 
     Private Sub ShowWindowC(ByVal sender As Object, ByVal e As EventArgs)
-        My.Forms.FAbout.Show()
+        My.Forms.WEIForm.Show()
     End Sub
 
     Private Sub PaintGradientBackground(ByVal sender As Object, ByVal e As PaintEventArgs)
@@ -454,7 +454,7 @@ Partial Public Class App1
     End Sub
 
     Private Sub ShowWindowB(ByVal sender As Object, ByVal e As EventArgs)
-        My.Forms.FADBPN.Show()
+        My.Forms.TooltipF.Show()
     End Sub
 
     Private Sub ToggleFmEnabled(ByVal sender As Object, ByVal e As EventArgs)

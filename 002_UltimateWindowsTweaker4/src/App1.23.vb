@@ -43,7 +43,7 @@ Partial Public Class App1
     Friend WithEvents HideWinDefenderIcon As CheckBox
     Friend WithEvents ShowSecondsInClock As CheckBox
     Friend WithEvents DisableLiveTiles As CheckBox
-    Friend WithEvents ExecutiveInfoBar As Button
+    Friend WithEvents ExecutiveInfoBar As New Button
     Friend WithEvents cbCharacterMap As ComboBox
     Friend WithEvents characterMap As CheckBox
     Friend WithEvents cbControlPanel As ComboBox

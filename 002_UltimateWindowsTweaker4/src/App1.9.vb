@@ -520,12 +520,12 @@ Partial Public Class App1
     End Sub
 
     ''' <summary>
-    ''' My.Forms keeps one default instance of TweakPack and makes a new one only after the old one
+    ''' My.Forms keeps one default instance of OemInfoForm and makes a new one only after the old one
     ''' is disposed. Repeated clicks therefore reuse the open window instead of creating a second
     ''' one.
     ''' </summary>
     Private Sub ShowAuxiliaryWindow(sender As Object, e As EventArgs)
-        My.Forms.TweakPack.Show()
+        My.Forms.OemInfoForm.Show()
     End Sub
 #End Region
 

@@ -296,6 +296,174 @@ Partial Public Class App1
         Windows10TabPage = Windows_10
         WmpCheckBox = wmp
         WmpComboBox = cbwmp
+        AddHandler Button7.Click, AddressOf ApplyEnableSettings
+        AddHandler Button8.Click, AddressOf ApplyDisableSettings
+        AddHandler systemrestorecommandlink.Click, AddressOf ForwardClick
+        AddHandler AddCommandLink.Click, AddressOf AddCommandLink_Click
+        AddHandler RemoveCommandLink.Click, AddressOf RemoveCommandLink_Click
+        AddHandler ResetLiveTileCache.Click, AddressOf RunHiddenCommand_Click
+        AddHandler modEdge.Click, AddressOf SyncEfEnabled_Click
+        AddHandler modAlarmsClock.Click, AddressOf SyncAlarmsClockEnabled_Click
+        AddHandler modSettings.Click, AddressOf SyncEeEnabled_Click
+        AddHandler modOneNote.Click, AddressOf SyncOneNoteEnabled_Click
+        AddHandler dism.Click, AddressOf ShowRestartNotice_Click
+        AddHandler LinkLabel1.LinkClicked, AddressOf OpenLink_LinkClicked
+        AddHandler LinkLabel8.LinkClicked, AddressOf RunIfPluggedIn_LinkClicked
+        AddHandler removesuffix.Click, AddressOf ApplyHexRegistryValue_Click
+        AddHandler showsuffix.Click, AddressOf ApplyHexDefaultValue_Click
+        AddHandler EnableWinPhoto.Click, AddressOf ResetRegistryDefaults_Click
+        AddHandler Export.Click, AddressOf OnExportClick
+        AddHandler Import.Click, AddressOf LoadSettingsFile
+        AddHandler scrollbarwidth.Scroll, AddressOf SyncDecimalFromCn
+        AddHandler CommandLink1.Click, AddressOf RunFirstCommand
+        AddHandler CommandLink3.Click, AddressOf RunSecondCommand
+        AddHandler first.ValueChanged, AddressOf PullAUFromEw
+        AddHandler second.ValueChanged, AddressOf PullAVFromEW
+        AddHandler third.ValueChanged, AddressOf PullAWFromEv
+        AddHandler LinkLabel7.LinkClicked, AddressOf ShowLinkWindowD
+        AddHandler slide1.ValueChanged, AddressOf PullASFromEl
+        AddHandler slide11.ValueChanged, AddressOf PullAsFromEL2
+        AddHandler slide2.ValueChanged, AddressOf PullAQFromEk
+        AddHandler slide3.ValueChanged, AddressOf PullAPFromEK
+        AddHandler slide4.ValueChanged, AddressOf PullAOFromEj
+        AddHandler slide5.ValueChanged, AddressOf PullANFromEJ
+        AddHandler val.ValueChanged, AddressOf PullAMFromEi
+        AddHandler hideall.CheckedChanged, AddressOf ToggleDmGroup
+        AddHandler showsignout.CheckedChanged, AddressOf ToggleBlFromDK
+        AddHandler inactivecolor.Click, AddressOf PickColorToRegistry
+        AddHandler EdgeDefaultDownloadLocation.Click, AddressOf PickFolderToRegistry
+        AddHandler TextShowDelay.ValueChanged, AddressOf PullFirstSpinnerFromEr
+        AddHandler TextHideDelay.ValueChanged, AddressOf PullSecondSpinnerFromEr
+        AddHandler TabPreShowDelay.Scroll, AddressOf PushDecimalFromEs
+        AddHandler TabPreHideDelay.Scroll, AddressOf PushDecimalFromES2
+        AddHandler setNotifDisplay.ValueChanged, AddressOf PullCoFromEV
+        AddHandler currenticonsize.ValueChanged, AddressOf PullDEFromEX
+        AddHandler TextScrollWidth.ValueChanged, AddressOf PullCnFromEx
+        AddHandler LinkLabel9.LinkClicked, AddressOf ShowLinkWindowC
+        AddHandler viewWEI.Click, AddressOf ShowWindowC
+        AddHandler SplitContainer1.Panel1.Paint, AddressOf PaintGradientBackground
+        AddHandler ExecutiveInfoBar.Click, AddressOf ShowWindowB
+        AddHandler characterMap.CheckedChanged, AddressOf ToggleFmEnabled
+        AddHandler controlPanel.CheckedChanged, AddressOf ToggleFnEnabled
+        AddHandler windowsUpdate.CheckedChanged, AddressOf ToggleFoEnabled
+        AddHandler Taskbar.CheckedChanged, AddressOf ToggleFirstWindow
+        AddHandler taskbuttons.CheckedChanged, AddressOf ToggleSecondWindow
+        AddHandler Button2.Click, AddressOf SyncControlsFromSettings
+        AddHandler minthumbnail.Scroll, AddressOf ShowFirstSliderValue
+        AddHandler topmargin.Scroll, AddressOf ShowSecondSliderValue
+        AddHandler bottommargin.Scroll, AddressOf ShowThirdSliderValue
+        AddHandler leftmargin.Scroll, AddressOf ShowFourthSliderValue
+        AddHandler rightmargin.Scroll, AddressOf ShowFifthSliderValue
+        AddHandler maxthumbnail.Scroll, AddressOf ShowSixthSliderValue
+        AddHandler delaytime.Scroll, AddressOf ShowSeventhSliderValue
+        AddHandler firstbar.Scroll, AddressOf SetFirstNumericFromSlider
+        AddHandler secondbar.Scroll, AddressOf SetSecondNumericFromSlider
+        AddHandler thirdbar.Scroll, AddressOf SetThirdNumericFromSlider
+        AddHandler enableslideshow.CheckedChanged, AddressOf SyncEnabledState
+        AddHandler Button3.Click, AddressOf CloseForm
+        AddHandler Button4.Click, AddressOf ResetAllSettings
+        AddHandler Button5.Click, AddressOf ConfirmAndRunWorker
+        AddHandler sideabout.LinkClicked, AddressOf ShowExtraTab
+        AddHandler LinkLabel6.LinkClicked, AddressOf OpenProjectLink
+        AddHandler PictureBox3.Click, AddressOf OpenProjectButton
+        AddHandler Label21.Click, AddressOf OpenSupportButton
+        AddHandler Timer1.Tick, AddressOf StopTimer
+        AddHandler Button6.Click, AddressOf RunMinimizedCommand
+        AddHandler notificationsdisplay.Scroll, AddressOf SyncNumericValue
+        AddHandler LinkLabel10.LinkClicked, AddressOf OpenHelpLink
+        AddHandler LinkLabel4.LinkClicked, AddressOf StartUpdateWorker
+        AddHandler LinkLabel5.LinkClicked, AddressOf OpenForumLink
+        AddHandler LinkLabel2.LinkClicked, AddressOf OpenContactLink
+        AddHandler removeshortarrows.Click, AddressOf ToggleRegistryOption
+        AddHandler resmonper.Click, AddressOf RunMinimizedTool
+        AddHandler sfcscan.Click, AddressOf NotifyAndRunTool
+        AddHandler calculator.CheckedChanged, AddressOf OnOptionToggled1
+        AddHandler cmd1.CheckedChanged, AddressOf OnOptionToggled2
+        AddHandler iecontext.CheckedChanged, AddressOf OnOptionToggled3
+        AddHandler magnifier.CheckedChanged, AddressOf OnOptionToggled4
+        AddHandler narrator.CheckedChanged, AddressOf OnOptionToggled5
+        AddHandler notepad.CheckedChanged, AddressOf OnOptionToggled6
+        AddHandler onscreen.CheckedChanged, AddressOf OnOptionToggled7
+        AddHandler paint1.CheckedChanged, AddressOf OnOptionToggled8
+        AddHandler powershell.CheckedChanged, AddressOf OnOptionToggled9
+        AddHandler regedit.CheckedChanged, AddressOf OnOptionToggled10
+        AddHandler remotedesktop.CheckedChanged, AddressOf OnOptionToggled11
+        AddHandler resmon.CheckedChanged, AddressOf OnOptionToggled12
+        AddHandler snipping.CheckedChanged, AddressOf OnOptionToggled13
+        AddHandler taskmgr.CheckedChanged, AddressOf OnOptionToggled14
+        AddHandler systemrestore.CheckedChanged, AddressOf OnOptionToggled15
+        AddHandler wmp.CheckedChanged, AddressOf OnOptionToggled16
+        AddHandler clearclipboard.CheckedChanged, AddressOf UpdateDcEnabled
+        AddHandler shutdowndesktop.CheckedChanged, AddressOf UpdateDdEnabled
+        AddHandler restartdesktop.CheckedChanged, AddressOf UpdateRestartComboEnabled
+        AddHandler godmode.CheckedChanged, AddressOf UpdateDfEnabled
+        AddHandler modnews.CheckedChanged, AddressOf UpdateDnEnabled
+        AddHandler modtravel.CheckedChanged, AddressOf UpdateDpEnabled
+        AddHandler modmaps.CheckedChanged, AddressOf UpdateDvEnabled
+        AddHandler modpeople.CheckedChanged, AddressOf UpdatePeopleComboEnabled
+        AddHandler modmail.CheckedChanged, AddressOf UpdateDuEnabled
+        AddHandler modmusic.CheckedChanged, AddressOf UpdateMusicComboEnabled
+        AddHandler modfinance.CheckedChanged, AddressOf UpdateDtEnabled
+        AddHandler modgames.CheckedChanged, AddressOf UpdateGamesComboEnabled
+        AddHandler modweather.CheckedChanged, AddressOf UpdateDsEnabled
+        AddHandler modSports.CheckedChanged, AddressOf UpdateSportsComboEnabled
+        AddHandler modCalender.CheckedChanged, AddressOf UpdateDrEnabled
+        AddHandler modVideo.CheckedChanged, AddressOf UpdateVideoComboEnabled
+        AddHandler modStore.CheckedChanged, AddressOf UpdateDqEnabled
+        AddHandler modreadinglist.CheckedChanged, AddressOf UpdateDcGroupEnabled
+        AddHandler iconsize.Scroll, AddressOf SyncNumericUpDownValue
+        AddHandler disableAnimations.Click, AddressOf ApplyRecommendedAndNotify
+        AddHandler enableAnimations.Click, AddressOf ApplyDefaultsAndNotify
+        AddHandler createrestorecontext.CheckedChanged, AddressOf UpdateDhEnabled
+        AddHandler OEMInfo.Click, AddressOf ShowAuxiliaryWindow
+        AddHandler BackgroundWorker1.DoWork, AddressOf CheckForUpdatesWork
+        AddHandler BackgroundWorker2.DoWork, AddressOf CreateRestorePointWork
+        AddHandler sidesysinfo.LinkClicked, AddressOf sidesysinfo_LinkClicked
+        AddHandler sidecustomiza.LinkClicked, AddressOf sidecustomiza_LinkClicked
+        AddHandler sideuser.LinkClicked, AddressOf sideuser_LinkClicked
+        AddHandler sideperformance.LinkClicked, AddressOf sideperformance_LinkClicked
+        AddHandler sidesecurity.LinkClicked, AddressOf sidesecurity_LinkClicked
+        AddHandler sideie.LinkClicked, AddressOf LinkLabel6_LinkClicked
+        AddHandler sideunnamed.LinkClicked, AddressOf sideunnamed_LinkClicked
+        AddHandler sideadditional.LinkClicked, AddressOf LinkLabel2_LinkClicked
+        AddHandler Button1.Click, AddressOf ApplyTweaks
+        WireHints(Me)
+    End Sub
+
+    ''' <summary>
+    ''' Shows the hint of each control that has one in the hint label when the control gets the
+    ''' focus.
+    ''' </summary>
+    Private Sub WireHints(parent As Control)
+        For Each child As Control In parent.Controls
+            If ToolTip12.GetToolTip(child) <> "" Then AddHandler child.Enter, AddressOf ShowControlToolTip_Enter
+            WireHints(child)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Apply Tweaks: writes every tab's choices to the registry in the order that the reset and the
+    ''' import use, restarts Explorer when asked to, then shows the tray notice.
+    ''' </summary>
+    Private Sub ApplyTweaks(sender As Object, e As EventArgs)
+        TabTaskbar()
+        TabFileExplorer()
+        TabUniversalUI()
+        TabWindows10()
+        TabThisPC()
+        TabUserAccounts()
+        TabPerformance()
+        TabPrivacy()
+        TabSecurity()
+        IETab()
+        TabUniversalApps()
+        TabDCM()
+        TabDCM2()
+        TabAdditional()
+        If RestartExplorerAfter.Checked = True Then
+            Shell(RegistryNames.RestartExplorerCommand(), AppWinStyle.Hide)
+        End If
+        ShowTrayNotice(sender, e)
     End Sub
 
     Private Function GetAboutLink() As System.Windows.Forms.LinkLabel

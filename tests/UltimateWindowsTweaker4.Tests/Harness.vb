@@ -9,6 +9,13 @@ Module Harness
     Public ReadOnly Messages As New List(Of String)
     Private WithEvents Answerer As New Timer With {.Interval = 50}
 
+    ''' <summary>
+    ''' Marks the first-run notice as shown, as the program itself does after the first start.
+    ''' </summary>
+    Sub SkipFirstRunNotice()
+        Registry.CurrentUser.OpenSubKey(RegistryNames.TextL0(), True).SetValue(RegistryNames.TextM1(), 0)
+    End Sub
+
     Function OpenMainWindow() As App1
         Answerer.Start()
         Dim main As App1 = Ultimate_Windows_Tweaker_4.My.MyProject.Forms.App1
