@@ -7,5 +7,8 @@ dotnet build tests/UltimateWindowsTweaker4.Tests/UltimateWindowsTweaker4.Tests.v
 exe="$PWD/tests/UltimateWindowsTweaker4.Tests/bin/Release/net48/UltimateWindowsTweaker4.Tests.exe"
 export RUN_DIR="${RUN_DIR:-$PWD/run/tests}"
 source stubs/environment.sh
-# Mono's stand-in for user32 notes each call on the console; those notes are left out.
-xvfb-run -a -s "-screen 0 1280x900x24" mono "$exe" "$@" 2>&1 | grep -v "^supportw.c"
+# Mono's stand-in for user32 notes each call on the console; those notes are left out. The run
+# passes when the runner's closing line counts no failure (Mono may still report errors from the
+# windows' balloon timers while it shuts down, after that line).
+xvfb-run -a -s "-screen 0 1280x900x24" timeout 1200 stdbuf -oL -eL mono "$exe" "$@" 2>&1 | grep -v "^supportw.c" | tee "$RUN_DIR/tests.log" || true
+grep -q "^[0-9]* passed, 0 failed$" "$RUN_DIR/tests.log"

@@ -7,6 +7,8 @@ export RUN_DIR="${RUN_DIR:-$stubs_dir/../run}"
 mkdir -p "$RUN_DIR"
 export RUN_DIR="$(cd "$RUN_DIR" && pwd)"
 export HOME="$RUN_DIR/home"
+# The user's application data folder, with the program's own folder in it.
+mkdir -p "$HOME/.config/UWTNt"
 export MONO_REGISTRY_PATH="$RUN_DIR/machine"
 rm -rf "$HOME/.mono/registry" "$MONO_REGISTRY_PATH"
 mkdir -p "$HOME/.mono/registry" "$MONO_REGISTRY_PATH"

@@ -76,6 +76,7 @@ Partial Public Class App1
     ''' wires the handlers that no Handles clause reaches. Runs right after InitializeComponent.
     ''' </summary>
     Private Sub JoinControls()
+        _components = components
         aboutLink = sideabout
         aboutPage = About
         ActionButton = Button5

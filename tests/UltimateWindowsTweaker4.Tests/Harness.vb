@@ -29,6 +29,16 @@ Module Harness
         Application.DoEvents()
     End Sub
 
+    ''' <summary>
+    ''' Clicks the page's tab. Under Mono a page that stayed selected while the others were
+    ''' removed is not shown again until another page was selected, so one is selected first.
+    ''' </summary>
+    Sub SelectPage(main As App1, page As TabPage)
+        main.TabControl1.SelectedTab = main.TabControl1.TabPages.Cast(Of TabPage)().FirstOrDefault(Function(p) p IsNot page)
+        main.TabControl1.SelectedTab = page
+        Application.DoEvents()
+    End Sub
+
     Sub Click(button As Button)
         button.PerformClick()
         Application.DoEvents()
@@ -61,7 +71,7 @@ Module Harness
     End Sub
 
     Private Sub Answerer_Tick(sender As Object, e As EventArgs) Handles Answerer.Tick
-        For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList()
+        For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.GetType().Name = "MessageBoxForm" AndAlso x.Visible).ToList()
             SyncLock Messages
                 Messages.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
             End SyncLock

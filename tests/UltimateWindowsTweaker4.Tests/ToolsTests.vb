@@ -1,0 +1,47 @@
+''' <summary>
+''' Jobs 6, 9 and 10: reset to defaults, the system restore point and the update check.
+''' </summary>
+Public Class ToolsTests
+    Private Shared Function Commands() As String
+        Dim log = Path.Combine(Environment.GetEnvironmentVariable("RUN_DIR"), "commands.log")
+        Return If(File.Exists(log), File.ReadAllText(log), "")
+    End Function
+
+    Public Sub TestResetAsksThenReturnsOptionsToDefaultsAndApplies()
+        SkipFirstRunNotice()
+        Dim main = OpenMainWindow()
+        main.ClockForever.Checked = True
+        SelectPage(main, main.TroubleshootUWT)
+        Answers.Enqueue(DialogResult.No)
+        Click(main.Button4)
+        Check(main.ClockForever.Checked, "No leaves the options alone")
+        Answers.Enqueue(DialogResult.Yes)
+        Click(main.Button4)
+        Check(Not main.ClockForever.Checked, "Yes returns the option to its default")
+        Dim clock = Registry.CurrentUser.OpenSubKey(RegistryNames.TextD1()).OpenSubKey(RegistryNames.TextP1()).OpenSubKey(RegistryNames.TextCX00()).OpenSubKey(RegistryNames.TextQ1()).OpenSubKey(RegistryNames.TextCI01()).OpenSubKey(RegistryNames.TextCR10())
+        Check(clock.GetValue(RegistryNames.TextEN10()) = 0, "the default is applied to the registry")
+    End Sub
+
+    Public Sub TestRestorePointRunsItsCommandAndSaysSo()
+        SkipFirstRunNotice()
+        File.Delete(Path.Combine(Environment.GetEnvironmentVariable("RUN_DIR"), "commands.log"))
+        Dim main = OpenMainWindow()
+        SelectPage(main, main.SysInfo)
+        Answers.Enqueue(DialogResult.Yes)
+        Click(main.systemrestorecommandlink)
+        Check(WaitFor(Function() Commands().Contains("powershell Checkpoint-Computer -Description UWT")), "the restore point command runs")
+        Check(WaitFor(Function() Messages.Contains(Language.T.SystemRestore)), "the user is told")
+    End Sub
+
+    Public Sub TestUpdateCheckReportsTheServersVersion()
+        SkipFirstRunNotice()
+        Dim main = OpenMainWindow()
+        ClickLink(main.sideabout)
+        SelectPage(main, main.About)
+        Answers.Enqueue(DialogResult.OK)
+        Answers.Enqueue(DialogResult.No)
+        ClickLink(main.LinkLabel4)
+        Dim offered = File.ReadAllText(Path.Combine(Environment.GetEnvironmentVariable("RUN_DIR"), "..", "..", "stubs", "update-server-version")).Trim()
+        Check(WaitFor(Function() Messages.Any(Function(m) m.Contains(offered))), "the newer version is offered: " & String.Join(" | ", Messages))
+    End Sub
+End Class
