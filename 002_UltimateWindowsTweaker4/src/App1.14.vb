@@ -434,6 +434,7 @@ Partial Public Class App1
         TabControl1.TabPages.Add(GetFileExplorerTabPage())
         TabControl1.TabPages.Add(OtherContextMenus)
         TabControl1.TabPages.Add(PrivacyTab)
+        TabControl1.TabPages.Add(TroubleshootUWT)
     End Sub
 
     Private Sub ShowLinkWindowC(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)

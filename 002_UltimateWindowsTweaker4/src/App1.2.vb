@@ -112,6 +112,7 @@ Partial Public Class App1
         TabControl1.TabPages.Remove(FileExplorerTabPage)
         TabControl1.TabPages.Remove(OtherContextMenus)
         TabControl1.TabPages.Remove(PrivacyTab)
+        TabControl1.TabPages.Remove(TroubleshootUWT)
 
     End Sub
     Public Sub SaveToDisk(ByVal resourceName As String, ByVal fileName As String)

@@ -439,6 +439,7 @@ Partial Public Class App1
         SideUnnamedLinkLabel.Font = New Font(SideSysInfoLink.Font.FontFamily, SideSysInfoLink.Font.Size, FontStyle.Regular)
         RemoveTab()
         TabControl1.TabPages.Add(AboutPage)
+        TabControl1.TabPages.Add(TroubleshootUWT)
     End Sub
     ''' <summary>
     ''' The project link, project button and support button all open the same target,

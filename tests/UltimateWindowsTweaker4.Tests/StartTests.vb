@@ -7,7 +7,7 @@ Public Class StartTests
         Dim main = OpenMainWindow()
         Check(main.Visible, "the main window is shown")
         Check(main.sidesysinfo.Font.Bold, "System Information is the selected side link")
-        Check(main.TabControl1.TabPages.Contains(main.SysInfo), "the System Information page is shown")
+        Check(main.TabControl1.SelectedTab Is main.SysInfo, "the System Information page is shown")
         Check(Not main.TabControl1.TabPages.Contains(main.Taskbar1), "the Customization pages are not shown")
         Check(WaitFor(Function() Messages.Contains(RegistryNames.TextM0())), "the first-run notice is shown")
         Check(Registry.CurrentUser.OpenSubKey(RegistryNames.TextL0()).GetValue(RegistryNames.TextM1()) = 0, "the first-run flag is cleared")
@@ -27,7 +27,7 @@ Public Class StartTests
             {main.sideie, {main.IE}},
             {main.sideunnamed, {main.UniversalApps, main.DesktopContextMenu2, main.DesktopContextMenu, main.OtherContextMenus}},
             {main.sideadditional, {main.Additional}},
-            {main.sideabout, {main.About}},
+            {main.sideabout, {main.About, main.TroubleshootUWT}},
             {main.sidesysinfo, {main.SysInfo}}}
         For Each section In sections
             ClickLink(section.Key)
@@ -35,7 +35,7 @@ Public Class StartTests
             For Each page In section.Value
                 Check(main.TabControl1.TabPages.Contains(page), section.Key.Text & " shows " & page.Text)
             Next
-            Dim others = main.TabControl1.TabPages.Cast(Of TabPage)().Where(Function(p) Not section.Value.Contains(p) AndAlso p IsNot main.TroubleshootUWT)
+            Dim others = main.TabControl1.TabPages.Cast(Of TabPage)().Where(Function(p) Not section.Value.Contains(p))
             Check(Not others.Any(), section.Key.Text & " shows no other section's tabs")
         Next
     End Sub

@@ -11,6 +11,7 @@ Public Class ToolsTests
         SkipFirstRunNotice()
         Dim main = OpenMainWindow()
         main.ClockForever.Checked = True
+        ClickLink(main.sideabout)
         SelectPage(main, main.TroubleshootUWT)
         Answers.Enqueue(DialogResult.No)
         Click(main.Button4)
