@@ -32,7 +32,7 @@ Partial Class App1
     Friend WithEvents label26 As System.Windows.Forms.Label
     Friend WithEvents autoEndNonResponCheck As System.Windows.Forms.CheckBox
     Friend WithEvents restartShellAutoCheck As System.Windows.Forms.CheckBox
-    Friend WithEvents alwaysUnloadDllsCheck As System.Windows.Forms.CheckBox
+    Friend WithEvents alwaysUnloadDllsCheck As New System.Windows.Forms.CheckBox
     Friend WithEvents disableAutomaticFolderViewCheck As System.Windows.Forms.CheckBox
     Friend WithEvents explorerGroupBox As System.Windows.Forms.GroupBox
     Friend WithEvents comboBox1 As System.Windows.Forms.ComboBox

@@ -7,6 +7,8 @@ Imports System.Reflection
 Module Harness
     Public ReadOnly Answers As New Queue(Of DialogResult)
     Public ReadOnly Messages As New List(Of String)
+    ''' <summary>The folder that the next folder browser is answered with.</summary>
+    Public ChosenFolder As String
     Private WithEvents Answerer As New Timer With {.Interval = 50}
 
     ''' <summary>
@@ -71,6 +73,13 @@ Module Harness
     End Sub
 
     Private Sub Answerer_Tick(sender As Object, e As EventArgs) Handles Answerer.Tick
+        For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.GetType().Name = "DialogForm" AndAlso x.Visible).ToList()
+            Dim owner = f.GetType().GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
+            If TypeOf owner Is FolderBrowserDialog AndAlso ChosenFolder IsNot Nothing Then
+                GetType(FolderBrowserDialog).GetField("selectedPath", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(owner, ChosenFolder)
+                f.DialogResult = DialogResult.OK
+            End If
+        Next
         For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.GetType().Name = "MessageBoxForm" AndAlso x.Visible).ToList()
             SyncLock Messages
                 Messages.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
