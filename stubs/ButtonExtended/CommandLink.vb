@@ -17,7 +17,7 @@ Namespace Global.ButtonExtended
             End Set
         End Property
 
-        Public Property image As Image
+        Public Shadows Property image As Image
             Get
                 Return _image
             End Get

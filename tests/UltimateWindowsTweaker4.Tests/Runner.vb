@@ -10,7 +10,7 @@ Module Runner
         Dim passed = 0, failed = 0
         For Each t In GetType(Runner).Assembly.GetTypes().Where(Function(x) x.IsClass AndAlso x.Name.EndsWith("Tests")).OrderBy(Function(x) x.Name)
             For Each m In t.GetMethods(BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.DeclaredOnly).Where(Function(x) x.Name.StartsWith("Test")).OrderBy(Function(x) x.Name)
-                If args.Length > 0 AndAlso Not m.Name.Contains(args(0)) Then Continue For
+                If args.Length > 0 AndAlso Not (t.Name & "." & m.Name).Contains(args(0)) Then Continue For
                 Try
                     m.Invoke(Activator.CreateInstance(t), Nothing)
                     passed += 1
