@@ -196,6 +196,7 @@ Partial Public Class App1
 
     Public Sub TabUniversalApps()
         ApplyRegistryTweaks()
+        ApplyRegistryTweaks2()
     End Sub
 
 

@@ -30,10 +30,12 @@ Public Class ApplyTests
         main.ClockForever.Checked = True
         main.CheckByDefaultDoForAllCurrent.Checked = True
         main.DisableAppAccessUserAccount.Checked = True
+        main.CastToDevice.Checked = True
         Click(main.Button1)
         Check(Key(Registry.CurrentUser, RegistryNames.TextD1(), RegistryNames.TextP1(), RegistryNames.TextCX00(), RegistryNames.TextQ1(), RegistryNames.TextCI01(), RegistryNames.TextCR10()).GetValue(RegistryNames.TextEN10()) = 1, "Taskbar: the clock option is written")
         Check(Key(Registry.CurrentUser, RegistryNames.UserBaseKey(), RegistryNames.ActionSubKey()).GetValue(RegistryNames.ActionValue()) = 1, "File Explorer: the option is written")
         Check(Registry.CurrentUser.OpenSubKey(RegistryNames.UserAccountAccessKey()).GetValue(RegistryNames.AccessValueName()) = RegistryNames.AccessDeniedData(), "Privacy: app access is denied")
+        Check(Registry.LocalMachine.OpenSubKey(RegistryNames.ab()).OpenSubKey(RegistryNames.aCa()).GetValue(RegistryNames.cg()) = RegistryNames.g(), "Other context menus: the Cast To Device entry is written")
         Check(main.NotifyIcon1.Visible, "the tray notice is shown")
     End Sub
 
