@@ -63,6 +63,11 @@ Public Class ControlsTests
         main.disableprefetchser.Focus()
         Application.DoEvents()
         Check(main.tooltip.Text = main.ToolTip12.GetToolTip(main.disableprefetchser), "the hint label shows the focused control's hint")
+        Click(main.ExecutiveInfoBar)
+        Dim hints = Application.OpenForms.OfType(Of TooltipF)().Single()
+        main.disablesuperfe.Focus()
+        Application.DoEvents()
+        Check(hints.TipLabel.Text = main.ToolTip12.GetToolTip(main.disablesuperfe), "the hint window follows the focused control")
     End Sub
 
     Public Sub TestLinksStartTheirTargets()
