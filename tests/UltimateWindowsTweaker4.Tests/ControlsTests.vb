@@ -44,6 +44,19 @@ Public Class ControlsTests
         Check(Not key.OpenSubKey(RegistryNames.CS()).GetValueNames().Contains(value), "a second click deletes the value")
     End Sub
 
+    Public Sub TestEdgeDownloadLocationIsChosenAndStored()
+        SkipFirstRunNotice()
+        Dim main = OpenMainWindow()
+        main.RemoveTab()
+        main.AddTab()
+        SelectPage(main, main.MicrosoftEdge)
+        ChosenFolder = Environment.GetEnvironmentVariable("RUN_DIR")
+        Click(main.EdgeDefaultDownloadLocation)
+        ChosenFolder = Nothing
+        Check(main.EdgeDownloadLocation.Text = Environment.GetEnvironmentVariable("RUN_DIR"), "the chosen folder is shown")
+        Check(Registry.CurrentUser.OpenSubKey(RegistryNames.aY()).GetValue(RegistryNames.aya()) = Environment.GetEnvironmentVariable("RUN_DIR"), "the chosen folder is stored")
+    End Sub
+
     Public Sub TestLinkedControlsFollowEachOther()
         SkipFirstRunNotice()
         Dim main = OpenMainWindow()
