@@ -1,5 +1,3 @@
-Imports System.ComponentModel
-
 Partial Public Class App1
     Inherits System.Windows.Forms.Form
 
