@@ -11,6 +11,7 @@ Public Class StartTests
         Check(Not main.TabControl1.TabPages.Contains(main.Taskbar1), "the Customization pages are not shown")
         Check(WaitFor(Function() Messages.Contains(RegistryNames.TextM0())), "the first-run notice is shown")
         Check(Registry.CurrentUser.OpenSubKey(RegistryNames.TextL0()).GetValue(RegistryNames.TextM1()) = 0, "the first-run flag is cleared")
+        Check(WaitFor(Function() Messages.Contains(Language.T.SystemRestore) AndAlso Not main.BackgroundWorker2.IsBusy), "the first start creates a restore point")
         CloseAll()
         OpenMainWindow()
         Check(Not Messages.Contains(RegistryNames.TextM0()), "the first-run notice shows only once")

@@ -31,7 +31,7 @@ Public Class ToolsTests
         Answers.Enqueue(DialogResult.Yes)
         Click(main.systemrestorecommandlink)
         Check(WaitFor(Function() Commands().Contains("powershell Checkpoint-Computer -Description UWT")), "the restore point command runs")
-        Check(WaitFor(Function() Messages.Contains(Language.T.SystemRestore)), "the user is told")
+        Check(WaitFor(Function() Messages.Contains(Language.T.SystemRestore) AndAlso Not main.BackgroundWorker2.IsBusy), "the user is told")
     End Sub
 
     Public Sub TestUpdateCheckReportsTheServersVersion()
@@ -43,6 +43,6 @@ Public Class ToolsTests
         Answers.Enqueue(DialogResult.No)
         ClickLink(main.LinkLabel4)
         Dim offered = File.ReadAllText(Path.Combine(Environment.GetEnvironmentVariable("RUN_DIR"), "..", "..", "stubs", "update-server-version")).Trim()
-        Check(WaitFor(Function() Messages.Any(Function(m) m.Contains(offered))), "the newer version is offered: " & String.Join(" | ", Messages))
+        Check(WaitFor(Function() Messages.Any(Function(m) m.Contains(offered)) AndAlso Not main.BackgroundWorker1.IsBusy), "the newer version is offered")
     End Sub
 End Class
