@@ -36,8 +36,10 @@ rm -f "$RUN_DIR/commands.log"
 export PATH="$stubs_dir/bin:$PATH"
 export MONO_IOMAP=all
 # The update server: the program's requests for its host go to the local stand-in, as to a proxy.
+# It offers UPDATE_SERVER_VERSION as the newest version.
 rm -f "$RUN_DIR/update-server.port"
-python3 "$stubs_dir/update-server.py" "$(cat "$stubs_dir/update-server-version")" "$RUN_DIR/update-server.port" &
+export UPDATE_SERVER_VERSION="${UPDATE_SERVER_VERSION:-4.8.1.0}"
+python3 "$stubs_dir/update-server.py" "$UPDATE_SERVER_VERSION" "$RUN_DIR/update-server.port" &
 update_server_pid=$!
 trap 'kill $update_server_pid 2>/dev/null' EXIT
 while [ ! -s "$RUN_DIR/update-server.port" ]; do sleep 0.1; done

@@ -42,7 +42,7 @@ Public Class ToolsTests
         Answers.Enqueue(DialogResult.OK)
         Answers.Enqueue(DialogResult.No)
         ClickLink(main.LinkLabel4)
-        Dim offered = File.ReadAllText(Path.Combine(Environment.GetEnvironmentVariable("RUN_DIR"), "..", "..", "stubs", "update-server-version")).Trim()
+        Dim offered = Environment.GetEnvironmentVariable("UPDATE_SERVER_VERSION")
         Check(WaitFor(Function() Messages.Any(Function(m) m.Contains(offered)) AndAlso Not main.BackgroundWorker1.IsBusy), "the newer version is offered")
     End Sub
 End Class
