@@ -441,24 +441,26 @@ Partial Public Class App1
     End Sub
 
     ''' <summary>
-    ''' Apply Tweaks: writes every tab's choices to the registry in the order that the reset and the
-    ''' import use, restarts Explorer when asked to, then shows the tray notice.
+    ''' Apply Tweaks: writes the choices of the section in view (the pages that TabControl1 holds)
+    ''' in the order that the reset and the import use, restarts Explorer when asked to, then shows
+    ''' the tray notice.
     ''' </summary>
     Private Sub ApplyTweaks(sender As Object, e As EventArgs)
-        TabTaskbar()
-        TabFileExplorer()
-        TabUniversalUI()
-        TabWindows10()
-        TabThisPC()
-        TabUserAccounts()
-        TabPerformance()
-        TabPrivacy()
-        TabSecurity()
-        IETab()
-        TabUniversalApps()
-        TabDCM()
-        TabDCM2()
-        TabAdditional()
+        Dim pages As TabControl.TabPageCollection = TabControl1.TabPages
+        If pages.Contains(TaskbarPage) Then TabTaskbar()
+        If pages.Contains(FileExplorerTab) Then TabFileExplorer()
+        If pages.Contains(UniversalUiTab) Then TabUniversalUI()
+        If pages.Contains(Windows10TabPage) Then TabWindows10()
+        If pages.Contains(ThisPcTabPage) Then TabThisPC()
+        If pages.Contains(UserAccountsPage) Then TabUserAccounts()
+        If pages.Contains(PerformanceTab) Then TabPerformance()
+        If pages.Contains(PrivacyTab) Then TabPrivacy()
+        If pages.Contains(SecurityPage) Then TabSecurity()
+        If pages.Contains(InternetExplorerTab) Then IETab()
+        If pages.Contains(UniversalAppsTabPage) Then TabUniversalApps()
+        If pages.Contains(DesktopContextMenu) Then TabDCM()
+        If pages.Contains(DesktopContextMenuTab) Then TabDCM2()
+        If pages.Contains(AdditionalTab) Then TabAdditional()
         If RestartExplorerAfter.Checked = True Then
             Shell(RegistryNames.RestartExplorerCommand(), AppWinStyle.Hide)
         End If

@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Jobs 4 and 5: every tweak control shows what the registry holds on open, and Apply Tweaks
-''' writes every tab's choices back; then the rules the apply subs rest on.
+''' writes the choices of the section in view; then the rules the apply subs rest on.
 ''' </summary>
 Public Class ApplyTests
     Private Shared Function Key(hive As RegistryKey, ParamArray path As String()) As RegistryKey
@@ -23,20 +23,25 @@ Public Class ApplyTests
         Check(Not main.DisableAppAccessMessages.Checked, "an option with nothing stored stays unchecked")
     End Sub
 
-    Public Sub TestApplyTweaksWritesEveryTabsChoicesAndNotifies()
+    Public Sub TestApplyTweaksWritesTheSectionInViewAndNotifies()
         SkipFirstRunNotice()
+        Dim controlPanel = Key(Registry.LocalMachine, RegistryNames.TextCY00(), RegistryNames.TextP1(), RegistryNames.TextCX00(), RegistryNames.TextQ1(), RegistryNames.TextCI01(), RegistryNames.TextCR10())
+        controlPanel.SetValue(RegistryNames.TextEK10(), 0)
         Dim main = OpenMainWindow()
         ClickLink(main.sidecustomiza)
         main.ClockForever.Checked = True
         main.CheckByDefaultDoForAllCurrent.Checked = True
+        main.DisableControlPanel.Checked = True
         main.DisableAppAccessUserAccount.Checked = True
-        main.CastToDevice.Checked = True
         Click(main.Button1)
         Check(Key(Registry.CurrentUser, RegistryNames.TextD1(), RegistryNames.TextP1(), RegistryNames.TextCX00(), RegistryNames.TextQ1(), RegistryNames.TextCI01(), RegistryNames.TextCR10()).GetValue(RegistryNames.TextEN10()) = 1, "Taskbar: the clock option is written")
         Check(Key(Registry.CurrentUser, RegistryNames.UserBaseKey(), RegistryNames.ActionSubKey()).GetValue(RegistryNames.ActionValue()) = 1, "File Explorer: the option is written")
-        Check(Registry.CurrentUser.OpenSubKey(RegistryNames.UserAccountAccessKey()).GetValue(RegistryNames.AccessValueName()) = RegistryNames.AccessDeniedData(), "Privacy: app access is denied")
-        Check(Registry.LocalMachine.OpenSubKey(RegistryNames.ab()).OpenSubKey(RegistryNames.aCa()).GetValue(RegistryNames.cg()) = RegistryNames.g(), "Other context menus: the Cast To Device entry is written")
+        Check(controlPanel.GetValue(RegistryNames.TextEK10()) = 0, "Security, not in view, is left as it was")
         Check(main.NotifyIcon1.Visible, "the tray notice is shown")
+        ClickLink(main.sidesecurity)
+        Click(main.Button1)
+        Check(controlPanel.GetValue(RegistryNames.TextEK10()) = 1, "Security: the Control Panel restriction is written")
+        Check(Registry.CurrentUser.OpenSubKey(RegistryNames.UserAccountAccessKey()).GetValue(RegistryNames.AccessValueName()) = RegistryNames.AccessDeniedData(), "Privacy: app access is denied")
     End Sub
 
     Public Sub TestUncheckedOptionsAreDeletedOrInvertedAsEachRuleSays()
@@ -46,13 +51,16 @@ Public Class ApplyTests
         Key(Registry.CurrentUser, RegistryNames.UserBaseKey(), RegistryNames.ActionSubKey()).SetValue(RegistryNames.ActionValue(), 1)
         main.CheckByDefaultDoForAllCurrent.Checked = False
         main.DisableTaskbarAndStartJumplists.Checked = True
-        main.DisableAppAccessMessages.Checked = False
         Click(main.Button1)
         Check(Key(Registry.CurrentUser, RegistryNames.UserBaseKey(), RegistryNames.ActionSubKey()).GetValue(RegistryNames.ActionValue()) Is Nothing, "an unchecked option whose rule deletes is deleted, not zeroed")
         Check(Registry.CurrentUser.OpenSubKey(RegistryNames.OptionsKey()).GetValue(RegistryNames.JumpListsValue()) = 0, "an inverted option writes 0 when checked")
-        Check(Registry.CurrentUser.OpenSubKey(RegistryNames.MessagingAccessKey()).GetValue(RegistryNames.AccessValueName()) = RegistryNames.AccessAllowedData(), "an unchecked access option writes allowed")
         main.DisableTaskbarAndStartJumplists.Checked = False
         Click(main.Button1)
         Check(Registry.CurrentUser.OpenSubKey(RegistryNames.OptionsKey()).GetValue(RegistryNames.JumpListsValue()) = 1, "an inverted option writes 1 when unchecked")
+        Key(Registry.CurrentUser, RegistryNames.MessagingAccessKey()).SetValue(RegistryNames.AccessValueName(), RegistryNames.AccessDeniedData())
+        ClickLink(main.sidesecurity)
+        main.DisableAppAccessMessages.Checked = False
+        Click(main.Button1)
+        Check(Registry.CurrentUser.OpenSubKey(RegistryNames.MessagingAccessKey()).GetValue(RegistryNames.AccessValueName()) = RegistryNames.AccessAllowedData(), "an unchecked access option writes allowed")
     End Sub
 End Class

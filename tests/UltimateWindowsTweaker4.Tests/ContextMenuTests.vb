@@ -9,7 +9,9 @@ Public Class ContextMenuTests
         ClickLink(main.sideunnamed)
         main.windowsUpdate.Checked = True
         main.CbWindowsUpdate.SelectedIndex = 0
+        main.CastToDevice.Checked = True
         Click(main.Button1)
+        Check(Registry.LocalMachine.OpenSubKey(RegistryNames.ab()).OpenSubKey(RegistryNames.aCa()).GetValue(RegistryNames.cg()) = RegistryNames.g(), "Other context menus: the Cast To Device entry is written")
         Dim item = Registry.ClassesRoot.OpenSubKey(RegistryNames.ShellKeyPath()).OpenSubKey(RegistryNames.WindowsUpdateKey())
         Check(item IsNot Nothing AndAlso item.GetValue(RegistryNames.TextValueName()) = RegistryNames.WindowsUpdateText(), "the ticked item is added with its caption")
         Check(item.GetValue(RegistryNames.PositionValueName()) = main.CbWindowsUpdate.SelectedItem.ToString(), "the item takes the chosen position")
