@@ -8,8 +8,8 @@ Partial Class Search
         End Get
     End Property
 
-    ' The side-bar sections whose names prefix a tab's caption in Label1.
+    ' The side-bar sections whose names prefix a tab's caption in Label1 (where && shows one &).
     Private Const Appearance As String = "Customization > "
-    Private Const Advanced As String = "Security & Privacy > "
+    Private Const Advanced As String = "Security && Privacy > "
     Private Const Others As String = "Context Menu > "
 End Class
