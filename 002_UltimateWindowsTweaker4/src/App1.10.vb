@@ -87,64 +87,65 @@ Partial Public Class App1
             ' Items are created as paths below the menu key, but removal opens
             ' SettingsMenuShellKey and deletes by item name. The two names must point at the same
             ' key, or unticking leaves the entry behind. False means removing an item that was
-            ' never added raises no error.
-            My.Computer.Registry.ClassesRoot.OpenSubKey(RegistryNames.ContextMenuParentKey(), True).OpenSubKey(RegistryNames.SettingsMenuShellKey(), True).DeleteSubKeyTree(RegistryNames.SystemItemName(), False)
+            ' never added raises no error, and ?. skips the removal when the menu has no such key
+            ' (none ticked, or never created).
+            My.Computer.Registry.ClassesRoot.OpenSubKey(RegistryNames.ContextMenuParentKey(), True).OpenSubKey(RegistryNames.SettingsMenuShellKey(), True)?.DeleteSubKeyTree(RegistryNames.SystemItemName(), False)
         End If
         If GetSyncDevices().Checked = True Then
             My.Computer.Registry.ClassesRoot.OpenSubKey(RegistryNames.ContextMenuParentKey(), True).CreateSubKey(RegistryNames.SettingsMenuKeyName()).CreateSubKey(RegistryNames.DevicesItemKey()).SetValue(RegistryNames.MuiVerbValueName(), RegistryNames.DevicesCaption())
             My.Computer.Registry.ClassesRoot.OpenSubKey(RegistryNames.ContextMenuParentKey(), True).CreateSubKey(RegistryNames.SettingsMenuKeyName()).CreateSubKey(RegistryNames.DevicesItemKey()).SetValue(RegistryNames.PositionValueName(), RegistryNames.PositionValue())
             My.Computer.Registry.ClassesRoot.OpenSubKey(RegistryNames.ContextMenuParentKey(), True).CreateSubKey(RegistryNames.SettingsMenuKeyName()).CreateSubKey(RegistryNames.DevicesCommandKey()).SetValue(RegistryNames.BlankName(), RegistryNames.DevicesCommand())
         Else
-            My.Computer.Registry.ClassesRoot.OpenSubKey(RegistryNames.ContextMenuParentKey(), True).OpenSubKey(RegistryNames.SettingsMenuShellKey(), True).DeleteSubKeyTree(RegistryNames.DevicesItemName(), False)
+            My.Computer.Registry.ClassesRoot.OpenSubKey(RegistryNames.ContextMenuParentKey(), True).OpenSubKey(RegistryNames.SettingsMenuShellKey(), True)?.DeleteSubKeyTree(RegistryNames.DevicesItemName(), False)
         End If
         If GetSyncNetworkInternet().Checked = True Then
             My.Computer.Registry.ClassesRoot.OpenSubKey(RegistryNames.ContextMenuParentKey(), True).CreateSubKey(RegistryNames.SettingsMenuKeyName()).CreateSubKey(RegistryNames.NetworkInternetItemKey()).SetValue(RegistryNames.MuiVerbValueName(), RegistryNames.NetworkInternetCaption())
             My.Computer.Registry.ClassesRoot.OpenSubKey(RegistryNames.ContextMenuParentKey(), True).CreateSubKey(RegistryNames.SettingsMenuKeyName()).CreateSubKey(RegistryNames.NetworkInternetItemKey()).SetValue(RegistryNames.PositionValueName(), RegistryNames.PositionValue())
             My.Computer.Registry.ClassesRoot.OpenSubKey(RegistryNames.ContextMenuParentKey(), True).CreateSubKey(RegistryNames.SettingsMenuKeyName()).CreateSubKey(RegistryNames.NetworkInternetCommandKey()).SetValue(RegistryNames.BlankName(), RegistryNames.NetworkInternetCommand())
         Else
-            My.Computer.Registry.ClassesRoot.OpenSubKey(RegistryNames.ContextMenuParentKey(), True).OpenSubKey(RegistryNames.SettingsMenuShellKey(), True).DeleteSubKeyTree(RegistryNames.NetworkInternetItemName(), False)
+            My.Computer.Registry.ClassesRoot.OpenSubKey(RegistryNames.ContextMenuParentKey(), True).OpenSubKey(RegistryNames.SettingsMenuShellKey(), True)?.DeleteSubKeyTree(RegistryNames.NetworkInternetItemName(), False)
         End If
         If GetPersonalization().Checked = True Then
             My.Computer.Registry.ClassesRoot.OpenSubKey(RegistryNames.ContextMenuParentKey(), True).CreateSubKey(RegistryNames.SettingsMenuKeyName()).CreateSubKey(RegistryNames.PersonalizationItemKey()).SetValue(RegistryNames.MuiVerbValueName(), RegistryNames.PersonalizationCaption())
             My.Computer.Registry.ClassesRoot.OpenSubKey(RegistryNames.ContextMenuParentKey(), True).CreateSubKey(RegistryNames.SettingsMenuKeyName()).CreateSubKey(RegistryNames.PersonalizationItemKey()).SetValue(RegistryNames.PositionValueName(), RegistryNames.PositionValue())
             My.Computer.Registry.ClassesRoot.OpenSubKey(RegistryNames.ContextMenuParentKey(), True).CreateSubKey(RegistryNames.SettingsMenuKeyName()).CreateSubKey(RegistryNames.PersonalizationCommandKey()).SetValue(RegistryNames.BlankName(), RegistryNames.PersonalizationCommand())
         Else
-            My.Computer.Registry.ClassesRoot.OpenSubKey(RegistryNames.ContextMenuParentKey(), True).OpenSubKey(RegistryNames.SettingsMenuShellKey(), True).DeleteSubKeyTree(RegistryNames.PersonalizationItemName(), False)
+            My.Computer.Registry.ClassesRoot.OpenSubKey(RegistryNames.ContextMenuParentKey(), True).OpenSubKey(RegistryNames.SettingsMenuShellKey(), True)?.DeleteSubKeyTree(RegistryNames.PersonalizationItemName(), False)
         End If
         If GetSyncAccounts().Checked = True Then
             My.Computer.Registry.ClassesRoot.OpenSubKey(RegistryNames.ContextMenuParentKey(), True).CreateSubKey(RegistryNames.SettingsMenuKeyName()).CreateSubKey(RegistryNames.AccountsItemKey()).SetValue(RegistryNames.MuiVerbValueName(), RegistryNames.AccountsCaption())
             My.Computer.Registry.ClassesRoot.OpenSubKey(RegistryNames.ContextMenuParentKey(), True).CreateSubKey(RegistryNames.SettingsMenuKeyName()).CreateSubKey(RegistryNames.AccountsItemKey()).SetValue(RegistryNames.PositionValueName(), RegistryNames.PositionValue())
             My.Computer.Registry.ClassesRoot.OpenSubKey(RegistryNames.ContextMenuParentKey(), True).CreateSubKey(RegistryNames.SettingsMenuKeyName()).CreateSubKey(RegistryNames.AccountsCommandKey()).SetValue(RegistryNames.BlankName(), RegistryNames.AccountsCommand())
         Else
-            My.Computer.Registry.ClassesRoot.OpenSubKey(RegistryNames.ContextMenuParentKey(), True).OpenSubKey(RegistryNames.SettingsMenuShellKey(), True).DeleteSubKeyTree(RegistryNames.AccountsItemName(), False)
+            My.Computer.Registry.ClassesRoot.OpenSubKey(RegistryNames.ContextMenuParentKey(), True).OpenSubKey(RegistryNames.SettingsMenuShellKey(), True)?.DeleteSubKeyTree(RegistryNames.AccountsItemName(), False)
         End If
         If GetSyncTimeLanguage().Checked = True Then
             My.Computer.Registry.ClassesRoot.OpenSubKey(RegistryNames.ContextMenuParentKey(), True).CreateSubKey(RegistryNames.SettingsMenuKeyName()).CreateSubKey(RegistryNames.TimeLanguageItemKey()).SetValue(RegistryNames.MuiVerbValueName(), RegistryNames.TimeLanguageCaption())
             My.Computer.Registry.ClassesRoot.OpenSubKey(RegistryNames.ContextMenuParentKey(), True).CreateSubKey(RegistryNames.SettingsMenuKeyName()).CreateSubKey(RegistryNames.TimeLanguageItemKey()).SetValue(RegistryNames.PositionValueName(), RegistryNames.PositionValue())
             My.Computer.Registry.ClassesRoot.OpenSubKey(RegistryNames.ContextMenuParentKey(), True).CreateSubKey(RegistryNames.SettingsMenuKeyName()).CreateSubKey(RegistryNames.TimeLanguageCommandKey()).SetValue(RegistryNames.BlankName(), RegistryNames.TimeLanguageCommand())
         Else
-            My.Computer.Registry.ClassesRoot.OpenSubKey(RegistryNames.ContextMenuParentKey(), True).OpenSubKey(RegistryNames.SettingsMenuShellKey(), True).DeleteSubKeyTree(RegistryNames.TimeLanguageItemName(), False)
+            My.Computer.Registry.ClassesRoot.OpenSubKey(RegistryNames.ContextMenuParentKey(), True).OpenSubKey(RegistryNames.SettingsMenuShellKey(), True)?.DeleteSubKeyTree(RegistryNames.TimeLanguageItemName(), False)
         End If
         If GetSyncEaseOfAccess().Checked = True Then
             My.Computer.Registry.ClassesRoot.OpenSubKey(RegistryNames.ContextMenuParentKey(), True).CreateSubKey(RegistryNames.SettingsMenuKeyName()).CreateSubKey(RegistryNames.EaseOfAccessItemKey()).SetValue(RegistryNames.MuiVerbValueName(), RegistryNames.EaseOfAccessCaption())
             My.Computer.Registry.ClassesRoot.OpenSubKey(RegistryNames.ContextMenuParentKey(), True).CreateSubKey(RegistryNames.SettingsMenuKeyName()).CreateSubKey(RegistryNames.EaseOfAccessItemKey()).SetValue(RegistryNames.PositionValueName(), RegistryNames.PositionValue())
             My.Computer.Registry.ClassesRoot.OpenSubKey(RegistryNames.ContextMenuParentKey(), True).CreateSubKey(RegistryNames.SettingsMenuKeyName()).CreateSubKey(RegistryNames.EaseOfAccessCommandKey()).SetValue(RegistryNames.BlankName(), RegistryNames.EaseOfAccessCommand())
         Else
-            My.Computer.Registry.ClassesRoot.OpenSubKey(RegistryNames.ContextMenuParentKey(), True).OpenSubKey(RegistryNames.SettingsMenuShellKey(), True).DeleteSubKeyTree(RegistryNames.EaseOfAccessItemName(), False)
+            My.Computer.Registry.ClassesRoot.OpenSubKey(RegistryNames.ContextMenuParentKey(), True).OpenSubKey(RegistryNames.SettingsMenuShellKey(), True)?.DeleteSubKeyTree(RegistryNames.EaseOfAccessItemName(), False)
         End If
         If GetSyncPrivacy().Checked = True Then
             My.Computer.Registry.ClassesRoot.OpenSubKey(RegistryNames.ContextMenuParentKey(), True).CreateSubKey(RegistryNames.SettingsMenuKeyName()).CreateSubKey(RegistryNames.PrivacyItemKey()).SetValue(RegistryNames.MuiVerbValueName(), RegistryNames.PrivacyCaption())
             My.Computer.Registry.ClassesRoot.OpenSubKey(RegistryNames.ContextMenuParentKey(), True).CreateSubKey(RegistryNames.SettingsMenuKeyName()).CreateSubKey(RegistryNames.PrivacyItemKey()).SetValue(RegistryNames.PositionValueName(), RegistryNames.PositionValue())
             My.Computer.Registry.ClassesRoot.OpenSubKey(RegistryNames.ContextMenuParentKey(), True).CreateSubKey(RegistryNames.SettingsMenuKeyName()).CreateSubKey(RegistryNames.PrivacyCommandKey()).SetValue(RegistryNames.BlankName(), RegistryNames.PrivacyCommand())
         Else
-            My.Computer.Registry.ClassesRoot.OpenSubKey(RegistryNames.ContextMenuParentKey(), True).OpenSubKey(RegistryNames.SettingsMenuShellKey(), True).DeleteSubKeyTree(RegistryNames.PrivacyItemName(), False)
+            My.Computer.Registry.ClassesRoot.OpenSubKey(RegistryNames.ContextMenuParentKey(), True).OpenSubKey(RegistryNames.SettingsMenuShellKey(), True)?.DeleteSubKeyTree(RegistryNames.PrivacyItemName(), False)
         End If
         If GetSyncUpdateSecurity().Checked = True Then
             My.Computer.Registry.ClassesRoot.OpenSubKey(RegistryNames.ContextMenuParentKey(), True).CreateSubKey(RegistryNames.SettingsMenuKeyName()).CreateSubKey(RegistryNames.UpdateSecurityItemKey()).SetValue(RegistryNames.MuiVerbValueName(), RegistryNames.UpdateSecurityCaption())
             My.Computer.Registry.ClassesRoot.OpenSubKey(RegistryNames.ContextMenuParentKey(), True).CreateSubKey(RegistryNames.SettingsMenuKeyName()).CreateSubKey(RegistryNames.UpdateSecurityItemKey()).SetValue(RegistryNames.PositionValueName(), RegistryNames.PositionValue())
             My.Computer.Registry.ClassesRoot.OpenSubKey(RegistryNames.ContextMenuParentKey(), True).CreateSubKey(RegistryNames.SettingsMenuKeyName()).CreateSubKey(RegistryNames.UpdateSecurityCommandKey()).SetValue(RegistryNames.BlankName(), RegistryNames.UpdateSecurityCommand())
         Else
-            My.Computer.Registry.ClassesRoot.OpenSubKey(RegistryNames.ContextMenuParentKey(), True).OpenSubKey(RegistryNames.SettingsMenuShellKey(), True).DeleteSubKeyTree(RegistryNames.UpdateSecurityItemName(), False)
+            My.Computer.Registry.ClassesRoot.OpenSubKey(RegistryNames.ContextMenuParentKey(), True).OpenSubKey(RegistryNames.SettingsMenuShellKey(), True)?.DeleteSubKeyTree(RegistryNames.UpdateSecurityItemName(), False)
         End If
     End Sub
 End Class

@@ -338,10 +338,9 @@ Partial Public Class App1
         Dim NumberChars As Integer = Entry.Length
         ' The array gets NumberChars \ 2 bytes, for example 8 characters give 4 bytes.
         Dim Bytes(NumberChars \ 2 - 1) As Byte
-        ' The loop stops before the final pair. With 8 characters, i runs 0, 2, 4 and fills bytes
-        ' 0–2, while byte 3 keeps its zero default. With 7 characters the array has 3 bytes, all
-        ' filled, and the last character is ignored.
-        For i = 0 To NumberChars - 3 Step 2
+        ' Every pair is parsed. With 8 characters, i runs 0, 2, 4, 6 and fills bytes 0–3. With 7
+        ' characters the array has 3 bytes, all filled, and the last character is ignored.
+        For i = 0 To NumberChars - 2 Step 2
             Dim hex As String
             hex = Entry.Substring(i, 2)
             ' AllowHexSpecifier accepts hex digits without a "0x" prefix. Anything else throws
@@ -375,9 +374,8 @@ Partial Public Class App1
 
         Dim NumberChars As Integer = Entry.Length
         Dim Bytes(NumberChars \ 2 - 1) As Byte
-        ' Same bound as the other hex handler: the last pair of an even-length string is not
-        ' parsed and its byte stays 0.
-        For i = 0 To NumberChars - 3 Step 2
+        ' Same bound as the other hex handler: every pair is parsed.
+        For i = 0 To NumberChars - 2 Step 2
             Dim by As Byte = Byte.Parse(Entry.Substring(i, 2), NumberStyles.AllowHexSpecifier)
             Bytes(i \ 2) = by
         Next i

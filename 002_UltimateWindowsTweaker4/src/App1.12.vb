@@ -9,12 +9,11 @@ Partial Public Class App1
     Private Sub OnExportClick(ByVal sender As Object, ByVal e As EventArgs)
         Dim sfd As New FolderBrowserDialog
         ' The time is read before the dialog opens, so the name reflects when the button was
-        ' clicked, not when a folder was chosen. The parts are not zero-padded: at 9:05:07 they
-        ' are "9", "5" and "7", which join as "957". Only the time of day is used, so exports at
-        ' the same clock time on different days get the same name.
-        Dim H = CStr(Now.Hour)
-        Dim M = CStr(Now.Minute)
-        Dim S = CStr(Now.Second)
+        ' clicked, not when a folder was chosen. The date leads and the parts are zero-padded: on
+        ' 1 March 2026 at 9:05:07 they join as "20260301090507", so no two seconds share a name.
+        Dim H = Now.ToString("yyyyMMddHH")
+        Dim M = Now.ToString("mm")
+        Dim S = Now.ToString("ss")
 
         If sfd.ShowDialog = Windows.Forms.DialogResult.OK Then
             ' No separator is added between the chosen folder and the prefix. Whether the file
@@ -93,9 +92,9 @@ Partial Public Class App1
         ExportFun(RegistryNames.TaskbarButtonsOn(), RegistryNames.TaskbarButtonsOff(), TaskbarButtons)
         ExportFun(RegistryNames.ShowSecondsInClockOn(), RegistryNames.ShowSecondsInClockOff(), ShowSecondsInClock)
         ' Key and value are joined with no separator, so any delimiter a reader expects has to be
-        ' part of the key string. SelectedItem.ToString throws if nothing is selected in
-        ' SecondComboBox, which aborts the whole export partway through.
-        FileIO.FileSystem.WriteAllText(_exportPath, FileIO.FileSystem.ReadAllText(_exportPath) + Environment.NewLine + RegistryNames.SecondComboBoxKey() + SecondComboBox.SelectedItem.ToString, False)
+        ' part of the key string. With nothing selected in SecondComboBox the key is written
+        ' with an empty value.
+        FileIO.FileSystem.WriteAllText(_exportPath, FileIO.FileSystem.ReadAllText(_exportPath) + Environment.NewLine + RegistryNames.SecondComboBoxKey() + SecondComboBox.SelectedItem?.ToString, False)
         ' Each slider contributes one line with its current integer position as text, e.g. a value
         ' of 5 writes the key followed by "5".
         FileIO.FileSystem.WriteAllText(_exportPath, FileIO.FileSystem.ReadAllText(_exportPath) + Environment.NewLine + RegistryNames.MinThumbnailBarKey() + CType(MinThumbnailBar.Value, String), False)
@@ -139,9 +138,8 @@ Partial Public Class App1
         ' Exactly one drag-and-drop line is written whichever branch ran, so the line count of
         ' this section does not depend on the radio state.
         FileIO.FileSystem.WriteAllText(_exportPath, FileIO.FileSystem.ReadAllText(_exportPath) + Environment.NewLine + RegistryNames.DragDropActionKey() + dragDropAction, False)
-        ' Same rule as SecondComboBox: an empty selection in ThirdComboBox makes ToString throw
-        ' and stops the export.
-        FileIO.FileSystem.WriteAllText(_exportPath, FileIO.FileSystem.ReadAllText(_exportPath) + Environment.NewLine + RegistryNames.ThirdComboBoxKey() + ThirdComboBox.SelectedItem.ToString, False)
+        ' Same rule as SecondComboBox: an empty selection in ThirdComboBox writes an empty value.
+        FileIO.FileSystem.WriteAllText(_exportPath, FileIO.FileSystem.ReadAllText(_exportPath) + Environment.NewLine + RegistryNames.ThirdComboBoxKey() + ThirdComboBox.SelectedItem?.ToString, False)
     End Sub
     Private Sub ExportPerformanceSection()
         ExportFun(RegistryNames.DisableLockScreenOn(), RegistryNames.DisableLockScreenOff(), DisableLockScreen)
@@ -226,8 +224,8 @@ Partial Public Class App1
         ' Multi-line notes spread over several lines of the file in the same way, after the
         ' NotesRichTextBox key.
         FileIO.FileSystem.WriteAllText(_exportPath, FileIO.FileSystem.ReadAllText(_exportPath) + Environment.NewLine + RegistryNames.NotesRichTextBoxKey() + NotesRichTextBox.Text, False)
-        ' ComboBox1 uses ToString, so an empty selection throws here as well.
-        FileIO.FileSystem.WriteAllText(_exportPath, FileIO.FileSystem.ReadAllText(_exportPath) + Environment.NewLine + RegistryNames.ComboBox1Key() + ComboBox1.SelectedItem.ToString, False)
+        ' ComboBox1 uses ToString, and an empty selection writes an empty value here as well.
+        FileIO.FileSystem.WriteAllText(_exportPath, FileIO.FileSystem.ReadAllText(_exportPath) + Environment.NewLine + RegistryNames.ComboBox1Key() + ComboBox1.SelectedItem?.ToString, False)
     End Sub
     Private Sub ExportServicesSection()
         ExportFun(RegistryNames.AutoEndNonResponCheckOn(), RegistryNames.AutoEndNonResponCheckOff(), AutoEndNonResponCheck)
@@ -348,7 +346,6 @@ Partial Public Class App1
         ExportFun(RegistryNames.ModOneNoteOn(), RegistryNames.ModOneNoteOff(), ModOneNote)
         ' These lines use & with SelectedItem, which is an Object. When nothing is selected, &
         ' treats the missing item as an empty string, so the key is written with nothing after it.
-        ' The ToString calls used for the other combo boxes throw in that case instead.
         FileIO.FileSystem.WriteAllText(_exportPath, FileIO.FileSystem.ReadAllText(_exportPath) + Environment.NewLine + RegistryNames.NewsComboBoxKey() & NewsComboBox.SelectedItem, False)
         FileIO.FileSystem.WriteAllText(_exportPath, FileIO.FileSystem.ReadAllText(_exportPath) + Environment.NewLine + RegistryNames.TravelComboBoxKey() & TravelComboBox.SelectedItem, False)
         FileIO.FileSystem.WriteAllText(_exportPath, FileIO.FileSystem.ReadAllText(_exportPath) + Environment.NewLine + RegistryNames.MapsComboBoxKey() & MapsComboBox.SelectedItem, False)

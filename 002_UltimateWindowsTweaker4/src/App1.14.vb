@@ -357,10 +357,11 @@ Partial Public Class App1
                 Dim hexColor = String.Format(RegistryNames.mxa(), selectedColor.B, selectedColor.G, selectedColor.R)
                 ' OpenSubKey returns Nothing when the key does not exist. Calling SetValue on that
                 ' raises NullReferenceException, which the Catch below shows in a message box. The
-                ' second argument True opens the key for writing.
-                My.Computer.Registry.CurrentUser.OpenSubKey(RegistryNames.mY(), True).
-                    SetValue(RegistryNames.mya(), Convert.ToInt32(hexColor, 16),
+                ' second argument True opens the key for writing, and Using closes it.
+                Using colorKey = My.Computer.Registry.CurrentUser.OpenSubKey(RegistryNames.mY(), True)
+                    colorKey.SetValue(RegistryNames.mya(), Convert.ToInt32(hexColor, 16),
                         RegistryValueKind.DWord)
+                End Using
                 GetNotifyIcon1().ShowBalloonTip(3000, RegistryNames.Hj(), RegistryNames.mZ(), ToolTipIcon.Info)
             Catch ex As Exception
                 MsgBox(ex.Message)
@@ -373,9 +374,10 @@ Partial Public Class App1
         If folderDialog.ShowDialog() = DialogResult.OK Then
             GetEdgeDownloadLocation().Text = folderDialog.SelectedPath
             ' SetValue with a String and no value kind stores a REG_SZ value. The text box above
-            ' is updated first, before this write.
-            My.Computer.Registry.CurrentUser.OpenSubKey(RegistryNames.aY(), True).
-                SetValue(RegistryNames.aya(), folderDialog.SelectedPath)
+            ' is updated first, before this write. CreateSubKey makes the key if it is missing.
+            Using downloadKey = My.Computer.Registry.CurrentUser.CreateSubKey(RegistryNames.aY())
+                downloadKey.SetValue(RegistryNames.aya(), folderDialog.SelectedPath)
+            End Using
             GetNotifyIcon1().ShowBalloonTip(3000, RegistryNames.Hj(), RegistryNames.mza(), ToolTipIcon.Info)
         End If
     End Sub
@@ -448,10 +450,11 @@ Partial Public Class App1
     Private Sub PaintGradientBackground(ByVal sender As Object, ByVal e As PaintEventArgs)
         ' The gradient runs left to right from Gainsboro to SlateGray across the current client
         ' area, so it is recomputed on each paint.
-        Dim LinearGradientBrush__ = New Drawing2D.LinearGradientBrush(ClientRectangle,
+        Using LinearGradientBrush__ = New Drawing2D.LinearGradientBrush(ClientRectangle,
                                                                       Color.Gainsboro, Color.SlateGray,
                                                                       Drawing2D.LinearGradientMode.Horizontal)
-        e.Graphics.FillRectangle(LinearGradientBrush__, ClientRectangle)
+            e.Graphics.FillRectangle(LinearGradientBrush__, ClientRectangle)
+        End Using
     End Sub
 
     Private Sub ShowWindowB(ByVal sender As Object, ByVal e As EventArgs)

@@ -170,12 +170,11 @@ Partial Public Class App1
             Registry.CurrentUser.OpenSubKey(RegistryNames.TextCY00(), True).OpenSubKey(RegistryNames.TextDT01(), True).OpenSubKey(RegistryNames.TextDT00(), True).OpenSubKey(RegistryNames.TextD1(), True).OpenSubKey(RegistryNames.TextP1(), True).OpenSubKey(RegistryNames.TextCX00(), True).CreateSubKey(RegistryNames.TextDU01()).CreateSubKey(RegistryNames.TextDU00()).CreateSubKey(RegistryNames.TextDV01()).CreateSubKey(RegistryNames.TextDU01()).DeleteValue(RegistryNames.TextDV00(), False)
         End If
         ' The service boxes write 4 when checked and 2 when unchecked, 2 being what the load code
-        ' reads a missing value as. The load code reads TextDE01 as both the subkey and the value
-        ' name for the search indexer, so it is written the same way.
+        ' reads a missing value as.
         If TurnOffSearchIndexer.Checked Then
-            Registry.LocalMachine.OpenSubKey(RegistryNames.TextCC00(), True).OpenSubKey(RegistryNames.TextCD01(), True).OpenSubKey(RegistryNames.TextCD00(), True).OpenSubKey(RegistryNames.TextDE01(), True).SetValue(RegistryNames.TextDE01(), 4, RegistryValueKind.DWord)
+            Registry.LocalMachine.OpenSubKey(RegistryNames.TextCC00(), True).OpenSubKey(RegistryNames.TextCD01(), True).OpenSubKey(RegistryNames.TextCD00(), True).OpenSubKey(RegistryNames.TextDE01(), True).SetValue(RegistryNames.TextCY10(), 4, RegistryValueKind.DWord)
         Else
-            Registry.LocalMachine.OpenSubKey(RegistryNames.TextCC00(), True).OpenSubKey(RegistryNames.TextCD01(), True).OpenSubKey(RegistryNames.TextCD00(), True).OpenSubKey(RegistryNames.TextDE01(), True).SetValue(RegistryNames.TextDE01(), 2, RegistryValueKind.DWord)
+            Registry.LocalMachine.OpenSubKey(RegistryNames.TextCC00(), True).OpenSubKey(RegistryNames.TextCD01(), True).OpenSubKey(RegistryNames.TextCD00(), True).OpenSubKey(RegistryNames.TextDE01(), True).SetValue(RegistryNames.TextCY10(), 2, RegistryValueKind.DWord)
         End If
         If DisableTabletInput.Checked Then
             Registry.LocalMachine.OpenSubKey(RegistryNames.TextCC00(), True).OpenSubKey(RegistryNames.TextCD01(), True).OpenSubKey(RegistryNames.TextCD00(), True).OpenSubKey(RegistryNames.TextDD01(), True).SetValue(RegistryNames.TextCY10(), 4, RegistryValueKind.DWord)

@@ -487,11 +487,10 @@ Partial Public Class App1
         Process.Start(RegistryNames.fna())
     End Sub
     ''' <summary>
-    ''' FirstBackgroundWorker must not already be running. Otherwise RunWorkerAsync throws
-    ''' InvalidOperationException.
+    ''' A click while FirstBackgroundWorker is still running does nothing.
     ''' </summary>
     Private Sub StartUpdateWorker(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs)
-        FirstBackgroundWorker.RunWorkerAsync()
+        If Not FirstBackgroundWorker.IsBusy Then FirstBackgroundWorker.RunWorkerAsync()
     End Sub
     Private Sub OpenForumLink(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs)
         Process.Start(RegistryNames.fO())

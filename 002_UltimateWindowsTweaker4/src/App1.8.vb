@@ -43,7 +43,7 @@ Partial Public Class App1
         'Control Panel
         If ControlPanel.Checked = True Then
             My.Computer.Registry.ClassesRoot.OpenSubKey(RegistryNames.ShellKeyPath(), True).CreateSubKey(RegistryNames.ControlPanelKey()).SetValue(RegistryNames.TextValueName(), RegistryNames.ControlPanelText(), RegistryValueKind.String)
-            My.Computer.Registry.ClassesRoot.OpenSubKey(RegistryNames.ShellKeyPath(), True).CreateSubKey(RegistryNames.ControlPanelKey()).CreateSubKey(RegistryNames.CommandSubKey()).SetValue(RegistryNames.DefaultValueName(), RegistryNames.ControlPanelText(), RegistryValueKind.String)
+            My.Computer.Registry.ClassesRoot.OpenSubKey(RegistryNames.ShellKeyPath(), True).CreateSubKey(RegistryNames.ControlPanelKey()).CreateSubKey(RegistryNames.CommandSubKey()).SetValue(RegistryNames.DefaultValueName(), RegistryNames.ControlPanelCommand(), RegistryValueKind.String)
             My.Computer.Registry.ClassesRoot.OpenSubKey(RegistryNames.ShellKeyPath(), True).CreateSubKey(RegistryNames.ControlPanelKey()).SetValue(RegistryNames.PositionValueName(), CbControlPanel.SelectedItem.ToString, RegistryValueKind.String)
         Else
             My.Computer.Registry.ClassesRoot.OpenSubKey(RegistryNames.ShellKeyPath(), True).DeleteSubKeyTree(RegistryNames.ControlPanelKey(), False)
@@ -53,7 +53,7 @@ Partial Public Class App1
         'Character Map
         If CharacterMap.Checked = True Then
             My.Computer.Registry.ClassesRoot.OpenSubKey(RegistryNames.ShellKeyPath(), True).CreateSubKey(RegistryNames.CharacterMapKey()).SetValue(RegistryNames.TextValueName(), RegistryNames.CharacterMapText(), RegistryValueKind.String)
-            My.Computer.Registry.ClassesRoot.OpenSubKey(RegistryNames.ShellKeyPath(), True).CreateSubKey(RegistryNames.CharacterMapKey()).CreateSubKey(RegistryNames.CommandSubKey()).SetValue(RegistryNames.DefaultValueName(), RegistryNames.CharacterMapText(), RegistryValueKind.String)
+            My.Computer.Registry.ClassesRoot.OpenSubKey(RegistryNames.ShellKeyPath(), True).CreateSubKey(RegistryNames.CharacterMapKey()).CreateSubKey(RegistryNames.CommandSubKey()).SetValue(RegistryNames.DefaultValueName(), RegistryNames.CharacterMapCommand(), RegistryValueKind.String)
             My.Computer.Registry.ClassesRoot.OpenSubKey(RegistryNames.ShellKeyPath(), True).CreateSubKey(RegistryNames.CharacterMapKey()).SetValue(RegistryNames.PositionValueName(), CbCharacterMap.SelectedItem.ToString, RegistryValueKind.String)
         Else
             My.Computer.Registry.ClassesRoot.OpenSubKey(RegistryNames.ShellKeyPath(), True).DeleteSubKeyTree(RegistryNames.CharacterMapKey(), False)
@@ -118,6 +118,7 @@ Partial Public Class App1
 
         'Clear Clipboard
         If ClearClipboardCheckBox.Checked = True Then
+            My.Computer.Registry.ClassesRoot.OpenSubKey(RegistryNames.ShellKeyPath(), True).CreateSubKey(RegistryNames.ClearClipboardKey()).SetValue(RegistryNames.TextValueName(), RegistryNames.ClearClipboardText(), RegistryValueKind.String)
             My.Computer.Registry.ClassesRoot.OpenSubKey(RegistryNames.ShellKeyPath(), True).CreateSubKey(RegistryNames.ClearClipboardKey()).CreateSubKey(RegistryNames.CommandSubKey()).SetValue(RegistryNames.DefaultValueName(), RegistryNames.ClearClipboardCommand(), RegistryValueKind.String)
             My.Computer.Registry.ClassesRoot.OpenSubKey(RegistryNames.ShellKeyPath(), True).CreateSubKey(RegistryNames.ClearClipboardKey()).SetValue(RegistryNames.PositionValueName(), ClearClipboardComboBox.SelectedItem.ToString, RegistryValueKind.String)
         Else

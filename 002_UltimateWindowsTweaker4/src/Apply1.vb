@@ -6,9 +6,8 @@ Public Class Apply1
         Try
             If My.Computer.Network.IsAvailable = True Then
                 App1.NotifyIcon1.ShowBalloonTip(6000, $"{Language.T.UWTCheckForUpdates}", $"{Language.T.UWTCheckForUpdatesContext}", ToolTipIcon.Info)
-                ' This overload does not overwrite, so an existing Version file makes it throw;
-                ' the delete below clears it for the next check.
-                My.Computer.Network.DownloadFile("http://updates.example/?currentversion", Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\UWTNt\Version")
+                ' This overload overwrites a Version file that an earlier, failed check left behind.
+                My.Computer.Network.DownloadFile("http://updates.example/?currentversion", Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\UWTNt\Version", "", "", False, 100000, True)
                 If My.Computer.FileSystem.ReadAllText(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\UWTNt\Version").Equals(My.Application.Info.Version.ToString) Then
                     MsgBox($"{Language.T.UWTCheckForUpdatesContext1}", MsgBoxStyle.Information)
                 Else
@@ -27,10 +26,17 @@ Public Class Apply1
         End Try
     End Sub
     Sub CreateSystemRestorePoint()
-        On Error Resume Next
-        ' With Wait set to False this returns at once. The message below shows before the restore
-        ' point exists, whether or not it succeeds.
-        Shell($"powershell Checkpoint-Computer -Description {QUOTES}UWT{QUOTES}", AppWinStyle.Hide, False)
-        MsgBox($"{Language.T.SystemRestore}", MsgBoxStyle.Information)
+        Try
+            ' Waits for the command, so the message tells whether the restore point was made.
+            Dim checkpoint As Process = Start(New ProcessStartInfo("powershell", $"Checkpoint-Computer -Description {QUOTES}UWT{QUOTES}") With {.UseShellExecute = False, .CreateNoWindow = True})
+            checkpoint.WaitForExit()
+            If checkpoint.ExitCode = 0 Then
+                MsgBox($"{Language.T.SystemRestore}", MsgBoxStyle.Information)
+            Else
+                MsgBox($"{Language.T.SystemRestoreFailed}", MsgBoxStyle.Critical)
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+        End Try
     End Sub
 End Class

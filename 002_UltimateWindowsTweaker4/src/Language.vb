@@ -10,7 +10,8 @@ Namespace Language
         Public Const UWTCheckForUpdatesContext3 As String = "."
         Public Const UWTCheckForUpdatesContext59 As String = "Do you want to open the download page?"
         Public Const OpcjeWifi As String = "No network connection is available."
-        Public Const SystemRestore As String = "A system restore point is being created."
+        Public Const SystemRestore As String = "A system restore point has been created."
+        Public Const SystemRestoreFailed As String = "The system restore point could not be created."
     End Class
 End Namespace
 

@@ -48,8 +48,9 @@ Public Class OemInfoForm
     End Sub
 
     Private Sub OEM_Paint(ByVal Sender As Object, ByVal e As PaintEventArgs) Handles MyBase.Paint
-        Dim brush As New LinearGradientBrush(Me.ClientRectangle, Color.RoyalBlue, Color.DodgerBlue, LinearGradientMode.ForwardDiagonal)
-        e.Graphics.FillRectangle(brush, Me.ClientRectangle)
+        Using brush As New LinearGradientBrush(Me.ClientRectangle, Color.RoyalBlue, Color.DodgerBlue, LinearGradientMode.ForwardDiagonal)
+            e.Graphics.FillRectangle(brush, Me.ClientRectangle)
+        End Using
     End Sub
 
 

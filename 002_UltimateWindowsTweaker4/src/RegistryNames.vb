@@ -476,6 +476,9 @@ Friend NotInheritable Class RegistryNames
     Public Shared Function cg() As String
         Return NameOf(cg)
     End Function
+    Public Shared Function CharacterMapCommand() As String
+        Return NameOf(CharacterMapCommand)
+    End Function
     Public Shared Function CharacterMapComboKey() As String
         Return NameOf(CharacterMapComboKey)
     End Function
@@ -523,6 +526,9 @@ Friend NotInheritable Class RegistryNames
     End Function
     Public Shared Function ClearClipboardKey() As String
         Return NameOf(ClearClipboardKey)
+    End Function
+    Public Shared Function ClearClipboardText() As String
+        Return NameOf(ClearClipboardText)
     End Function
     Public Shared Function ClearClipboardValue() As String
         Return NameOf(ClearClipboardValue)
@@ -601,6 +607,9 @@ Friend NotInheritable Class RegistryNames
     End Function
     Public Shared Function ControlKey() As String
         Return NameOf(ControlKey)
+    End Function
+    Public Shared Function ControlPanelCommand() As String
+        Return NameOf(ControlPanelCommand)
     End Function
     Public Shared Function ControlPanelComboKey() As String
         Return NameOf(ControlPanelComboKey)

@@ -100,10 +100,10 @@ Public Class Search
     Private Sub findSelectedCtrl(ByVal c As Control)
         Dim parentCtrl As Control = c.Parent
         While Not TypeOf parentCtrl Is TabPage
-            parentCtrl = parentCtrl.Parent
             If TypeOf parentCtrl Is Form Then
                 Return
             End If
+            parentCtrl = parentCtrl.Parent
         End While
         frmMain.sectionTab.SelectedTab = parentCtrl
     End Sub

@@ -16,10 +16,12 @@ Public Class ApplyTests
         Key(Registry.CurrentUser, RegistryNames.TextD1(), RegistryNames.TextP1(), RegistryNames.TextCX00(), RegistryNames.TextQ1(), RegistryNames.TextCI01(), RegistryNames.TextCR10()).SetValue(RegistryNames.TextEN10(), 1)
         Key(Registry.LocalMachine, RegistryNames.TextAW00(), RegistryNames.TextAX01()).SetValue(RegistryNames.TextAX00(), 0)
         Key(Registry.CurrentUser, RegistryNames.TextAO00()).SetValue(RegistryNames.TextAP01(), RegistryNames.TextAQ01())
+        Key(Registry.LocalMachine, RegistryNames.TextCC00(), RegistryNames.TextCD01(), RegistryNames.TextCD00(), RegistryNames.TextDE01()).SetValue(RegistryNames.TextCY10(), 4)
         Dim main = OpenMainWindow()
         Check(main.ClockForever.Checked, "the taskbar clock option shows its stored 1")
         Check(main.DisableQuickAction.Checked, "the quick action option shows its stored 0")
         Check(main.DisableAppAccessUserAccount.Checked, "the app access option shows its stored text")
+        Check(main.turnoffsearchindexer.Checked, "the search indexer shows its disabled start value")
         Check(Not main.DisableAppAccessMessages.Checked, "an option with nothing stored stays unchecked")
     End Sub
 

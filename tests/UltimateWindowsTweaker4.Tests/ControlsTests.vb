@@ -50,11 +50,12 @@ Public Class ControlsTests
         main.RemoveTab()
         main.AddTab()
         SelectPage(main, main.MicrosoftEdge)
+        Registry.CurrentUser.DeleteSubKeyTree(RegistryNames.aY(), False)
         ChosenFolder = Environment.GetEnvironmentVariable("RUN_DIR")
         Click(main.EdgeDefaultDownloadLocation)
         ChosenFolder = Nothing
         Check(main.EdgeDownloadLocation.Text = Environment.GetEnvironmentVariable("RUN_DIR"), "the chosen folder is shown")
-        Check(Registry.CurrentUser.OpenSubKey(RegistryNames.aY()).GetValue(RegistryNames.aya()) = Environment.GetEnvironmentVariable("RUN_DIR"), "the chosen folder is stored")
+        Check(Registry.CurrentUser.OpenSubKey(RegistryNames.aY()).GetValue(RegistryNames.aya()) = Environment.GetEnvironmentVariable("RUN_DIR"), "the chosen folder is stored, in a key made for it")
     End Sub
 
     Public Sub TestLinkedControlsFollowEachOther()

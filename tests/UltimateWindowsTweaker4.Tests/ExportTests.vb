@@ -2,17 +2,6 @@
 ''' Job 7: Export writes the form's state to a settings file beside the chosen folder.
 ''' </summary>
 Public Class ExportTests
-    ''' <summary>
-    ''' Picks the first choice of every combo box that shows none, as the export writes each one.
-    ''' </summary>
-    Private Shared Sub PickEveryChoice(parent As Control)
-        For Each child As Control In parent.Controls
-            Dim combo = TryCast(child, ComboBox)
-            If combo IsNot Nothing AndAlso combo.SelectedItem Is Nothing AndAlso combo.Items.Count > 0 Then combo.SelectedIndex = 0
-            PickEveryChoice(child)
-        Next
-    End Sub
-
     Public Sub TestExportWritesEachOptionsStateToAFile()
         SkipFirstRunNotice()
         Dim folder = Path.Combine(Environment.GetEnvironmentVariable("RUN_DIR"), "export" & Guid.NewGuid().ToString("N"))
@@ -22,7 +11,7 @@ Public Class ExportTests
         main.DeletePageFile.Checked = False
         main.RemoveTab()
         main.AddTab()
-        PickEveryChoice(main)
+        main.ComboBox2.SelectedIndex = -1
         ClickLink(main.sideadditional)
         SelectPage(main, main.Additional)
         ChosenFolder = folder
@@ -34,6 +23,7 @@ Public Class ExportTests
         Check(lines(0).StartsWith(RegistryNames.ExportFileHeader()), "the file starts with its header")
         Check(lines.Contains(RegistryNames.ClockForeverOn()) AndAlso Not lines.Contains(RegistryNames.ClockForeverOff()), "a checked option is written as on")
         Check(lines.Contains(RegistryNames.DeletePageFileOff()), "an unchecked option is written as off")
+        Check(lines.Contains(RegistryNames.SecondComboBoxKey()), "a list with nothing chosen is written empty")
         Check(Messages.Contains(RegistryNames.ExportCompletedMessage() & exported(0)), "the user is told where the file is")
     End Sub
 End Class

@@ -45,5 +45,9 @@ Public Class SearchTests
         Application.DoEvents()
         Check(main.sideperformance.Font.Bold AndAlso main.TabControl1.SelectedTab Is main.Performance, "the Performance section opens")
         Check(search.Label1.Text = main.Performance.Text, "a tab outside the named groups keeps its caption")
+        SearchFor(search, main.ExecutiveInfoBar.Text)
+        search.ListBox1.SelectedItem = main.ExecutiveInfoBar.Text
+        GetType(ListBox).GetMethod("OnMouseDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(search.ListBox1, {New MouseEventArgs(MouseButtons.Left, 2, 5, 5, 0)})
+        Check(main.ExecutiveInfoBar.BackColor = Color.LightGreen, "a tweak on the window itself, outside the tabs, is highlighted")
     End Sub
 End Class

@@ -23,7 +23,7 @@ Public Class ToolsTests
         Check(clock.GetValue(RegistryNames.TextEN10()) = 0, "the default is applied to the registry")
     End Sub
 
-    Public Sub TestRestorePointRunsItsCommandAndSaysSo()
+    Public Sub TestRestorePointRunsItsCommandAndSaysHowItEnded()
         SkipFirstRunNotice()
         File.Delete(Path.Combine(Environment.GetEnvironmentVariable("RUN_DIR"), "commands.log"))
         Dim main = OpenMainWindow()
@@ -32,6 +32,21 @@ Public Class ToolsTests
         Click(main.systemrestorecommandlink)
         Check(WaitFor(Function() Commands().Contains("powershell Checkpoint-Computer -Description UWT")), "the restore point command runs")
         Check(WaitFor(Function() Messages.Contains(Language.T.SystemRestore) AndAlso Not main.BackgroundWorker2.IsBusy), "the user is told")
+        Dim failing = Path.Combine(Environment.GetEnvironmentVariable("RUN_DIR"), "failing")
+        Directory.CreateDirectory(failing)
+        File.WriteAllText(Path.Combine(failing, "powershell"), "#!/bin/sh" & vbLf & "exit 1" & vbLf)
+        Process.Start("chmod", "+x " & Path.Combine(failing, "powershell")).WaitForExit()
+        Dim searchPath = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", failing & ":" & searchPath)
+        Try
+            Messages.Clear()
+            Answers.Enqueue(DialogResult.Yes)
+            Click(main.systemrestorecommandlink)
+            Check(WaitFor(Function() Messages.Contains(Language.T.SystemRestoreFailed) AndAlso Not main.BackgroundWorker2.IsBusy), "a failed command is reported as failed")
+        Finally
+            Environment.SetEnvironmentVariable("PATH", searchPath)
+        End Try
+        Check(Not Messages.Contains(Language.T.SystemRestore), "a failed command is not reported as done")
     End Sub
 
     Public Sub TestUpdateCheckReportsTheServersVersion()
@@ -41,6 +56,8 @@ Public Class ToolsTests
         SelectPage(main, main.About)
         Answers.Enqueue(DialogResult.OK)
         Answers.Enqueue(DialogResult.No)
+        ClickLink(main.LinkLabel4)
+        ' A second click while the check runs is ignored.
         ClickLink(main.LinkLabel4)
         Dim offered = Environment.GetEnvironmentVariable("UPDATE_SERVER_VERSION")
         Check(WaitFor(Function() Messages.Any(Function(m) m.Contains(offered)) AndAlso Not main.BackgroundWorker1.IsBusy), "the newer version is offered")
