@@ -5,7 +5,7 @@ Partial Class App1
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart5()
+    Private Sub InitializeContextMenus()
         Me.modAlarmsClock.Size = New System.Drawing.Size(109, 19)
         Me.modAlarmsClock.TabIndex = 12
         Me.modAlarmsClock.Text = "Alarms && Clock"

@@ -1,15 +1,8 @@
-Imports System.Runtime.InteropServices
-Imports System.Drawing.Color
-Imports System.Environment
-Imports System.Threading
-Imports System.IO
-Imports Microsoft.Win32
-
 Partial Public Class App1
     Inherits System.Windows.Forms.Form
 
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart2()
+    Private Sub InitializeTaskbarAndExplorer()
 
 
         GroupBox7.Controls.Add(minthumbnail)

@@ -5,7 +5,7 @@ Partial Class App1
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart6()
+    Private Sub InitializeAdditionalAndAbout()
         
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(App1))
         Me.Additional.Size = New System.Drawing.Size(669, 486)

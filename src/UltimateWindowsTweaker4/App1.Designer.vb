@@ -1147,11 +1147,11 @@ Partial Class App1
         Me.GroupBox7.Controls.Add(Me.topmargin)
         Me.GroupBox7.Controls.Add(Me.Label12)
         Me.GroupBox7.Controls.Add(Me.Label11)
-        InitializeComponentPart2()
-        InitializeComponentPart3()
-        InitializeComponentPart4()
-        InitializeComponentPart5()
-        InitializeComponentPart6()
+        InitializeTaskbarAndExplorer()
+        InitializeUserAccountsAndPerformance()
+        InitializeSecurityAndBrowsers()
+        InitializeContextMenus()
+        InitializeAdditionalAndAbout()
     End Sub
 
 End Class

@@ -5,7 +5,7 @@ Partial Public Class App1
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart3()
+    Private Sub InitializeUserAccountsAndPerformance()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(App1))
         Me.HideWinDefenderIcon.UseVisualStyleBackColor = True
         Me.DisableInkWorkspace.AutoSize = True

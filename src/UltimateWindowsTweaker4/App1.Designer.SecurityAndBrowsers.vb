@@ -2,7 +2,7 @@ Partial Class App1
     Inherits System.Windows.Forms.Form
 
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart4()
+    Private Sub InitializeSecurityAndBrowsers()
         Me.disableapplicationtel.Location = New System.Drawing.Point(419, 176)
         Me.disableapplicationtel.Name = "disableapplicationtel"
         Me.disableapplicationtel.Size = New System.Drawing.Size(182, 19)
