@@ -48,18 +48,4 @@ Partial Class App1
     Friend WithEvents disableAeroPeek As CheckBox
     Friend WithEvents useAutoPlayForAll As CheckBox
     Friend WithEvents disableCad As CheckBox
-
-    ''' <summary>
-    ''' With Ansi, the runtime binds this alias to SendMessageA, because user32 exports only the A
-    ''' and W forms. The Integer result is whatever the window procedure returns for msg.
-    ''' </summary>
-
-    ''' <summary>
-    ''' Auto binds to FindWindowExW on Unicode Windows. A zero parent searches top-level windows,
-    ''' and a zero result means no match.
-    ''' </summary>
-
-    ''' <summary>
-    ''' Returns nonzero if the window was visible before the call, not whether this call succeeded.
-    ''' </summary>
 End Class

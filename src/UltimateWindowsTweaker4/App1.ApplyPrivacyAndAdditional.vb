@@ -3,10 +3,6 @@ Imports Microsoft.Win32
 Partial Public Class App1
     Inherits Form
 
-    ''' <summary>
-    ''' Auto lets the runtime pick the ANSI or Unicode entry point and marshal the strings to match.
-    ''' </summary>
-
 #Region "Tweaks"
     ''' <summary>
     ''' Writes every privacy setting on each call, whether or not its box changed. An unticked box

@@ -3,20 +3,6 @@ Partial Public Class App1
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Auto marshals the strings as Unicode on current Windows, so the runtime binds to
-    ''' FindWindowExW. A zero hWnd1 searches children of the desktop, and a zero result means no
-    ''' window matched.
-    ''' </summary>
-    ''' <summary>
-    ''' The return value tells whether the window was visible before the call. It does not report
-    ''' success, so zero is not an error.
-    ''' </summary>
-    ''' <summary>
-    ''' SendMessage waits until the target window has handled the message, so a window that stops
-    ''' responding also blocks this thread.
-    ''' </summary>
-
-    ''' <summary>
     ''' WithEvents lets Handles clauses attach to these fields. Assigning a new control moves those
     ''' handlers to it.
     ''' </summary>

@@ -48,18 +48,4 @@ Partial Class App1
     Friend WithEvents DisablePasswordReveal As System.Windows.Forms.CheckBox
     Friend WithEvents DisableWindowsFeedback As System.Windows.Forms.CheckBox
     Friend WithEvents DisableCortana As System.Windows.Forms.CheckBox
-
-    ''' <summary>
-    ''' SendMessage does not return until the receiving window has handled the message, and its
-    ''' result is whatever that window returns, so the meaning depends on msg.
-    ''' </summary>
-    ''' <summary>
-    ''' With Auto, strings marshal as Unicode on Windows NT. A zero parent searches top-level
-    ''' windows, a zero child-after starts from the first window, and Nothing for class or title
-    ''' matches any. Zero comes back when nothing matches.
-    ''' </summary>
-    ''' <summary>
-    ''' The result is nonzero only if the window was visible before the call; it does not report
-    ''' whether the call succeeded.
-    ''' </summary>
 End Class

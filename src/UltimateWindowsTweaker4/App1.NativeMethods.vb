@@ -2,9 +2,6 @@ Imports System.Runtime.InteropServices
 Partial Public Class App1
     Inherits System.Windows.Forms.Form
 
-
-#Region "Variables ...: Declarations/Imports..."
-
 #Region " PInvoke: Findwindow, ect..."
 
     ''' <summary>
@@ -30,9 +27,6 @@ Partial Public Class App1
     ''' </summary>
     Private Declare Auto Function ShowWindow Lib "user32" (ByVal hWnd As Integer,
       ByVal nCmdShow As Integer) As Integer
-
-#End Region
-
 
 #End Region
 

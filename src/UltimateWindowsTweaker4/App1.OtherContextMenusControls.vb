@@ -1,16 +1,5 @@
 Partial Public Class App1
     Inherits System.Windows.Forms.Form
-#Region "Custom code"
-    ''' <summary>
-    ''' Auto picks the Unicode or ANSI entry point at run time, and lpsz1 and lpsz2 are marshalled
-    ''' to match.
-    ''' </summary>
-    ''' <summary>
-    ''' Without Auto this binds the ANSI entry point, but it takes no strings, so lParam goes
-    ''' through as a raw pointer.
-    ''' </summary>
-
-#End Region
     Friend WithEvents DisableAppAccessCalender As CheckBox
     Friend WithEvents DisableAppAccessCamera As CheckBox
     Friend WithEvents DisableAppAccessMicrophone As CheckBox
@@ -19,12 +8,10 @@ Partial Public Class App1
     Friend WithEvents EnableSharePage As CheckBox
     Friend WithEvents LinkLabel9 As LinkLabel
     Friend WithEvents viewWEI As ButtonExtended.CommandLink
-#Region "3rd"
     Friend WithEvents DisableInkWorkspace As CheckBox
     Friend WithEvents EnableAutoComplete As CheckBox
     Friend WithEvents DisableTaskbarAndStartJumplists As CheckBox
     Friend WithEvents CheckByDefaultDoForAllCurrent As CheckBox
-#End Region
     Friend WithEvents GroupBox29 As GroupBox
     ''' <summary>
     ''' Radio buttons exclude each other only within the container they share, so moving one to

@@ -1,11 +1,6 @@
 Partial Class App1
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' No Auto or Ansi modifier, so strings marshal as Ansi and the call binds to SendMessageA. The
-    ''' result's meaning depends on Msg.
-    ''' </summary>
-
     Friend WithEvents label13 As System.Windows.Forms.Label
     Friend WithEvents topMarginBar As System.Windows.Forms.TrackBar
     Friend WithEvents label12 As System.Windows.Forms.Label
@@ -13,15 +8,6 @@ Partial Class App1
     Friend WithEvents label11 As System.Windows.Forms.Label
     Friend WithEvents minThumbnailBar As System.Windows.Forms.TrackBar
     Friend WithEvents maxThumbnailBar As System.Windows.Forms.TrackBar
-    ''' <summary>
-    ''' Auto binds to FindWindowExW on Windows NT. A zero hWnd1 searches top-level windows, and
-    ''' hWnd2 is the child to start searching after. Nothing for a class or title matches any. Zero
-    ''' is returned when nothing matches.
-    ''' </summary>
-    ''' <summary>
-    ''' The return value is the window's visibility before the call (nonzero if it was visible), not
-    ''' a success flag.
-    ''' </summary>
     Friend WithEvents openFileDialog1 As System.Windows.Forms.OpenFileDialog
     Friend WithEvents performanceTab As System.Windows.Forms.TabPage
     Friend WithEvents firstBar As System.Windows.Forms.TrackBar

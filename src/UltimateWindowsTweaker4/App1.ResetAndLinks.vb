@@ -4,12 +4,6 @@ Partial Public Class App1
     Inherits Form
 
     ''' <summary>
-    ''' Auto lets the runtime choose the ANSI or Unicode export to match the string parameters.
-    ''' </summary>
-
-
-
-    ''' <summary>
     ''' Switches to the Additional page and shows the action buttons and info bar. Every side link
     ''' gets a new font, with only SideAdditionalLink in bold. All fonts take their family and size
     ''' from SideSysInfoLink, so changing that link's font changes every link.

@@ -53,19 +53,4 @@ Partial Public Class App1
     Friend WithEvents LeftMarginTrackBar As System.Windows.Forms.TrackBar
     Friend WithEvents BottomMarginLabel As System.Windows.Forms.Label
     Friend WithEvents BottomMarginTrackBar As System.Windows.Forms.TrackBar
-
-    ''' <summary>
-    ''' p0 is the target window handle, p1 the message, p2 and p3 its two parameters. The return
-    ''' value depends on the message sent. ExactSpelling stops the runtime from trying A or W
-    ''' suffixes, so only an export named exactly SendMessage will bind.
-    ''' </summary>
-
-    ''' <summary>
-    ''' The result reports whether the window was visible before the call, so zero is not an error.
-    ''' </summary>
-    ''' <summary>
-    ''' Auto picks the ANSI or Unicode export by platform, so both strings are marshalled to match.
-    ''' A zero parent searches top-level windows. A zero hwndChildAfter starts at the first child.
-    ''' Nothing for a string matches any class or title. Zero means no window was found.
-    ''' </summary>
 End Class

@@ -6,15 +6,6 @@ Imports System.ComponentModel
 Partial Public Class App1
     Inherits Form
 
-#Region " Declarations "
-    'External Procedures
-    ''' <summary>
-    ''' With Declare Auto, the ANSI or Unicode entry point for the string parameters is chosen by
-    ''' platform.
-    ''' </summary>
-#End Region
-
-
 #Region "Customization"
 
     ''' <summary>

@@ -57,17 +57,4 @@ Partial Public Class App1
     Friend WithEvents thisPcGroupBox As GroupBox
     Friend WithEvents desktopThisPcCheck As CheckBox
     Friend WithEvents downloadsThisPc As CheckBox
-
-    ''' <summary>
-    ''' With no character-set modifier this binds the ANSI entry point. No parameter is a string, so
-    ''' that choice does not change marshaling.
-    ''' </summary>
-    ''' <summary>
-    ''' Auto marshals both strings as Unicode. Handles here are Integer while SendMessage takes
-    ''' IntPtr, so values passed between them need conversion. Returns zero when no window matches.
-    ''' </summary>
-    ''' <summary>
-    ''' The return value says whether the window was visible before the call, not whether the call
-    ''' succeeded.
-    ''' </summary>
 End Class

@@ -35,9 +35,9 @@ Partial Public Class App1
     Dim _statusText As String
     Dim _exportPath As String
     ''' <summary>
-    ''' This plain Dim field is a separate reference from the WithEvents _openFileDialog1 below.
+    ''' This plain Dim field is a separate reference from the WithEvents openFileDialog1.
     ''' Settings such as Filter or InitialDirectory made on one do not carry over to the other, and
-    ''' only _openFileDialog1 can be the target of a Handles clause.
+    ''' only openFileDialog1 can be the target of a Handles clause.
     ''' </summary>
     Dim _openFileDialog As System.Windows.Forms.OpenFileDialog
     ''' <summary>
@@ -80,19 +80,6 @@ Partial Public Class App1
     ''' when code sets Value.
     ''' </summary>
     Friend WithEvents _delayTimeTrackBar As System.Windows.Forms.TrackBar
-    ''' <summary>
-    ''' ComboBox.SelectedIndex is -1 when nothing is selected, and SelectedIndexChanged also fires
-    ''' when code sets the index. Unless DropDownStyle is DropDownList, Text can hold a typed value
-    ''' that is not in Items.
-    ''' </summary>
-    ''' <summary>
-    ''' LinkLabel raises LinkClicked but does not mark the link as visited by itself. LinkVisited
-    ''' changes the link's colour only when code sets it.
-    ''' </summary>
-    ''' <summary>
-    ''' One ToolTip instance supplies text for many controls through SetToolTip. The text is keyed
-    ''' by control, so setting it again for the same control replaces the earlier text.
-    ''' </summary>
     Friend WithEvents _disableUacCheck As System.Windows.Forms.CheckBox
     Friend WithEvents _disableChangingWallpaperCheck As System.Windows.Forms.CheckBox
     Friend WithEvents _disableShutdown As System.Windows.Forms.CheckBox
@@ -110,11 +97,6 @@ Partial Public Class App1
     Friend WithEvents _restrictAnonymousAccessCheck As System.Windows.Forms.CheckBox
     Friend WithEvents _hideComputerBrowserCheck As System.Windows.Forms.CheckBox
     Friend WithEvents _disableRecentSharesCheck As System.Windows.Forms.CheckBox
-    ''' <summary>
-    ''' NumericUpDown.Value is a Decimal, and setting it outside Minimum to Maximum throws
-    ''' ArgumentOutOfRangeException. Converting it with CInt rounds half to even, so 2.5 becomes 2
-    ''' and 3.5 becomes 4.
-    ''' </summary>
     Friend WithEvents _cursorBlinkTimeLabel As System.Windows.Forms.Label
     Friend WithEvents _cursorTimeLabel As System.Windows.Forms.Label
     Friend WithEvents _universalUiTab As System.Windows.Forms.TabPage
@@ -126,15 +108,6 @@ Partial Public Class App1
     Friend WithEvents _buttonThree As System.Windows.Forms.Button
     Friend WithEvents _turnOffUserCheck As System.Windows.Forms.CheckBox
     Friend WithEvents _turnOffAutoTerminationCheck As System.Windows.Forms.CheckBox
-    ''' <summary>
-    ''' A NotifyIcon stays in the notification area while Visible is True. If the process ends
-    ''' without hiding or disposing it, the icon can remain there until the pointer passes over it.
-    ''' </summary>
-    ''' <summary>
-    ''' System.Windows.Forms.Timer raises Tick on the UI thread through the message loop. A long
-    ''' Tick handler freezes the window, and ticks do not overlap unless the handler pumps messages.
-    ''' Its accuracy is about 55 ms, so Interval values below that do not fire any faster.
-    ''' </summary>
     Friend WithEvents _delPageFileCheck As System.Windows.Forms.CheckBox
     Friend WithEvents _aboutLink5 As System.Windows.Forms.LinkLabel
     Friend WithEvents _aboutLabel47 As System.Windows.Forms.Label
@@ -179,60 +152,21 @@ Partial Public Class App1
     Friend WithEvents _universalAppsTab As System.Windows.Forms.TabPage
     Friend WithEvents _sideUnnamedLink As System.Windows.Forms.LinkLabel
     Friend WithEvents _modNewsCheck As System.Windows.Forms.CheckBox
-    ''' <summary>
-    ''' BackgroundWorker runs DoWork on a thread-pool thread, where controls on this form must not
-    ''' be touched. ProgressChanged and RunWorkerCompleted are raised on the thread that called
-    ''' RunWorkerAsync when that thread has a Windows Forms synchronization context, so UI updates
-    ''' belong in those handlers. Calling RunWorkerAsync while IsBusy is True throws
-    ''' InvalidOperationException, so each worker runs one job at a time.
-    ''' </summary>
     Friend WithEvents _recoveryCommandLink As ButtonExtended.CommandLink
     Friend WithEvents _defenderGroupBox As System.Windows.Forms.GroupBox
     Friend WithEvents _dismCommandLink As ButtonExtended.CommandLink
     Friend WithEvents _addToContextGroupBox As System.Windows.Forms.GroupBox
     Friend WithEvents _fixCommandLink As ButtonExtended.CommandLink
     Friend WithEvents _alarmsClockComboBox As System.Windows.Forms.ComboBox
-    ''' <summary>
-    ''' The same threading rules apply here as to _backgroundWorker1 and _backgroundWorker2, and an
-    ''' exception thrown in DoWork arrives in RunWorkerCompleted as e.Error instead of propagating.
-    ''' </summary>
     Friend WithEvents _restartExplorerAfterCheck As System.Windows.Forms.CheckBox
     Friend WithEvents _sEaseOfAccessCheck As System.Windows.Forms.CheckBox
     Friend WithEvents _disableAppAccessCalendarCheck As System.Windows.Forms.CheckBox
     Friend WithEvents _aboutLink9 As System.Windows.Forms.LinkLabel
     Friend WithEvents _checkByDefaultDoForAllCheck As System.Windows.Forms.CheckBox
     Friend WithEvents _dragDropGroupBox As System.Windows.Forms.GroupBox
-    ''' <summary>
-    ''' A RadioButton with AutoCheck on clears its siblings in the same parent container, so at most
-    ''' one of the buttons sharing a parent is checked at a time. CheckedChanged fires for both the
-    ''' button turning off and the one turning on, so a handler should test Checked before acting.
-    ''' </summary>
     Friend WithEvents _castGroupBox As System.Windows.Forms.GroupBox
     Friend WithEvents _scanWithDefCheck As System.Windows.Forms.CheckBox
     Friend WithEvents _closeAllTabsCheck As System.Windows.Forms.CheckBox
     Friend WithEvents _hideDefenderIconCheck As System.Windows.Forms.CheckBox
 
-    ''' <summary>
-    ''' ExactSpelling makes the runtime look up the entry point by the name exactly as written, with
-    ''' no A or W suffix appended. CharSet.Ansi only governs how string arguments are marshaled, and
-    ''' this signature passes none. With SetLastError set, the Win32 error from a call can be read
-    ''' with Marshal.GetLastWin32Error, and it must be read before any other interop call overwrites
-    ''' it. The return value is whatever the target window's procedure returns for msg, so what it
-    ''' means depends on the message sent.
-    ''' </summary>
-    ''' <summary>
-    ''' Window handles go in and come out as Integer here, which is why FirstWindowHandle and
-    ''' SecondWindowHandle are declared Integer and not IntPtr. A hwndParent of 0 searches the
-    ''' top-level windows, and a hwndChildAfter of 0 starts at the first child. Passing a previous
-    ''' result as hwndChildAfter continues the search after that window, so repeated calls walk
-    ''' every match. The function returns 0 when no window matches. VBByRefStr passes each String by
-    ''' reference in the Visual Basic style, and CharSet.Auto selects the Unicode entry point on
-    ''' Windows NT-based systems.
-    ''' </summary>
-    ''' <summary>
-    ''' nCmdShow takes one of the SW_ show-state constants. The return value reports whether the
-    ''' window was visible before the call: nonzero if it was visible, 0 if it was hidden. It does
-    ''' not report success or failure, so a 0 result does not mean the call failed. hwnd is an
-    ''' Integer to match the handles FindWindowEx returns above.
-    ''' </summary>
 End Class
