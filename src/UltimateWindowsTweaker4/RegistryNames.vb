@@ -5981,9 +5981,6 @@ Friend NotInheritable Class RegistryNames
     Public Shared Function Xia() As String
         Return NameOf(Xia)
     End Function
-    Public Shared Function XJ() As String
-        Return NameOf(XJ)
-    End Function
     Public Shared Function Xja() As String
         Return NameOf(Xja)
     End Function

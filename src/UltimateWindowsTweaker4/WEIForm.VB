@@ -4,7 +4,7 @@ Imports System.Drawing.Drawing2D
 Public Class WEIForm
 
     Private Sub WEIForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        myFunction()
+        ShowLatestAssessment()
     End Sub
 
     Private Sub WEIForm_Paint(sender As Object, e As PaintEventArgs) Handles MyBase.Paint
@@ -14,7 +14,7 @@ Public Class WEIForm
         e.Graphics.FillRectangle(backBrush, Me.ClientRectangle)
     End Sub
 
-    Function myFunction()
+    Function ShowLatestAssessment()
         On Error Resume Next
 
         Dim mainPath As String = Environment.GetFolderPath(Environment.SpecialFolder.Windows) + RegistryNames.Xha()
@@ -28,11 +28,10 @@ Public Class WEIForm
             Return Nothing
         End If
 
-        Dim lastest As FileInfo = query.First()
-        Label6.Text = RegistryNames.Xia() + lastest.CreationTime.ToString()
+        Dim latest As FileInfo = query.First()
+        Label6.Text = RegistryNames.Xia() + latest.CreationTime.ToString()
 
-        Dim xmlFile As XDocument = XDocument.Load(lastest.FullName)
-        Dim query1 As XElement = xmlFile.Descendants(RegistryNames.XJ()).First()
+        Dim xmlFile As XDocument = XDocument.Load(latest.FullName)
 
         Dim ramSearchTerm As XElement = xmlFile.Descendants(RegistryNames.Xja()).First()
 
@@ -56,28 +55,28 @@ Public Class WEIForm
 
         Dim cpu As Double = CDbl(Processor.Text)
         Dim ram As Double = CDbl(Memory.Text)
-        Dim g2 As Double = CDbl(Graphics.Text)
-        Dim HDD As Double = CDbl(PrimaryHardDrive.Text)
-        Dim g1 As Double = CDbl(DesktopGraphics.Text)
+        Dim graphicsScore As Double = CDbl(Graphics.Text)
+        Dim hardDriveScore As Double = CDbl(PrimaryHardDrive.Text)
+        Dim desktopGraphicsScore As Double = CDbl(DesktopGraphics.Text)
 
         Dim nums As New List(Of Double)
         nums.Add(cpu)
         nums.Add(ram)
-        nums.Add(g2)
-        nums.Add(HDD)
-        nums.Add(g1)
+        nums.Add(graphicsScore)
+        nums.Add(hardDriveScore)
+        nums.Add(desktopGraphicsScore)
         nums.Sort()
 
         If nums.Item(0) = cpu Then
-            baseScore.Location = New Point(CInt(Processor.Location.X + CDbl(Processor.Size.Width.ToString) + 5), Processor.Location.Y)
+            baseScore.Location = New Point(Processor.Location.X + Processor.Size.Width + 5, Processor.Location.Y)
         ElseIf nums.Item(0) = ram Then
-            baseScore.Location = New Point(CInt(Memory.Location.X + CDbl(Memory.Size.Width.ToString) + 5), Memory.Location.Y)
-        ElseIf nums.Item(0) = g2 Then
-            baseScore.Location = New Point(CInt(Graphics.Location.X + CDbl(Graphics.Size.Width.ToString) + 5), Graphics.Location.Y)
-        ElseIf nums.Item(0) = HDD Then
-            baseScore.Location = New Point(CInt(PrimaryHardDrive.Location.X + CDbl(PrimaryHardDrive.Size.Width.ToString) + 5), PrimaryHardDrive.Location.Y)
-        ElseIf nums.Item(0) = g1 Then
-            baseScore.Location = New Point(CInt(DesktopGraphics.Location.X + CDbl(DesktopGraphics.Size.Width.ToString) + 5), DesktopGraphics.Location.Y)
+            baseScore.Location = New Point(Memory.Location.X + Memory.Size.Width + 5, Memory.Location.Y)
+        ElseIf nums.Item(0) = graphicsScore Then
+            baseScore.Location = New Point(Graphics.Location.X + Graphics.Size.Width + 5, Graphics.Location.Y)
+        ElseIf nums.Item(0) = hardDriveScore Then
+            baseScore.Location = New Point(PrimaryHardDrive.Location.X + PrimaryHardDrive.Size.Width + 5, PrimaryHardDrive.Location.Y)
+        ElseIf nums.Item(0) = desktopGraphicsScore Then
+            baseScore.Location = New Point(DesktopGraphics.Location.X + DesktopGraphics.Size.Width + 5, DesktopGraphics.Location.Y)
         End If
         baseScore.Text = RegistryNames.XM()
 
@@ -89,7 +88,7 @@ Public Class WEIForm
 
         If powerStatus = PowerLineStatus.Online Then
             Shell(RegistryNames.HO(), vbNormalFocus, True, -1)
-            myFunction()
+            ShowLatestAssessment()
         Else
             MsgBox(RegistryNames.Hoa(), MsgBoxStyle.Exclamation, RegistryNames.HP())
         End If
