@@ -1,10 +1,10 @@
 Imports System.ComponentModel
 Public Class Search
     <System.Runtime.InteropServices.DllImport("user32.dll", CharSet:=System.Runtime.InteropServices.CharSet.Auto)> _
-    Private Shared Function SendMessage(ByVal p0 As IntPtr, _
-                                         ByVal p1 As Integer, _
-                                         ByVal p2 As Integer, _
-                                         <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.LPWStr)> ByVal p3 As String) As Int32
+    Private Shared Function SendMessage(ByVal hWnd As IntPtr, _
+                                         ByVal msg As Integer, _
+                                         ByVal wParam As Integer, _
+                                         <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.LPWStr)> ByVal lParam As String) As Int32
 
     End Function
     ''' <summary>
@@ -154,23 +154,23 @@ Public Class Search
         Select Case tab
             Case Tweaks.SYSTEM
                 frmMain.sidesysinfo_LinkClicked()
-            Case Tweaks.SYSTEMAPPEARP
+            Case Tweaks.FILEEXPLORER
                 frmMain.sidecustomiza_LinkClicked()
                 frmMain.sectionTab.SelectTab(2)
 
-            Case Tweaks.LOGANDLOG
+            Case Tweaks.TASKBAR
                 frmMain.sidecustomiza_LinkClicked()
                 frmMain.sectionTab.SelectTab(1)
 
-            Case Tweaks.SYSTEMAPPEAR
+            Case Tweaks.WINDOWS10
                 frmMain.sidecustomiza_LinkClicked()
                 frmMain.sectionTab.SelectTab(0)
 
-            Case Tweaks.DESKTOP
+            Case Tweaks.THISPC
                 frmMain.sidecustomiza_LinkClicked()
                 frmMain.sectionTab.SelectTab(4)
 
-            Case Tweaks.FONTSCLEAR
+            Case Tweaks.UNIVERSALUI
                 frmMain.sidecustomiza_LinkClicked()
                 frmMain.sectionTab.SelectTab(3)
 
@@ -178,7 +178,7 @@ Public Class Search
                 frmMain.sideuser_LinkClicked()
                 frmMain.sectionTab.SelectTab(0)
 
-            Case Tweaks.PERFORMANCEH
+            Case Tweaks.PERFORMANCE
                 frmMain.sideperformance_LinkClicked()
                 frmMain.sectionTab.SelectTab(0)
 
@@ -186,27 +186,27 @@ Public Class Search
                 frmMain.sidesecurity_LinkClicked()
                 frmMain.sectionTab.SelectTab(0)
 
-            Case Tweaks.IE
+            Case Tweaks.PRIVACY
                 frmMain.sidesecurity_LinkClicked()
                 frmMain.sectionTab.SelectTab(1)
 
-            Case Tweaks.EXPLORER
+            Case Tweaks.INTERNETEXPLORER
                 frmMain.LinkLabel6_LinkClicked()
                 frmMain.sectionTab.SelectTab(0)
 
-            Case Tweaks.GENERAL
+            Case Tweaks.UNIVERSALAPPS
                 frmMain.sideunnamed_LinkClicked()
                 frmMain.sectionTab.SelectTab(0)
 
-            Case Tweaks.UPDATES
+            Case Tweaks.DESKTOPCONTEXTMENU2
                 frmMain.sideunnamed_LinkClicked()
                 frmMain.sectionTab.SelectTab(1)
 
-            Case Tweaks.BACKUP
+            Case Tweaks.DESKTOPCONTEXTMENU
                 frmMain.sideunnamed_LinkClicked()
                 frmMain.sectionTab.SelectTab(2)
 
-            Case Tweaks.ABOUTHELP
+            Case Tweaks.OTHERCONTEXTMENUS
                 frmMain.sideunnamed_LinkClicked()
                 frmMain.sectionTab.SelectTab(3)
 
@@ -229,11 +229,11 @@ Public Class Search
         Select Case x
             Case Tweaks.SYSTEM
                 Section = x
-            Case Tweaks.LOGANDLOG, Tweaks.SYSTEMAPPEARP, Tweaks.SYSTEMAPPEAR, Tweaks.DESKTOP, Tweaks.FONTSCLEAR
+            Case Tweaks.TASKBAR, Tweaks.FILEEXPLORER, Tweaks.WINDOWS10, Tweaks.THISPC, Tweaks.UNIVERSALUI
                 Section = Appearance + x
-            Case Tweaks.SECURITY, Tweaks.IE
+            Case Tweaks.SECURITY, Tweaks.PRIVACY
                 Section = Advanced + x
-            Case Tweaks.GENERAL, Tweaks.UPDATES, Tweaks.BACKUP, Tweaks.ABOUTHELP
+            Case Tweaks.UNIVERSALAPPS, Tweaks.DESKTOPCONTEXTMENU2, Tweaks.DESKTOPCONTEXTMENU, Tweaks.OTHERCONTEXTMENUS
                 Section = Others + x
             Case Else
                 Section = x
@@ -249,23 +249,23 @@ Public Class Search
         Select Case frmMain.sectionTab.SelectedTab.Text
             Case Tweaks.SYSTEM
                 frmMain.sidesysinfo_LinkClicked()
-            Case Tweaks.SYSTEMAPPEARP
+            Case Tweaks.FILEEXPLORER
                 frmMain.sidecustomiza_LinkClicked()
                 frmMain.sectionTab.SelectTab(2)
 
-            Case Tweaks.LOGANDLOG
+            Case Tweaks.TASKBAR
                 frmMain.sidecustomiza_LinkClicked()
                 frmMain.sectionTab.SelectTab(1)
 
-            Case Tweaks.SYSTEMAPPEAR
+            Case Tweaks.WINDOWS10
                 frmMain.sidecustomiza_LinkClicked()
                 frmMain.sectionTab.SelectTab(0)
 
-            Case Tweaks.DESKTOP
+            Case Tweaks.THISPC
                 frmMain.sidecustomiza_LinkClicked()
                 frmMain.sectionTab.SelectTab(4)
 
-            Case Tweaks.FONTSCLEAR
+            Case Tweaks.UNIVERSALUI
                 frmMain.sidecustomiza_LinkClicked()
                 frmMain.sectionTab.SelectTab(3)
 
@@ -273,7 +273,7 @@ Public Class Search
                 frmMain.sideuser_LinkClicked()
                 frmMain.sectionTab.SelectTab(0)
 
-            Case Tweaks.PERFORMANCEH
+            Case Tweaks.PERFORMANCE
                 frmMain.sideperformance_LinkClicked()
                 frmMain.sectionTab.SelectTab(0)
 
@@ -281,24 +281,24 @@ Public Class Search
                 frmMain.sidesecurity_LinkClicked()
                 frmMain.sectionTab.SelectTab(0)
 
-            Case Tweaks.IE
+            Case Tweaks.PRIVACY
                 frmMain.sidesecurity_LinkClicked()
                 frmMain.sectionTab.SelectTab(1)
 
-            Case Tweaks.EXPLORER
+            Case Tweaks.INTERNETEXPLORER
                 frmMain.LinkLabel6_LinkClicked()
                 frmMain.sectionTab.SelectTab(0)
 
-            Case Tweaks.GENERAL
+            Case Tweaks.UNIVERSALAPPS
                 frmMain.sideunnamed_LinkClicked()
                 frmMain.sectionTab.SelectTab(0)
-            Case Tweaks.UPDATES
+            Case Tweaks.DESKTOPCONTEXTMENU2
                 frmMain.sideunnamed_LinkClicked()
                 frmMain.sectionTab.SelectTab(1)
-            Case Tweaks.BACKUP
+            Case Tweaks.DESKTOPCONTEXTMENU
                 frmMain.sideunnamed_LinkClicked()
                 frmMain.sectionTab.SelectTab(2)
-            Case Tweaks.ABOUTHELP
+            Case Tweaks.OTHERCONTEXTMENUS
                 frmMain.sideunnamed_LinkClicked()
                 frmMain.sectionTab.SelectTab(3)
             Case Else
@@ -310,7 +310,7 @@ Public Class Search
 
     End Sub
 
-    Private Sub searchText_TextChanged_1(sender As Object, e As EventArgs) Handles searchText.TextChanged
+    Private Sub searchText_TextChanged(sender As Object, e As EventArgs) Handles searchText.TextChanged
         If searchText.Text = vbNullString Then
             Button9.Enabled = False
         Else
