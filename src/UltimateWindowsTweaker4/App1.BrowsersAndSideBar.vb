@@ -294,7 +294,7 @@ Partial Public Class App1
     ''' No error trap here, so an exception from ShowWindow reaches the event caller. Checked passes
     ''' 0 and unchecked passes 1.
     ''' </summary>
-    Private Sub ToggleFirstWindow(fa As Object, fb As EventArgs)
+    Private Sub ToggleTaskbarWindow(fa As Object, fb As EventArgs)
         If TaskbarCheckBox.Checked = True Then
             ShowWindow(FirstWindowHandle, 0)
         Else
@@ -302,7 +302,7 @@ Partial Public Class App1
         End If
     End Sub
 
-    Private Sub ToggleSecondWindow(fa As Object, fb As EventArgs)
+    Private Sub ToggleTaskbarButtonsWindow(fa As Object, fb As EventArgs)
         If TaskbarButtons.Checked = True Then
             ShowWindow(SecondWindowHandle, 0)
         Else
@@ -314,7 +314,7 @@ Partial Public Class App1
     ''' CInt throws on non-numeric text, and a TrackBar rejects a Value outside its Minimum to
     ''' Maximum range. Either exception stops the reset partway.
     ''' </summary>
-    Private Sub SyncControlsFromSettings(fa As Object, fb As EventArgs)
+    Private Sub ResetThumbnailSlidersToDefaults(fa As Object, fb As EventArgs)
         ' The minimum and maximum thumbnail sliders share the Eq default, and all four margin
         ' sliders share ES.
         GetMinThumbnailBar().Value = CInt(RegistryNames.Eq)
@@ -340,42 +340,42 @@ Partial Public Class App1
     End Sub
 
     'Real Time Events
-    Private Sub ShowFirstSliderValue(fa As Object, e As EventArgs)
+    Private Sub ShowMinThumbnailBarValue(fa As Object, e As EventArgs)
         GetSlide1().Text = CStr(GetMinThumbnailBar().Value)
     End Sub
-    Private Sub ShowSecondSliderValue(fa As Object, e As EventArgs)
+    Private Sub ShowTopMarginBarValue(fa As Object, e As EventArgs)
         GetSlide2().Text = CStr(GetTopMarginBar().Value)
     End Sub
-    Private Sub ShowThirdSliderValue(fa As Object, e As EventArgs)
+    Private Sub ShowBottomMarginBarValue(fa As Object, e As EventArgs)
         GetSlide3().Text = CStr(BottomMarginTrackBar.Value)
     End Sub
-    Private Sub ShowFourthSliderValue(fa As Object, e As EventArgs)
+    Private Sub ShowLeftMarginBarValue(fa As Object, e As EventArgs)
         ' Assigns an Integer to Text through implicit conversion, which compiles only with Option
         ' Strict Off. The handlers above use CStr explicitly.
         GetSlide4().Text = LeftMarginTrackBar.Value
     End Sub
-    Private Sub ShowFifthSliderValue(fa As Object, e As EventArgs)
+    Private Sub ShowRightMarginBarValue(fa As Object, e As EventArgs)
         GetSlide5().Text = RightMarginTrackBar.Value
     End Sub
-    Private Sub ShowSixthSliderValue(fa As Object, e As EventArgs)
+    Private Sub ShowMaxThumbnailBarValue(fa As Object, e As EventArgs)
         ' Slide11, not a sixth Slide label, shows the maximum thumbnail slider, matching the
-        ' pairing in SyncControlsFromSettings.
+        ' pairing in ResetThumbnailSlidersToDefaults.
         GetSlide11().Text = GetMaxThumbnailBar().Value
     End Sub
-    Private Sub ShowSeventhSliderValue(fa As Object, e As EventArgs)
+    Private Sub ShowThumbnailDelayBarValue(fa As Object, e As EventArgs)
         GetVal().Text = DelayTrackBar.Value
     End Sub
 
 
-    Private Sub SetFirstNumericFromSlider(fa As Object, e As EventArgs)
+    Private Sub SetKillAppsTimeoutNumericFromSlider(fa As Object, e As EventArgs)
         ' Copies the slider position into the paired control, which then applies its own limits to
         ' the value.
         GetFirst().Value = GetFirstBar().Value
     End Sub
-    Private Sub SetSecondNumericFromSlider(fa As Object, e As EventArgs)
+    Private Sub SetEndServicesTimeoutNumericFromSlider(fa As Object, e As EventArgs)
         GetSecond().Value = GetSecondBar().Value
     End Sub
-    Private Sub SetThirdNumericFromSlider(fa As Object, e As EventArgs)
+    Private Sub SetHungAppTimeoutNumericFromSlider(fa As Object, e As EventArgs)
         GetThird().Value = GetThirdBar().Value
     End Sub
 

@@ -247,7 +247,7 @@ Partial Public Class App1
         Shell(RegistryNames.HiddenCommandLine, AppWinStyle.Hide)
     End Sub
 
-    Private Sub SyncEfEnabled_Click(sender As Object, e As EventArgs)
+    Private Sub SyncEdgeEnabled_Click(sender As Object, e As EventArgs)
         ' Each option checkbox is usable only while its matching Mod checkbox is checked. The same
         ' rule holds for the three handlers below.
         If Not ModEdge.Checked Then
@@ -265,7 +265,7 @@ Partial Public Class App1
         End If
     End Sub
 
-    Private Sub SyncEeEnabled_Click(sender As Object, e As EventArgs)
+    Private Sub SyncSettingsEnabled_Click(sender As Object, e As EventArgs)
         If Not ModSettings.Checked Then
             CbSettings.Enabled = False
         Else
@@ -316,10 +316,10 @@ Partial Public Class App1
     Private Sub RunIfPluggedIn_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs)
         ' Runs only on AC power. Offline and Unknown status both fall through to the message.
         If SystemInformation.PowerStatus.PowerLineStatus = PowerLineStatus.Online Then
-            ' Wait True blocks the UI thread until the command exits, so LoadXmlTitles runs only
+            ' Wait True blocks the UI thread until the command exits, so LoadWeiBaseScore runs only
             ' after it has finished.
             Shell(RegistryNames.PluggedInCommandLine, AppWinStyle.NormalFocus, True)
-            LoadXmlTitles()
+            LoadWeiBaseScore()
         Else
             MsgBox(RegistryNames.NotPluggedInMessage, MsgBoxStyle.Exclamation, RegistryNames.NotPluggedInTitle)
         End If

@@ -304,7 +304,7 @@ Partial Public Class App1
     ''' other OnOptionToggled handlers follow the same pattern, each for its own checkbox and combo
     ''' pair.
     ''' </summary>
-    Private Sub OnOptionToggled1(sender As Object, e As EventArgs)
+    Private Sub UpdateCalculatorComboEnabled(sender As Object, e As EventArgs)
         If CalculatorCheck.Checked = True Then
             CalculatorCombo.Enabled = True
         Else
@@ -312,7 +312,7 @@ Partial Public Class App1
         End If
     End Sub
 
-    Private Sub OnOptionToggled2(sender As Object, e As EventArgs)
+    Private Sub UpdateCmdComboEnabled(sender As Object, e As EventArgs)
         If CmdCheck.Checked = True Then
             CmdCombo.Enabled = True
         Else
@@ -320,7 +320,7 @@ Partial Public Class App1
         End If
     End Sub
 
-    Private Sub OnOptionToggled3(sender As Object, e As EventArgs)
+    Private Sub UpdateIeContextComboEnabled(sender As Object, e As EventArgs)
         If IeContextCheck.Checked = True Then
             IeCombo.Enabled = True
         Else
@@ -328,7 +328,7 @@ Partial Public Class App1
         End If
     End Sub
 
-    Private Sub OnOptionToggled4(sender As Object, e As EventArgs)
+    Private Sub UpdateMagnifierComboEnabled(sender As Object, e As EventArgs)
         If MagnifierCheck.Checked = True Then
             MagnifierCombo.Enabled = True
         Else
@@ -336,7 +336,7 @@ Partial Public Class App1
         End If
     End Sub
 
-    Private Sub OnOptionToggled5(sender As Object, e As EventArgs)
+    Private Sub UpdateNarratorComboEnabled(sender As Object, e As EventArgs)
         If NarratorCheck.Checked = True Then
             NarratorCombo.Enabled = True
         Else
@@ -344,7 +344,7 @@ Partial Public Class App1
         End If
     End Sub
 
-    Private Sub OnOptionToggled6(sender As Object, e As EventArgs)
+    Private Sub UpdateNotepadComboEnabled(sender As Object, e As EventArgs)
         If NotepadCheck.Checked = True Then
             NotepadCombo.Enabled = True
         Else
@@ -352,7 +352,7 @@ Partial Public Class App1
         End If
     End Sub
 
-    Private Sub OnOptionToggled7(sender As Object, e As EventArgs)
+    Private Sub UpdateOnScreenKeyboardComboEnabled(sender As Object, e As EventArgs)
         If OnScreenCheck.Checked = True Then
             OnScreenCombo.Enabled = True
         Else
@@ -360,7 +360,7 @@ Partial Public Class App1
         End If
     End Sub
 
-    Private Sub OnOptionToggled8(sender As Object, e As EventArgs)
+    Private Sub UpdatePaintComboEnabled(sender As Object, e As EventArgs)
         If PaintCheck.Checked = True Then
             PaintCombo.Enabled = True
         Else
@@ -368,7 +368,7 @@ Partial Public Class App1
         End If
     End Sub
 
-    Private Sub OnOptionToggled9(sender As Object, e As EventArgs)
+    Private Sub UpdatePowerShellComboEnabled(sender As Object, e As EventArgs)
         If PowerShellCheck.Checked = True Then
             PowerShellCombo.Enabled = True
         Else
@@ -376,7 +376,7 @@ Partial Public Class App1
         End If
     End Sub
 
-    Private Sub OnOptionToggled10(sender As Object, e As EventArgs)
+    Private Sub UpdateRegeditComboEnabled(sender As Object, e As EventArgs)
         If RegeditCheck.Checked = True Then
             RegeditCombo.Enabled = True
         Else
@@ -384,7 +384,7 @@ Partial Public Class App1
         End If
     End Sub
 
-    Private Sub OnOptionToggled11(sender As Object, e As EventArgs)
+    Private Sub UpdateRemoteDesktopComboEnabled(sender As Object, e As EventArgs)
         If RemoteDesktopCheck.Checked = True Then
             RemoteCombo.Enabled = True
         Else
@@ -392,7 +392,7 @@ Partial Public Class App1
         End If
     End Sub
 
-    Private Sub OnOptionToggled12(sender As Object, e As EventArgs)
+    Private Sub UpdateResmonComboEnabled(sender As Object, e As EventArgs)
         If ResmonCheckBox.Checked = True Then
             ResmonComboBox.Enabled = True
         Else
@@ -400,7 +400,7 @@ Partial Public Class App1
         End If
     End Sub
 
-    Private Sub OnOptionToggled13(sender As Object, e As EventArgs)
+    Private Sub UpdateSnippingComboEnabled(sender As Object, e As EventArgs)
         If SnippingCheckBox.Checked = True Then
             SnippingComboBox.Enabled = True
         Else
@@ -408,7 +408,7 @@ Partial Public Class App1
         End If
     End Sub
 
-    Private Sub OnOptionToggled14(sender As Object, e As EventArgs)
+    Private Sub UpdateTaskmgrComboEnabled(sender As Object, e As EventArgs)
         If TaskmgrCheckBox.Checked = True Then
             TaskmgrComboBox.Enabled = True
         Else
@@ -416,7 +416,7 @@ Partial Public Class App1
         End If
     End Sub
 
-    Private Sub OnOptionToggled15(sender As Object, e As EventArgs)
+    Private Sub UpdateSystemRestoreComboEnabled(sender As Object, e As EventArgs)
         If SystemRestoreCheckBox.Checked = True Then
             SystemRestoreComboBox.Enabled = True
         Else
@@ -424,7 +424,7 @@ Partial Public Class App1
         End If
     End Sub
 
-    Private Sub OnOptionToggled16(sender As Object, e As EventArgs)
+    Private Sub UpdateWmpComboEnabled(sender As Object, e As EventArgs)
         If WmpCheckBox.Checked = True Then
             WmpComboBox.Enabled = True
         Else

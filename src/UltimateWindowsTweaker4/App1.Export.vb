@@ -31,21 +31,21 @@ Partial Public Class App1
             ' The sections write their lines in exactly this order, so reordering these calls
             ' reorders the file. Any exception from a write stops the export here and leaves a
             ' partly written file. In that case the completion message below is not shown.
-            ExportSystemSection()
+            ExportTaskbar()
             ExportExplorerSection()
-            ExportPerformanceSection()
+            ExportUniversalUI()
             ExportWindows10()
-            ExportPrivacySection()
-            ExportUpdateSection()
-            ExportServicesSection()
-            ExportStartupSection()
-            ExportTaskbarSection()
-            ExportMenuSection()
-            ExportComboSection()
-            ExportSettings()
-            ExportSecondarySettings()
-            ExportNetworkSection()
-            ExportTertiarySettings()
+            ExportThisPc()
+            ExportUserAccounts()
+            ExportPerformance()
+            ExportSecurity()
+            ExportPrivacy()
+            ExportInternetExplorer()
+            ExportUniversalApps()
+            ExportDesktopContextMenu()
+            ExportDesktopContextMenu2()
+            ExportOtherContextMenus()
+            ExportAdditional()
             ' Reached only when every section has finished without throwing. The full path is
             ' appended to the message so the user can find the timestamped file.
             MsgBox(RegistryNames.ExportCompletedMessage() + ofd, MsgBoxStyle.Information)
@@ -68,13 +68,13 @@ Partial Public Class App1
             FileIO.FileSystem.WriteAllText(_exportPath, FileIO.FileSystem.ReadAllText(_exportPath) + Environment.NewLine + nopara, False)
         End If
     End Sub
-    Private Sub ExportNetworkSection()
+    Private Sub ExportOtherContextMenus()
         ExportFun(RegistryNames.Remove3DBuilderOn(), RegistryNames.Remove3DBuilderOff(), Remove3DBuilder)
         ExportFun(RegistryNames.ScanWithWindowsDefOn(), RegistryNames.ScanWithWindowsDefOff(), ScanWithWindowsDef)
         ExportFun(RegistryNames.Edit3DPaintOn(), RegistryNames.Edit3DPaintOff(), Edit3DPaint)
         ExportFun(RegistryNames.CastToDeviceOn(), RegistryNames.CastToDeviceOff(), CastToDevice)
     End Sub
-    Private Sub ExportSystemSection()
+    Private Sub ExportTaskbar()
         ' Unlike every other entry, no Environment.NewLine is prepended here. This value therefore
         ' follows the header text directly on the same line unless the header itself ends with a
         ' line break.
@@ -141,7 +141,7 @@ Partial Public Class App1
         ' Same rule as SecondComboBox: an empty selection in ThirdComboBox writes an empty value.
         FileIO.FileSystem.WriteAllText(_exportPath, FileIO.FileSystem.ReadAllText(_exportPath) + Environment.NewLine + RegistryNames.ThirdComboBoxKey() + ThirdComboBox.SelectedItem?.ToString, False)
     End Sub
-    Private Sub ExportPerformanceSection()
+    Private Sub ExportUniversalUI()
         ExportFun(RegistryNames.DisableLockScreenOn(), RegistryNames.DisableLockScreenOff(), DisableLockScreen)
         ExportFun(RegistryNames.DisableChangingLockScreenImageOn(), RegistryNames.DisableChangingLockScreenImageOff(), DisableChangingLockScreenImage)
         ExportFun(RegistryNames.EnableUserSwitchingOn(), RegistryNames.EnableUserSwitchingOff(), EnableUserSwitching)
@@ -185,7 +185,7 @@ Partial Public Class App1
         FileIO.FileSystem.WriteAllText(_exportPath, FileIO.FileSystem.ReadAllText(_exportPath) + Environment.NewLine + RegistryNames.TabPreShowDelayKey() + CType(TabPreShowDelay.Value, String), False)
         FileIO.FileSystem.WriteAllText(_exportPath, FileIO.FileSystem.ReadAllText(_exportPath) + Environment.NewLine + RegistryNames.TabPreHideDelayKey() + CType(TabPreHideDelay.Value, String), False)
     End Sub
-    Private Sub ExportPrivacySection()
+    Private Sub ExportThisPc()
         ExportFun(RegistryNames.SystemThisPcCheckBoxOn(), RegistryNames.SystemThisPcCheckBoxOff(), SystemThisPcCheckBox)
         ExportFun(RegistryNames.ActionCenterThisPcCheckBoxOn(), RegistryNames.ActionCenterThisPcCheckBoxOff(), ActionCenterThisPcCheckBox)
         ExportFun(RegistryNames.PowerOptionsCheckBoxOn(), RegistryNames.PowerOptionsCheckBoxOff(), PowerOptionsCheckBox)
@@ -207,7 +207,7 @@ Partial Public Class App1
         ExportFun(RegistryNames.PicturesThisPcOn(), RegistryNames.PicturesThisPcOff(), PicturesThisPc)
         ExportFun(RegistryNames.VideosThisPcOn(), RegistryNames.VideosThisPcOff(), VideosThisPc)
     End Sub
-    Private Sub ExportUpdateSection()
+    Private Sub ExportUserAccounts()
         ExportFun(RegistryNames.FirstOptionCheckBoxOn(), RegistryNames.FirstOptionCheckBoxOff(), FirstOptionCheckBox)
         ExportFun(RegistryNames.SecondaryOptionCheckBoxOn(), RegistryNames.SecondaryOptionCheckBoxOff(), SecondaryOptionCheckBox)
         ExportFun(RegistryNames.PrimaryOptionCheckBoxOn(), RegistryNames.PrimaryOptionCheckBoxOff(), PrimaryOptionCheckBox)
@@ -227,7 +227,7 @@ Partial Public Class App1
         ' ComboBox1 uses ToString, and an empty selection writes an empty value here as well.
         FileIO.FileSystem.WriteAllText(_exportPath, FileIO.FileSystem.ReadAllText(_exportPath) + Environment.NewLine + RegistryNames.ComboBox1Key() + ComboBox1.SelectedItem?.ToString, False)
     End Sub
-    Private Sub ExportServicesSection()
+    Private Sub ExportPerformance()
         ExportFun(RegistryNames.AutoEndNonResponCheckOn(), RegistryNames.AutoEndNonResponCheckOff(), AutoEndNonResponCheck)
         ExportFun(RegistryNames.DisableWinTimeOn(), RegistryNames.DisableWinTimeOff(), DisableWinTime)
         ExportFun(RegistryNames.RestartShellAutoCheckOn(), RegistryNames.RestartShellAutoCheckOff(), RestartShellAutoCheck)
@@ -247,7 +247,7 @@ Partial Public Class App1
         FileIO.FileSystem.WriteAllText(_exportPath, FileIO.FileSystem.ReadAllText(_exportPath) + Environment.NewLine + RegistryNames.SecondBarKey() + CType(SecondBar.Value, String), False)
         FileIO.FileSystem.WriteAllText(_exportPath, FileIO.FileSystem.ReadAllText(_exportPath) + Environment.NewLine + RegistryNames.ThirdBarKey() + CType(ThirdBar.Value, String), False)
     End Sub
-    Private Sub ExportStartupSection()
+    Private Sub ExportSecurity()
         ExportFun(RegistryNames.DisableRegistryEditingOn(), RegistryNames.DisableRegistryEditingOff(), DisableRegistryEditing)
         ExportFun(RegistryNames.DisableUserAccountControlOn(), RegistryNames.DisableUserAccountControlOff(), DisableUserAccountControl)
         ExportFun(RegistryNames.DisableControlPanelOn(), RegistryNames.DisableControlPanelOff(), DisableControlPanel)
@@ -274,7 +274,7 @@ Partial Public Class App1
         ExportFun(RegistryNames.DisableOneDriveOn(), RegistryNames.DisableOneDriveOff(), DisableOneDrive)
         ExportFun(RegistryNames.DisableWinUpdateOn(), RegistryNames.DisableWinUpdateOff(), DisableWinUpdate)
     End Sub
-    Private Sub ExportTaskbarSection()
+    Private Sub ExportPrivacy()
         ExportFun(RegistryNames.DisableAppTelemetryOn(), RegistryNames.DisableAppTelemetryOff(), DisableAppTelemetry)
         ExportFun(RegistryNames.DisableWinUpdateSharingOn(), RegistryNames.DisableWinUpdateSharingOff(), DisableWinUpdateSharing)
         ExportFun(RegistryNames.DisableBiometricsOn(), RegistryNames.DisableBiometricsOff(), DisableBiometrics)
@@ -296,7 +296,7 @@ Partial Public Class App1
         ExportFun(RegistryNames.DisableAppAccessMessagesOn(), RegistryNames.DisableAppAccessMessagesOff(), DisableAppAccessMessages)
         ExportFun(RegistryNames.DisableAppAccessUserAccountOn(), RegistryNames.DisableAppAccessUserAccountOff(), DisableAppAccessUserAccount)
     End Sub
-    Private Sub ExportMenuSection()
+    Private Sub ExportInternetExplorer()
         ExportFun(RegistryNames.EnableMenuBarOn(), RegistryNames.EnableMenuBarOff(), EnableMenuBar)
         ExportFun(RegistryNames.EnableSuggestedSitesOn(), RegistryNames.EnableSuggestedSitesOff(), EnableSuggestedSites)
         ExportFun(RegistryNames.EnableCaretOn(), RegistryNames.EnableCaretOff(), EnableCaret)
@@ -325,7 +325,7 @@ Partial Public Class App1
         ' The home page text is written as entered, with nothing between it and its key.
         FileIO.FileSystem.WriteAllText(_exportPath, FileIO.FileSystem.ReadAllText(_exportPath) + Environment.NewLine + RegistryNames.HomePageTextBoxKey() + HomePageTextBox.Text, False)
     End Sub
-    Private Sub ExportComboSection()
+    Private Sub ExportUniversalApps()
         ExportFun(RegistryNames.ModNewsCheckBoxOn(), RegistryNames.ModNewsCheckBoxOff(), ModNewsCheckBox)
         ExportFun(RegistryNames.GamesCheckBoxOn(), RegistryNames.GamesCheckBoxOff(), GamesCheckBox)
         ExportFun(RegistryNames.TravelCheckBoxOn(), RegistryNames.TravelCheckBoxOff(), TravelCheckBox)

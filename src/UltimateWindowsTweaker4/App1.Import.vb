@@ -3,10 +3,10 @@ Partial Public Class App1
     Inherits Form
     ''' <summary>
     ''' Writes the app context-menu options: the checkboxes through ExportFun first, then one line
-    ''' per dropdown. The dropdown keys here must match, as text, the keys ImportComboBoxes searches
+    ''' per dropdown. The dropdown keys here must match, as text, the keys ImportDesktopContextMenu searches
     ''' for, or the value is saved but not restored.
     ''' </summary>
-    Private Sub ExportSettings()
+    Private Sub ExportDesktopContextMenu()
 
         ExportFun(RegistryNames.GodModeKey(), RegistryNames.GodModeValue(), GetGodModeCheckBox())
         ExportFun(RegistryNames.CalculatorKey(), RegistryNames.CalculatorValue(), CalculatorCheck)
@@ -76,10 +76,10 @@ Partial Public Class App1
         My.Computer.FileSystem.WriteAllText(_exportPath, My.Computer.FileSystem.ReadAllText(_exportPath) & Environment.NewLine & key & RegistryNames.Separator() & target.SelectedItem, False)
     End Sub
     ''' <summary>
-    ''' Counterpart of ImportEighteenCheckBoxes. Each key written here must also appear there with
+    ''' Counterpart of ImportDesktopContextMenu2. Each key written here must also appear there with
     ''' the same checkbox, or the option is saved but never loaded.
     ''' </summary>
-    Private Sub ExportSecondarySettings()
+    Private Sub ExportDesktopContextMenu2()
 
         ExportFun(RegistryNames.WdOpenKey(), RegistryNames.WdOpenValue(), WdOpen)
         ExportFun(RegistryNames.WdQuickScanKey(), RegistryNames.WdQuickScanValue(), WdQuickScan)
@@ -102,10 +102,10 @@ Partial Public Class App1
 
     End Sub
     ''' <summary>
-    ''' Counterpart of ImportThirteenCheckBoxes. Keep the two lists in step, key for key and
+    ''' Counterpart of ImportAdditional. Keep the two lists in step, key for key and
     ''' checkbox for checkbox.
     ''' </summary>
-    Private Sub ExportTertiarySettings()
+    Private Sub ExportAdditional()
 
         ExportFun(RegistryNames.UseAutoPlayForAllKey(), RegistryNames.UseAutoPlayForAllValue(), GetUseAutoPlayForAll())
         ExportFun(RegistryNames.UseSmallTaskbarIconsKey(), RegistryNames.UseSmallTaskbarIconsValue(), GetUseSmallTaskbarIcons())
@@ -146,21 +146,21 @@ Partial Public Class App1
 
             ' All imports run before the prompt, so the form already shows the whole file when the
             ' user decides whether to apply it.
-            ImportDisplaySettings()
+            ImportTaskbar()
             ImportFileExplorer()
             ImportUniversalUI()
             ImportWindows10()
-            RegisterImportActions()
-            ImportTextSettings2()
-            ImportNumericSettings()
-            ImportTwentyFiveCheckBoxes()
-            ImportTwentyCheckBoxes()
-            ImportTextSettings()
-            ImportSecondComboBoxes()
-            ImportComboBoxes()
-            ImportEighteenCheckBoxes()
-            ImportFourCheckBoxes()
-            ImportThirteenCheckBoxes()
+            ImportThisPc()
+            ImportUserAccounts()
+            ImportPerformance()
+            ImportSecurity()
+            ImportPrivacy()
+            ImportInternetExplorer()
+            ImportUniversalApps()
+            ImportDesktopContextMenu()
+            ImportDesktopContextMenu2()
+            ImportOtherContextMenus()
+            ImportAdditional()
 
             ' Yes is the only answer that applies anything. The two prompt lines are separated by
             ' a blank line.
@@ -205,17 +205,17 @@ Partial Public Class App1
             End If
         End If
     End Sub
-    Private Sub ImportFourCheckBoxes()
+    Private Sub ImportOtherContextMenus()
         ImportFun(RegistryNames.Remove3DBuilderKey(), GetRemove3DBuilder())
         ImportFun(RegistryNames.ScanWithWindowsDefKey(), GetScanWithWindowsDef())
         ImportFun(RegistryNames.Edit3DPaintKey(), GetEdit3DPaint())
         ImportFun(RegistryNames.CastToDeviceKey(), GetCastToDevice())
     End Sub
     ''' <summary>
-    ''' Counterpart of ExportTertiarySettings. Keys are matched as plain substrings of the whole
+    ''' Counterpart of ExportAdditional. Keys are matched as plain substrings of the whole
     ''' file, as described for ImportFun.
     ''' </summary>
-    Private Sub ImportThirteenCheckBoxes()
+    Private Sub ImportAdditional()
         ImportFun(RegistryNames.UseAutoPlayForAllKey(), GetUseAutoPlayForAll())
         ImportFun(RegistryNames.UseSmallTaskbarIconsKey(), GetUseSmallTaskbarIcons())
         ImportFun(RegistryNames.HideInactiveIconsKey(), GetHideInactiveIcons())
@@ -231,9 +231,9 @@ Partial Public Class App1
         ImportFun(RegistryNames.HideEntireKey(), HideEntire)
     End Sub
     ''' <summary>
-    ''' Counterpart of ExportSecondarySettings, with the same substring matching.
+    ''' Counterpart of ExportDesktopContextMenu2, with the same substring matching.
     ''' </summary>
-    Private Sub ImportEighteenCheckBoxes()
+    Private Sub ImportDesktopContextMenu2()
         ImportFun(RegistryNames.WdOpenKey(), WdOpen)
         ImportFun(RegistryNames.WdQuickScanKey(), WdQuickScan)
         ImportFun(RegistryNames.WdFullScanKey(), WdFullScan)
@@ -267,10 +267,10 @@ Partial Public Class App1
         End If
     End Sub
     ''' <summary>
-    ''' Restores the checkboxes and dropdowns written by ExportSettings. The checkbox keys match
+    ''' Restores the checkboxes and dropdowns written by ExportDesktopContextMenu. The checkbox keys match
     ''' those passed to ExportFun there, in the same order.
     ''' </summary>
-    Private Sub ImportComboBoxes()
+    Private Sub ImportDesktopContextMenu()
 
         ImportFun(RegistryNames.GodModeKey(), GetGodModeCheckBox())
         ImportFun(RegistryNames.CalculatorKey(), CalculatorCheck)
@@ -396,10 +396,10 @@ Partial Public Class App1
     End Sub
     ''' <summary>
     ''' Restores the app checkboxes and then their dropdowns. The same matching rules as in
-    ''' ImportComboBoxes apply: plain substring match, last match wins, and unmatched dropdowns are
+    ''' ImportDesktopContextMenu apply: plain substring match, last match wins, and unmatched dropdowns are
     ''' left alone.
     ''' </summary>
-    Private Sub ImportSecondComboBoxes()
+    Private Sub ImportUniversalApps()
 
         ImportFun(RegistryNames.ModNewsKey(), GetModNewsCheckBox())
         ImportFun(RegistryNames.GamesKey(), GetGamesCheckBox())
@@ -502,7 +502,7 @@ Partial Public Class App1
     ''' <summary>
     ''' Restores the browser checkboxes and then the home page text.
     ''' </summary>
-    Private Sub ImportTextSettings()
+    Private Sub ImportInternetExplorer()
 
         ImportFun(RegistryNames.EnableMenuBarKey(), GetEnableMenuBar())
         ImportFun(RegistryNames.EnableSuggestedSitesKey(), GetEnableSuggestedSites())
@@ -546,7 +546,7 @@ Partial Public Class App1
     ''' Each key is matched as a plain substring of the whole file. A box whose key is absent is
     ''' cleared.
     ''' </summary>
-    Private Sub ImportTwentyCheckBoxes()
+    Private Sub ImportPrivacy()
         ImportFun(RegistryNames.DisableAppTelemetryKey(), DisableAppTelemetry)
         ImportFun(RegistryNames.DisableWinUpdateSharingKey(), GetDisableWinUpdateSharing())
         ImportFun(RegistryNames.DisableBiometricsKey(), GetDisableBiometrics())
@@ -572,7 +572,7 @@ Partial Public Class App1
     ''' Same rules as the other checkbox imports: a box is checked when its key occurs anywhere in
     ''' the file and cleared otherwise.
     ''' </summary>
-    Private Sub ImportTwentyFiveCheckBoxes()
+    Private Sub ImportSecurity()
         ImportFun(RegistryNames.DisableRegistryEditingKey(), DisableRegistryEditing)
         ImportFun(RegistryNames.DisableUserAccountControlKey(), GetDisableUserAccountControl())
         ImportFun(RegistryNames.DisableControlPanelKey(), DisableControlPanel)

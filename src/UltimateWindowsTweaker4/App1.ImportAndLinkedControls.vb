@@ -9,7 +9,7 @@ Partial Public Class App1
     ''' This first restores the check boxes through ImportFun. It then scans the same file for three
     ''' numeric keys that drive the three bars.
     ''' </summary>
-    Private Sub ImportNumericSettings()
+    Private Sub ImportPerformance()
         ImportFun(RegistryNames.Jw(), GetAutoEndNonResponCheck())
         ImportFun(RegistryNames.Jx(), GetDisableWinTime())
         ImportFun(RegistryNames.Jy(), GetRestartShellAutoCheck())
@@ -57,7 +57,7 @@ Partial Public Class App1
     ''' Text values are copied verbatim into the text boxes. Only the notifications value is
     ''' converted to a number.
     ''' </summary>
-    Private Sub ImportTextSettings2()
+    Private Sub ImportUserAccounts()
         ImportFun(RegistryNames.JL(), FirstOptionCheckBox)
         ImportFun(RegistryNames.JM(), SecondaryOptionCheckBox)
         ImportFun(RegistryNames.JN(), PrimaryOptionCheckBox)
@@ -107,7 +107,7 @@ Partial Public Class App1
         End If
     End Sub
 
-    Private Sub RegisterImportActions()
+    Private Sub ImportThisPc()
         ImportFun(RegistryNames.iRa(), GetSystemThisPcCheckBox())
         ImportFun(RegistryNames.iS(), GetActionCenterThisPcCheckBox())
         ImportFun(RegistryNames.iTa(), GetPowerOptionsCheckBox())
@@ -190,7 +190,7 @@ Partial Public Class App1
         ImportFun(RegistryNames.Iu(), GetDisableLiveTiles())
     End Sub
 
-    Private Sub ImportDisplaySettings()
+    Private Sub ImportTaskbar()
         ImportFun(RegistryNames.hB(), VolumeIcon)
         ImportFun(RegistryNames.hC(), NotifyArea)
         ImportFun(RegistryNames.hD(), NetworkIcon)
@@ -251,7 +251,7 @@ Partial Public Class App1
         End If
     End Sub
 
-    Private Sub SyncDecimalFromCn(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub SyncScrollBarWidthNumericFromBar(ByVal sender As Object, ByVal e As EventArgs)
         GetTextScrollWidth().Value = GetScrollBarWidth().Value
     End Sub
 
@@ -259,66 +259,66 @@ Partial Public Class App1
         Process.Start(RegistryNames.mv())
     End Sub
 
-    Private Sub RunFirstCommand(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub EnableBuiltInAdministrator(ByVal sender As Object, ByVal e As EventArgs)
         ' Wait is True and Timeout is -1, so the UI thread blocks until the hidden command exits.
         ' Because of that, the balloon below appears only after the command has finished.
         Shell(RegistryNames.mWa(), AppWinStyle.Hide, True, Timeout:=-1)
         GetNotifyIcon1().ShowBalloonTip(5000, RegistryNames.fP(), RegistryNames.mw(), ToolTipIcon.Info)
     End Sub
 
-    Private Sub RunSecondCommand(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub DisableBuiltInAdministrator(ByVal sender As Object, ByVal e As EventArgs)
         Shell(RegistryNames.mX(), AppWinStyle.Hide, True, Timeout:=-1)
         GetNotifyIcon1().ShowBalloonTip(5000, RegistryNames.fP(), RegistryNames.mw(), ToolTipIcon.Info)
     End Sub
 
-    Private Sub PullAUFromEw(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub SyncKillAppsTimeoutBarFromNumeric(ByVal sender As Object, ByVal e As EventArgs)
         ' Convert.ToInt32 on a Decimal rounds half to even: 4.5 becomes 4 and 5.5 becomes 6. The
         ' result must lie within the bar's Minimum to Maximum, otherwise setting Value throws
         ' ArgumentOutOfRangeException.
         GetFirstBar().Value = Convert.ToInt32(GetFirst().Value)
     End Sub
 
-    Private Sub PullAVFromEW(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub SyncEndServicesTimeoutBarFromNumeric(ByVal sender As Object, ByVal e As EventArgs)
         GetSecondBar().Value = Convert.ToInt32(GetSecond().Value)
     End Sub
 
-    Private Sub PullAWFromEv(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub SyncHungAppTimeoutBarFromNumeric(ByVal sender As Object, ByVal e As EventArgs)
         GetThirdBar().Value = Convert.ToInt32(GetThird().Value)
     End Sub
 
-    Private Sub ShowLinkWindowD(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs)
+    Private Sub ShowChangelogWindow(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs)
         My.Forms.WhatNew.Show()
     End Sub
 
-    Private Sub PullASFromEl(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub SyncMinThumbnailBarFromNumeric(ByVal sender As Object, ByVal e As EventArgs)
         GetMinThumbnailBar().Value = Convert.ToInt32(GetSlide1().Value)
     End Sub
 
-    Private Sub PullAsFromEL2(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub SyncMaxThumbnailBarFromNumeric(ByVal sender As Object, ByVal e As EventArgs)
         GetMaxThumbnailBar().Value = Convert.ToInt32(GetSlide11().Value)
     End Sub
 
-    Private Sub PullAQFromEk(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub SyncTopMarginBarFromNumeric(ByVal sender As Object, ByVal e As EventArgs)
         GetTopMarginBar().Value = Convert.ToInt32(GetSlide2().Value)
     End Sub
 
-    Private Sub PullAPFromEK(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub SyncBottomMarginBarFromNumeric(ByVal sender As Object, ByVal e As EventArgs)
         BottomMarginTrackBar.Value = Convert.ToInt32(GetSlide3().Value)
     End Sub
 
-    Private Sub PullAOFromEj(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub SyncLeftMarginBarFromNumeric(ByVal sender As Object, ByVal e As EventArgs)
         LeftMarginTrackBar.Value = Convert.ToInt32(GetSlide4().Value)
     End Sub
 
-    Private Sub PullANFromEJ(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub SyncRightMarginBarFromNumeric(ByVal sender As Object, ByVal e As EventArgs)
         RightMarginTrackBar.Value = Convert.ToInt32(GetSlide5().Value)
     End Sub
 
-    Private Sub PullAMFromEi(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub SyncThumbnailDelayBarFromNumeric(ByVal sender As Object, ByVal e As EventArgs)
         DelayTrackBar.Value = Convert.ToInt32(GetVal().Value)
     End Sub
 
-    Private Sub ToggleDmGroup(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub SyncPowerMenuFromHideAll(ByVal sender As Object, ByVal e As EventArgs)
         ' Unchecking "hide all" sets every individual option back to shown. Any mix of choices the
         ' user had made before is not restored.
         If GetHideAllCheckBox().Checked Then
@@ -336,7 +336,7 @@ Partial Public Class App1
         End If
     End Sub
 
-    Private Sub ToggleBlFromDK(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub SyncDisableSignOutFromShowSignOut(ByVal sender As Object, ByVal e As EventArgs)
         ' DisableAbility always holds the inverse of the sign-out check box.
         If GetShowSignOutCheckBox().Checked Then
             GetDisableAbility().Checked = False
@@ -382,11 +382,11 @@ Partial Public Class App1
         End If
     End Sub
 
-    Private Sub PullFirstSpinnerFromEr(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub SyncTabPreviewShowDelayBarFromNumeric(ByVal sender As Object, ByVal e As EventArgs)
         GetTabPreShowDelay().Value = Convert.ToInt32(GetTextShowDelay().Value)
     End Sub
 
-    Private Sub PullSecondSpinnerFromEr(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub SyncTabPreviewHideDelayBarFromNumeric(ByVal sender As Object, ByVal e As EventArgs)
         GetTabPreHideDelay().Value = Convert.ToInt32(GetTextHideDelay().Value)
     End Sub
 
@@ -395,23 +395,23 @@ Partial Public Class App1
     ''' this push and the matching pull handler feed each other, the second assignment sets an equal
     ''' value and the chain stops there.
     ''' </summary>
-    Private Sub PushDecimalFromEs(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub SyncTabPreviewShowDelayNumericFromBar(ByVal sender As Object, ByVal e As EventArgs)
         GetTextShowDelay().Value = GetTabPreShowDelay().Value
     End Sub
 
-    Private Sub PushDecimalFromES2(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub SyncTabPreviewHideDelayNumericFromBar(ByVal sender As Object, ByVal e As EventArgs)
         GetTextHideDelay().Value = GetTabPreHideDelay().Value
     End Sub
 
-    Private Sub PullCoFromEV(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub SyncNotificationsDisplayBarFromNumeric(ByVal sender As Object, ByVal e As EventArgs)
         GetNotificationsDisplay().Value = Convert.ToInt32(GetSetNotifDisplay().Value)
     End Sub
 
-    Private Sub PullDEFromEX(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub SyncIconSizeBarFromNumeric(ByVal sender As Object, ByVal e As EventArgs)
         GetIconSizeTrackBar().Value = Convert.ToInt32(GetCurrenticonsize().Value)
     End Sub
 
-    Private Sub PullCnFromEx(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub SyncScrollBarWidthBarFromNumeric(ByVal sender As Object, ByVal e As EventArgs)
         GetScrollBarWidth().Value = Convert.ToInt32(GetTextScrollWidth().Value)
     End Sub
 
@@ -439,11 +439,11 @@ Partial Public Class App1
         TabControl1.TabPages.Add(TroubleshootUWT)
     End Sub
 
-    Private Sub ShowLinkWindowC(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub ShowSearchWindow(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
         My.Forms.Search.Show()
     End Sub
 
-    Private Sub ShowWindowC(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ShowWeiWindow(ByVal sender As Object, ByVal e As EventArgs)
         My.Forms.WEIForm.Show()
     End Sub
 
@@ -457,11 +457,11 @@ Partial Public Class App1
         End Using
     End Sub
 
-    Private Sub ShowWindowB(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ShowHintWindow(ByVal sender As Object, ByVal e As EventArgs)
         My.Forms.TooltipF.Show()
     End Sub
 
-    Private Sub ToggleFmEnabled(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub UpdateCharacterMapComboEnabled(ByVal sender As Object, ByVal e As EventArgs)
         ' The companion control is enabled only while its check box is ticked.
         If GetCharacterMap().Checked = False Then
             GetCbCharacterMap().Enabled = False
@@ -470,7 +470,7 @@ Partial Public Class App1
         End If
     End Sub
 
-    Private Sub ToggleFnEnabled(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub UpdateControlPanelComboEnabled(ByVal sender As Object, ByVal e As EventArgs)
         If GetControlPanel().Checked = False Then
             GetCbControlPanel().Enabled = False
         Else
@@ -478,7 +478,7 @@ Partial Public Class App1
         End If
     End Sub
 
-    Private Sub ToggleFoEnabled(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub UpdateWindowsUpdateComboEnabled(ByVal sender As Object, ByVal e As EventArgs)
         ' This follows the same rule as the two handlers above, with the test written the other
         ' way round.
         If GetWindowsUpdate().Checked = True Then

@@ -297,13 +297,13 @@ Partial Public Class App1
         WmpComboBox = cbwmp
         AddHandler Button7.Click, AddressOf ApplyEnableSettings
         AddHandler Button8.Click, AddressOf ApplyDisableSettings
-        AddHandler systemrestorecommandlink.Click, AddressOf ForwardClick
+        AddHandler systemrestorecommandlink.Click, AddressOf CreateRestorePointFromLink
         AddHandler AddCommandLink.Click, AddressOf AddCommandLink_Click
         AddHandler RemoveCommandLink.Click, AddressOf RemoveCommandLink_Click
         AddHandler ResetLiveTileCache.Click, AddressOf RunHiddenCommand_Click
-        AddHandler modEdge.Click, AddressOf SyncEfEnabled_Click
+        AddHandler modEdge.Click, AddressOf SyncEdgeEnabled_Click
         AddHandler modAlarmsClock.Click, AddressOf SyncAlarmsClockEnabled_Click
-        AddHandler modSettings.Click, AddressOf SyncEeEnabled_Click
+        AddHandler modSettings.Click, AddressOf SyncSettingsEnabled_Click
         AddHandler modOneNote.Click, AddressOf SyncOneNoteEnabled_Click
         AddHandler dism.Click, AddressOf ShowRestartNotice_Click
         AddHandler LinkLabel1.LinkClicked, AddressOf OpenLink_LinkClicked
@@ -313,62 +313,62 @@ Partial Public Class App1
         AddHandler EnableWinPhoto.Click, AddressOf ResetRegistryDefaults_Click
         AddHandler Export.Click, AddressOf OnExportClick
         AddHandler Import.Click, AddressOf LoadSettingsFile
-        AddHandler scrollbarwidth.Scroll, AddressOf SyncDecimalFromCn
-        AddHandler CommandLink1.Click, AddressOf RunFirstCommand
-        AddHandler CommandLink3.Click, AddressOf RunSecondCommand
-        AddHandler first.ValueChanged, AddressOf PullAUFromEw
-        AddHandler second.ValueChanged, AddressOf PullAVFromEW
-        AddHandler third.ValueChanged, AddressOf PullAWFromEv
-        AddHandler LinkLabel7.LinkClicked, AddressOf ShowLinkWindowD
-        AddHandler slide1.ValueChanged, AddressOf PullASFromEl
-        AddHandler slide11.ValueChanged, AddressOf PullAsFromEL2
-        AddHandler slide2.ValueChanged, AddressOf PullAQFromEk
-        AddHandler slide3.ValueChanged, AddressOf PullAPFromEK
-        AddHandler slide4.ValueChanged, AddressOf PullAOFromEj
-        AddHandler slide5.ValueChanged, AddressOf PullANFromEJ
-        AddHandler val.ValueChanged, AddressOf PullAMFromEi
-        AddHandler hideall.CheckedChanged, AddressOf ToggleDmGroup
-        AddHandler showsignout.CheckedChanged, AddressOf ToggleBlFromDK
+        AddHandler scrollbarwidth.Scroll, AddressOf SyncScrollBarWidthNumericFromBar
+        AddHandler CommandLink1.Click, AddressOf EnableBuiltInAdministrator
+        AddHandler CommandLink3.Click, AddressOf DisableBuiltInAdministrator
+        AddHandler first.ValueChanged, AddressOf SyncKillAppsTimeoutBarFromNumeric
+        AddHandler second.ValueChanged, AddressOf SyncEndServicesTimeoutBarFromNumeric
+        AddHandler third.ValueChanged, AddressOf SyncHungAppTimeoutBarFromNumeric
+        AddHandler LinkLabel7.LinkClicked, AddressOf ShowChangelogWindow
+        AddHandler slide1.ValueChanged, AddressOf SyncMinThumbnailBarFromNumeric
+        AddHandler slide11.ValueChanged, AddressOf SyncMaxThumbnailBarFromNumeric
+        AddHandler slide2.ValueChanged, AddressOf SyncTopMarginBarFromNumeric
+        AddHandler slide3.ValueChanged, AddressOf SyncBottomMarginBarFromNumeric
+        AddHandler slide4.ValueChanged, AddressOf SyncLeftMarginBarFromNumeric
+        AddHandler slide5.ValueChanged, AddressOf SyncRightMarginBarFromNumeric
+        AddHandler val.ValueChanged, AddressOf SyncThumbnailDelayBarFromNumeric
+        AddHandler hideall.CheckedChanged, AddressOf SyncPowerMenuFromHideAll
+        AddHandler showsignout.CheckedChanged, AddressOf SyncDisableSignOutFromShowSignOut
         AddHandler inactivecolor.Click, AddressOf PickColorToRegistry
         AddHandler EdgeDefaultDownloadLocation.Click, AddressOf PickFolderToRegistry
-        AddHandler TextShowDelay.ValueChanged, AddressOf PullFirstSpinnerFromEr
-        AddHandler TextHideDelay.ValueChanged, AddressOf PullSecondSpinnerFromEr
-        AddHandler TabPreShowDelay.Scroll, AddressOf PushDecimalFromEs
-        AddHandler TabPreHideDelay.Scroll, AddressOf PushDecimalFromES2
-        AddHandler setNotifDisplay.ValueChanged, AddressOf PullCoFromEV
-        AddHandler currenticonsize.ValueChanged, AddressOf PullDEFromEX
-        AddHandler TextScrollWidth.ValueChanged, AddressOf PullCnFromEx
-        AddHandler LinkLabel9.LinkClicked, AddressOf ShowLinkWindowC
-        AddHandler viewWEI.Click, AddressOf ShowWindowC
+        AddHandler TextShowDelay.ValueChanged, AddressOf SyncTabPreviewShowDelayBarFromNumeric
+        AddHandler TextHideDelay.ValueChanged, AddressOf SyncTabPreviewHideDelayBarFromNumeric
+        AddHandler TabPreShowDelay.Scroll, AddressOf SyncTabPreviewShowDelayNumericFromBar
+        AddHandler TabPreHideDelay.Scroll, AddressOf SyncTabPreviewHideDelayNumericFromBar
+        AddHandler setNotifDisplay.ValueChanged, AddressOf SyncNotificationsDisplayBarFromNumeric
+        AddHandler currenticonsize.ValueChanged, AddressOf SyncIconSizeBarFromNumeric
+        AddHandler TextScrollWidth.ValueChanged, AddressOf SyncScrollBarWidthBarFromNumeric
+        AddHandler LinkLabel9.LinkClicked, AddressOf ShowSearchWindow
+        AddHandler viewWEI.Click, AddressOf ShowWeiWindow
         AddHandler SplitContainer1.Panel1.Paint, AddressOf PaintGradientBackground
-        AddHandler ExecutiveInfoBar.Click, AddressOf ShowWindowB
-        AddHandler characterMap.CheckedChanged, AddressOf ToggleFmEnabled
-        AddHandler controlPanel.CheckedChanged, AddressOf ToggleFnEnabled
-        AddHandler windowsUpdate.CheckedChanged, AddressOf ToggleFoEnabled
-        AddHandler Taskbar.CheckedChanged, AddressOf ToggleFirstWindow
-        AddHandler taskbuttons.CheckedChanged, AddressOf ToggleSecondWindow
-        AddHandler Button2.Click, AddressOf SyncControlsFromSettings
-        AddHandler minthumbnail.Scroll, AddressOf ShowFirstSliderValue
-        AddHandler topmargin.Scroll, AddressOf ShowSecondSliderValue
-        AddHandler bottommargin.Scroll, AddressOf ShowThirdSliderValue
-        AddHandler leftmargin.Scroll, AddressOf ShowFourthSliderValue
-        AddHandler rightmargin.Scroll, AddressOf ShowFifthSliderValue
-        AddHandler maxthumbnail.Scroll, AddressOf ShowSixthSliderValue
-        AddHandler delaytime.Scroll, AddressOf ShowSeventhSliderValue
-        AddHandler firstbar.Scroll, AddressOf SetFirstNumericFromSlider
-        AddHandler secondbar.Scroll, AddressOf SetSecondNumericFromSlider
-        AddHandler thirdbar.Scroll, AddressOf SetThirdNumericFromSlider
+        AddHandler ExecutiveInfoBar.Click, AddressOf ShowHintWindow
+        AddHandler characterMap.CheckedChanged, AddressOf UpdateCharacterMapComboEnabled
+        AddHandler controlPanel.CheckedChanged, AddressOf UpdateControlPanelComboEnabled
+        AddHandler windowsUpdate.CheckedChanged, AddressOf UpdateWindowsUpdateComboEnabled
+        AddHandler Taskbar.CheckedChanged, AddressOf ToggleTaskbarWindow
+        AddHandler taskbuttons.CheckedChanged, AddressOf ToggleTaskbarButtonsWindow
+        AddHandler Button2.Click, AddressOf ResetThumbnailSlidersToDefaults
+        AddHandler minthumbnail.Scroll, AddressOf ShowMinThumbnailBarValue
+        AddHandler topmargin.Scroll, AddressOf ShowTopMarginBarValue
+        AddHandler bottommargin.Scroll, AddressOf ShowBottomMarginBarValue
+        AddHandler leftmargin.Scroll, AddressOf ShowLeftMarginBarValue
+        AddHandler rightmargin.Scroll, AddressOf ShowRightMarginBarValue
+        AddHandler maxthumbnail.Scroll, AddressOf ShowMaxThumbnailBarValue
+        AddHandler delaytime.Scroll, AddressOf ShowThumbnailDelayBarValue
+        AddHandler firstbar.Scroll, AddressOf SetKillAppsTimeoutNumericFromSlider
+        AddHandler secondbar.Scroll, AddressOf SetEndServicesTimeoutNumericFromSlider
+        AddHandler thirdbar.Scroll, AddressOf SetHungAppTimeoutNumericFromSlider
         AddHandler enableslideshow.CheckedChanged, AddressOf SyncEnabledState
         AddHandler Button3.Click, AddressOf CloseForm
         AddHandler Button4.Click, AddressOf ResetAllSettings
         AddHandler Button5.Click, AddressOf ConfirmAndRunWorker
-        AddHandler sideabout.LinkClicked, AddressOf ShowExtraTab
+        AddHandler sideabout.LinkClicked, AddressOf sideabout_LinkClicked
         AddHandler LinkLabel6.LinkClicked, AddressOf OpenProjectLink
         AddHandler PictureBox3.Click, AddressOf OpenProjectButton
         AddHandler Label21.Click, AddressOf OpenSupportButton
         AddHandler Timer1.Tick, AddressOf StopTimer
         AddHandler Button6.Click, AddressOf RunMinimizedCommand
-        AddHandler notificationsdisplay.Scroll, AddressOf SyncNumericValue
+        AddHandler notificationsdisplay.Scroll, AddressOf SyncNotificationsDisplayNumericFromBar
         AddHandler LinkLabel10.LinkClicked, AddressOf OpenHelpLink
         AddHandler LinkLabel4.LinkClicked, AddressOf StartUpdateWorker
         AddHandler LinkLabel5.LinkClicked, AddressOf OpenForumLink
@@ -376,45 +376,45 @@ Partial Public Class App1
         AddHandler removeshortarrows.Click, AddressOf ToggleRegistryOption
         AddHandler resmonper.Click, AddressOf RunMinimizedTool
         AddHandler sfcscan.Click, AddressOf NotifyAndRunTool
-        AddHandler calculator.CheckedChanged, AddressOf OnOptionToggled1
-        AddHandler cmd1.CheckedChanged, AddressOf OnOptionToggled2
-        AddHandler iecontext.CheckedChanged, AddressOf OnOptionToggled3
-        AddHandler magnifier.CheckedChanged, AddressOf OnOptionToggled4
-        AddHandler narrator.CheckedChanged, AddressOf OnOptionToggled5
-        AddHandler notepad.CheckedChanged, AddressOf OnOptionToggled6
-        AddHandler onscreen.CheckedChanged, AddressOf OnOptionToggled7
-        AddHandler paint1.CheckedChanged, AddressOf OnOptionToggled8
-        AddHandler powershell.CheckedChanged, AddressOf OnOptionToggled9
-        AddHandler regedit.CheckedChanged, AddressOf OnOptionToggled10
-        AddHandler remotedesktop.CheckedChanged, AddressOf OnOptionToggled11
-        AddHandler resmon.CheckedChanged, AddressOf OnOptionToggled12
-        AddHandler snipping.CheckedChanged, AddressOf OnOptionToggled13
-        AddHandler taskmgr.CheckedChanged, AddressOf OnOptionToggled14
-        AddHandler systemrestore.CheckedChanged, AddressOf OnOptionToggled15
-        AddHandler wmp.CheckedChanged, AddressOf OnOptionToggled16
-        AddHandler clearclipboard.CheckedChanged, AddressOf UpdateDcEnabled
-        AddHandler shutdowndesktop.CheckedChanged, AddressOf UpdateDdEnabled
+        AddHandler calculator.CheckedChanged, AddressOf UpdateCalculatorComboEnabled
+        AddHandler cmd1.CheckedChanged, AddressOf UpdateCmdComboEnabled
+        AddHandler iecontext.CheckedChanged, AddressOf UpdateIeContextComboEnabled
+        AddHandler magnifier.CheckedChanged, AddressOf UpdateMagnifierComboEnabled
+        AddHandler narrator.CheckedChanged, AddressOf UpdateNarratorComboEnabled
+        AddHandler notepad.CheckedChanged, AddressOf UpdateNotepadComboEnabled
+        AddHandler onscreen.CheckedChanged, AddressOf UpdateOnScreenKeyboardComboEnabled
+        AddHandler paint1.CheckedChanged, AddressOf UpdatePaintComboEnabled
+        AddHandler powershell.CheckedChanged, AddressOf UpdatePowerShellComboEnabled
+        AddHandler regedit.CheckedChanged, AddressOf UpdateRegeditComboEnabled
+        AddHandler remotedesktop.CheckedChanged, AddressOf UpdateRemoteDesktopComboEnabled
+        AddHandler resmon.CheckedChanged, AddressOf UpdateResmonComboEnabled
+        AddHandler snipping.CheckedChanged, AddressOf UpdateSnippingComboEnabled
+        AddHandler taskmgr.CheckedChanged, AddressOf UpdateTaskmgrComboEnabled
+        AddHandler systemrestore.CheckedChanged, AddressOf UpdateSystemRestoreComboEnabled
+        AddHandler wmp.CheckedChanged, AddressOf UpdateWmpComboEnabled
+        AddHandler clearclipboard.CheckedChanged, AddressOf UpdateClearClipboardComboEnabled
+        AddHandler shutdowndesktop.CheckedChanged, AddressOf UpdateShutdownComboEnabled
         AddHandler restartdesktop.CheckedChanged, AddressOf UpdateRestartComboEnabled
-        AddHandler godmode.CheckedChanged, AddressOf UpdateDfEnabled
-        AddHandler modnews.CheckedChanged, AddressOf UpdateDnEnabled
-        AddHandler modtravel.CheckedChanged, AddressOf UpdateDpEnabled
-        AddHandler modmaps.CheckedChanged, AddressOf UpdateDvEnabled
+        AddHandler godmode.CheckedChanged, AddressOf UpdateGodModeComboEnabled
+        AddHandler modnews.CheckedChanged, AddressOf UpdateNewsComboEnabled
+        AddHandler modtravel.CheckedChanged, AddressOf UpdateTravelComboEnabled
+        AddHandler modmaps.CheckedChanged, AddressOf UpdateMapsComboEnabled
         AddHandler modpeople.CheckedChanged, AddressOf UpdatePeopleComboEnabled
-        AddHandler modmail.CheckedChanged, AddressOf UpdateDuEnabled
+        AddHandler modmail.CheckedChanged, AddressOf UpdateMailComboEnabled
         AddHandler modmusic.CheckedChanged, AddressOf UpdateMusicComboEnabled
-        AddHandler modfinance.CheckedChanged, AddressOf UpdateDtEnabled
+        AddHandler modfinance.CheckedChanged, AddressOf UpdateFinanceComboEnabled
         AddHandler modgames.CheckedChanged, AddressOf UpdateGamesComboEnabled
-        AddHandler modweather.CheckedChanged, AddressOf UpdateDsEnabled
+        AddHandler modweather.CheckedChanged, AddressOf UpdateWeatherComboEnabled
         AddHandler modSports.CheckedChanged, AddressOf UpdateSportsComboEnabled
-        AddHandler modCalender.CheckedChanged, AddressOf UpdateDrEnabled
+        AddHandler modCalender.CheckedChanged, AddressOf UpdateCalendarComboEnabled
         AddHandler modVideo.CheckedChanged, AddressOf UpdateVideoComboEnabled
-        AddHandler modStore.CheckedChanged, AddressOf UpdateDqEnabled
-        AddHandler modreadinglist.CheckedChanged, AddressOf UpdateDcGroupEnabled
-        AddHandler iconsize.Scroll, AddressOf SyncNumericUpDownValue
+        AddHandler modStore.CheckedChanged, AddressOf UpdateStoreComboEnabled
+        AddHandler modreadinglist.CheckedChanged, AddressOf UpdateReadingListComboEnabled
+        AddHandler iconsize.Scroll, AddressOf SyncIconSizeNumericFromBar
         AddHandler disableAnimations.Click, AddressOf ApplyRecommendedAndNotify
         AddHandler enableAnimations.Click, AddressOf ApplyDefaultsAndNotify
-        AddHandler createrestorecontext.CheckedChanged, AddressOf UpdateDhEnabled
-        AddHandler OEMInfo.Click, AddressOf ShowAuxiliaryWindow
+        AddHandler createrestorecontext.CheckedChanged, AddressOf UpdateRestorePointComboEnabled
+        AddHandler OEMInfo.Click, AddressOf ShowOemInfoWindow
         AddHandler BackgroundWorker1.DoWork, AddressOf CheckForUpdatesWork
         AddHandler BackgroundWorker2.DoWork, AddressOf CreateRestorePointWork
         AddHandler sidesysinfo.LinkClicked, AddressOf sidesysinfo_LinkClicked
@@ -422,9 +422,9 @@ Partial Public Class App1
         AddHandler sideuser.LinkClicked, AddressOf sideuser_LinkClicked
         AddHandler sideperformance.LinkClicked, AddressOf sideperformance_LinkClicked
         AddHandler sidesecurity.LinkClicked, AddressOf sidesecurity_LinkClicked
-        AddHandler sideie.LinkClicked, AddressOf LinkLabel6_LinkClicked
+        AddHandler sideie.LinkClicked, AddressOf sideie_LinkClicked
         AddHandler sideunnamed.LinkClicked, AddressOf sideunnamed_LinkClicked
-        AddHandler sideadditional.LinkClicked, AddressOf LinkLabel2_LinkClicked
+        AddHandler sideadditional.LinkClicked, AddressOf sideadditional_LinkClicked
         AddHandler Button1.Click, AddressOf ApplyTweaks
         WireHints(Me)
     End Sub

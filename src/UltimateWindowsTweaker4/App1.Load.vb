@@ -39,7 +39,7 @@ Partial Public Class App1
             ' This write has to come after the check above. Moving it first would make the
             ' check always see 0.
             Registry.CurrentUser.OpenSubKey(RegistryNames.TextL0(), True).SetValue(RegistryNames.TextM1(), 0)
-            LoadXmlTitles()
+            LoadWeiBaseScore()
             Label10.Text = RegistryNames.TextN1() & Application.ProductVersion
             ' The file is written to _installDirectory & TextO1. The RemoveShortArrows check
             ' below compares a registry value against this exact path to choose that button's

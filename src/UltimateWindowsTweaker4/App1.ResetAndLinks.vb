@@ -8,7 +8,7 @@ Partial Public Class App1
     ''' gets a new font, with only SideAdditionalLink in bold. All fonts take their family and size
     ''' from SideSysInfoLink, so changing that link's font changes every link.
     ''' </summary>
-    Public Sub LinkLabel2_LinkClicked()
+    Public Sub sideadditional_LinkClicked()
         ButtonThree.Visible = True
         ButtonTwo.Visible = True
         ButtonOne.Visible = True
@@ -47,10 +47,10 @@ Partial Public Class App1
         End If
     End Sub
     ''' <summary>
-    ''' Same pattern as LinkLabel2_LinkClicked, but only SideIeLink is bold and InternetExplorerTab
+    ''' Same pattern as sideadditional_LinkClicked, but only SideIeLink is bold and InternetExplorerTab
     ''' is shown.
     ''' </summary>
-    Public Sub LinkLabel6_LinkClicked()
+    Public Sub sideie_LinkClicked()
         ButtonThree.Visible = True
         ButtonTwo.Visible = True
         ButtonOne.Visible = True
@@ -416,7 +416,7 @@ Partial Public Class App1
     ''' Shows the About page. Unlike the other page switches, it hides the action buttons and info
     ''' bar, and AboutLink is the only bold link.
     ''' </summary>
-    Private Sub ShowExtraTab(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs)
+    Private Sub sideabout_LinkClicked(ByVal sender As Object, ByVal e As LinkLabelLinkClickedEventArgs)
         ButtonThree.Visible = False
         ButtonTwo.Visible = False
         ButtonOne.Visible = False
@@ -473,7 +473,7 @@ Partial Public Class App1
     ''' Copies the value straight across. If the value lies outside SetNotifDisplay's range, the
     ''' assignment throws, is skipped, and SetNotifDisplay keeps its old value.
     ''' </summary>
-    Private Sub SyncNumericValue(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub SyncNotificationsDisplayNumericFromBar(ByVal sender As Object, ByVal e As EventArgs)
         On Error Resume Next
         SetNotifDisplay.Value = NotificationsDisplay.Value
     End Sub

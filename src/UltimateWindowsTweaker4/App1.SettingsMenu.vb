@@ -53,7 +53,7 @@ Partial Public Class App1
     Private Sub PaintDarkShading(sender As Object, e As PaintEventArgs)
         ControlPaint.Dark(Color.Black, 50)
     End Sub
-    Private Sub ForwardClick(sender As Object, e As EventArgs)
+    Private Sub CreateRestorePointFromLink(sender As Object, e As EventArgs)
         ConfirmAndRunWorker(sender, e)
     End Sub
     ''' <summary>

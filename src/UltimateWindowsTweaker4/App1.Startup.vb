@@ -34,7 +34,7 @@ Partial Public Class App1
             My.Computer.Registry.CurrentUser.OpenSubKey(RegistryNames.D(), True).CreateSubKey(RegistryNames.db()).SetValue(RegistryNames.E(), 0)
         End If
     End Sub
-    Private Sub LoadXmlTitles()
+    Private Sub LoadWeiBaseScore()
         Dim fileCount As Integer = 0
 
         ' Any exception ends the scan, and text set from earlier files stays.

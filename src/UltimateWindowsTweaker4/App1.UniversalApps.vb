@@ -140,7 +140,7 @@ Partial Public Class App1
     ''' and the check box is read directly, so the result is the same whatever raised the event. The
     ''' handlers below follow the same rule, each for its own check box and combo box pair.
     ''' </summary>
-    Private Sub UpdateDcEnabled(sender As Object, e As EventArgs)
+    Private Sub UpdateClearClipboardComboEnabled(sender As Object, e As EventArgs)
         If GetClearClipboardCheckBox().Checked = False Then
             GetClearClipboardComboBox().Enabled = False
         Else
@@ -148,7 +148,7 @@ Partial Public Class App1
         End If
     End Sub
 
-    Private Sub UpdateDdEnabled(sender As Object, e As EventArgs)
+    Private Sub UpdateShutdownComboEnabled(sender As Object, e As EventArgs)
         If GetShutdownDesktopCheckBox().Checked = False Then
             GetShutdownComboBox().Enabled = False
         Else
@@ -164,7 +164,7 @@ Partial Public Class App1
         End If
     End Sub
 
-    Private Sub UpdateDfEnabled(sender As Object, e As EventArgs)
+    Private Sub UpdateGodModeComboEnabled(sender As Object, e As EventArgs)
         If GetGodModeCheckBox().Checked = False Then
             GetGodModeComboBox().Enabled = False
         Else
@@ -362,7 +362,7 @@ Partial Public Class App1
         GetNotifyIcon1().ShowBalloonTip(10000, RegistryNames.ew(), RegistryNames.Go(), ToolTipIcon.Info)
     End Sub
 
-    Private Sub UpdateDnEnabled(sender As Object, e As EventArgs)
+    Private Sub UpdateNewsComboEnabled(sender As Object, e As EventArgs)
         If GetModNewsCheckBox().Checked = False Then
             GetNewsComboBox().Enabled = False
         Else
@@ -370,7 +370,7 @@ Partial Public Class App1
         End If
     End Sub
 
-    Private Sub UpdateDpEnabled(sender As Object, e As EventArgs)
+    Private Sub UpdateTravelComboEnabled(sender As Object, e As EventArgs)
         If GetTravelCheckBox().Checked = False Then
             GetTravelComboBox().Enabled = False
         Else
@@ -378,7 +378,7 @@ Partial Public Class App1
         End If
     End Sub
 
-    Private Sub UpdateDvEnabled(sender As Object, e As EventArgs)
+    Private Sub UpdateMapsComboEnabled(sender As Object, e As EventArgs)
         If GetMapsCheckBox().Checked = False Then
             GetMapsComboBox().Enabled = False
         Else
@@ -394,7 +394,7 @@ Partial Public Class App1
         End If
     End Sub
 
-    Private Sub UpdateDuEnabled(sender As Object, e As EventArgs)
+    Private Sub UpdateMailComboEnabled(sender As Object, e As EventArgs)
         If GetMailCheckBox().Checked = False Then
             GetMailComboBox().Enabled = False
         Else
@@ -411,7 +411,7 @@ Partial Public Class App1
         End If
     End Sub
 
-    Private Sub UpdateDtEnabled(sender As Object, e As EventArgs)
+    Private Sub UpdateFinanceComboEnabled(sender As Object, e As EventArgs)
         If GetFinanceCheckBox().Checked = False Then
             GetFinanceComboBox().Enabled = False
         Else
@@ -427,7 +427,7 @@ Partial Public Class App1
         End If
     End Sub
 
-    Private Sub UpdateDsEnabled(sender As Object, e As EventArgs)
+    Private Sub UpdateWeatherComboEnabled(sender As Object, e As EventArgs)
         If GetWeatherCheckBox().Checked = False Then
             GetWeatherComboBox().Enabled = False
         Else
@@ -443,7 +443,7 @@ Partial Public Class App1
         End If
     End Sub
 
-    Private Sub UpdateDrEnabled(sender As Object, e As EventArgs)
+    Private Sub UpdateCalendarComboEnabled(sender As Object, e As EventArgs)
         If GetCalendarCheckBox().Checked = False Then
             GetCalendarComboBox().Enabled = False
         Else
@@ -459,7 +459,7 @@ Partial Public Class App1
         End If
     End Sub
 
-    Private Sub UpdateDqEnabled(sender As Object, e As EventArgs)
+    Private Sub UpdateStoreComboEnabled(sender As Object, e As EventArgs)
         If GetStoreCheckBox().Checked = False Then
             GetStoreComboBox().Enabled = False
         Else
@@ -467,7 +467,7 @@ Partial Public Class App1
         End If
     End Sub
 
-    Private Sub UpdateDcGroupEnabled(sender As Object, e As EventArgs)
+    Private Sub UpdateReadingListComboEnabled(sender As Object, e As EventArgs)
         If GetReadingListCheckBox().Checked = False Then
             GetReadingListComboBox().Enabled = False
         Else
@@ -481,7 +481,7 @@ Partial Public Class App1
     ''' ArgumentOutOfRangeException for a value outside its Minimum to Maximum, so the two controls
     ''' must keep the same range.
     ''' </summary>
-    Private Sub SyncNumericUpDownValue(sender As Object, e As EventArgs)
+    Private Sub SyncIconSizeNumericFromBar(sender As Object, e As EventArgs)
         GetCurrenticonsize().Value = GetIconSizeTrackBar().Value
     End Sub
 
@@ -502,7 +502,7 @@ Partial Public Class App1
     End Sub
 
 
-    Private Sub UpdateDhEnabled(sender As Object, e As EventArgs)
+    Private Sub UpdateRestorePointComboEnabled(sender As Object, e As EventArgs)
         If GetCreateRestoreContextCheckBox().Checked = False Then
             GetCreateContextComboBox().Enabled = False
         Else
@@ -515,7 +515,7 @@ Partial Public Class App1
     ''' is disposed. Repeated clicks therefore reuse the open window instead of creating a second
     ''' one.
     ''' </summary>
-    Private Sub ShowAuxiliaryWindow(sender As Object, e As EventArgs)
+    Private Sub ShowOemInfoWindow(sender As Object, e As EventArgs)
         My.Forms.OemInfoForm.Show()
     End Sub
 #End Region

@@ -97,7 +97,7 @@ Public Class Search
     ''' Climbs the parents to the enclosing TabPage and selects it. It gives up if the Form is
     ''' reached first.
     ''' </summary>
-    Private Sub findSelectedCtrl(ByVal c As Control)
+    Private Sub SelectTabOfControl(ByVal c As Control)
         Dim parentCtrl As Control = c.Parent
         While Not TypeOf parentCtrl Is TabPage
             If TypeOf parentCtrl Is Form Then
@@ -135,7 +135,7 @@ Public Class Search
                 ' Exact, case-insensitive match with the list entry. The first control in tab
                 ' order wins, so a repeated caption always opens its first occurrence.
                 If ctrlText.ToLower = item.ToLower Or tipText.ToLower = item.ToLower Then
-                    findSelectedCtrl(Control)
+                    SelectTabOfControl(Control)
                     Control.BackColor = Color.LightGreen
                     Exit While
                 End If
@@ -191,7 +191,7 @@ Public Class Search
                 frmMain.sectionTab.SelectTab(1)
 
             Case Tweaks.INTERNETEXPLORER
-                frmMain.LinkLabel6_LinkClicked()
+                frmMain.sideie_LinkClicked()
                 frmMain.sectionTab.SelectTab(0)
 
             Case Tweaks.UNIVERSALAPPS
@@ -211,7 +211,7 @@ Public Class Search
                 frmMain.sectionTab.SelectTab(3)
 
             Case Else
-                frmMain.LinkLabel2_LinkClicked()
+                frmMain.sideadditional_LinkClicked()
                 frmMain.sectionTab.SelectTab(0)
 
         End Select
@@ -286,7 +286,7 @@ Public Class Search
                 frmMain.sectionTab.SelectTab(1)
 
             Case Tweaks.INTERNETEXPLORER
-                frmMain.LinkLabel6_LinkClicked()
+                frmMain.sideie_LinkClicked()
                 frmMain.sectionTab.SelectTab(0)
 
             Case Tweaks.UNIVERSALAPPS
@@ -302,7 +302,7 @@ Public Class Search
                 frmMain.sideunnamed_LinkClicked()
                 frmMain.sectionTab.SelectTab(3)
             Case Else
-                frmMain.LinkLabel2_LinkClicked()
+                frmMain.sideadditional_LinkClicked()
                 frmMain.sectionTab.SelectTab(0)
 
         End Select
