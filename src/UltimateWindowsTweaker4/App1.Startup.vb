@@ -13,7 +13,7 @@ Partial Public Class App1
         ' windows instead.
         Me.FirstWindowHandle = FindWindowEx(Nothing, Nothing, RegistryNames.B(), Nothing)
         Me.SecondWindowHandle = FindWindowEx(FirstWindowHandle, Nothing, RegistryNames.ba(), Nothing)
-        Me._retryCount = FindWindowEx(SecondWindowHandle, Nothing, RegistryNames.C(), Nothing)
+        Me.ThirdWindowHandle = FindWindowEx(SecondWindowHandle, Nothing, RegistryNames.C(), Nothing)
         ' Mid keeps only the drive root of the system folder, so "C:\Windows\system32" gives
         ' "C:\", and an empty system folder (under Mono) gives an empty string.
         Me._installDirectory = Mid(Environment.GetFolderPath(Environment.SpecialFolder.System), 1, 3)
