@@ -6,48 +6,28 @@ Partial Public Class App1
     ''' WithEvents lets Handles clauses attach to these fields. Assigning a new control moves those
     ''' handlers to it.
     ''' </summary>
-    Friend WithEvents disableSmoothScrollCheck As CheckBox
     Friend WithEvents disableAeroShake As CheckBox
     Friend WithEvents lastActiveWindow As CheckBox
     Friend WithEvents launchFoldersInNewWindow As CheckBox
     Friend WithEvents disableAeroSnap As CheckBox
     Friend WithEvents disableSwitching As CheckBox
-    Friend WithEvents choiceComboBox3 As ComboBox
-    Friend WithEvents choiceLabel20 As Label
     Friend WithEvents enableVirtualization As CheckBox
     Friend WithEvents enableAdminApproval As CheckBox
-    Friend WithEvents enableDetectionCheck As CheckBox
     Friend WithEvents aboutLink As LinkLabel
     Friend WithEvents enableVerbose As CheckBox
-    Friend WithEvents choiceComboBox2 As ComboBox
-    Friend WithEvents choiceLabel19 As Label
-    Friend WithEvents ieGroupBox3 As GroupBox
     Friend WithEvents enableMenuBar As CheckBox
     Friend WithEvents enableSuggestedSites As CheckBox
     Friend WithEvents enableCaret As CheckBox
-    Friend WithEvents warnOnClosingMultipleCheck As CheckBox
     Friend WithEvents speedUpIe As CheckBox
     Friend WithEvents showTabsBelowAddressBar As CheckBox
     Friend WithEvents useClearType As CheckBox
     Friend WithEvents notifyWhenDownloadCompletes As CheckBox
     Friend WithEvents autoHideTabBar As CheckBox
     Friend WithEvents loadInFullScreen As CheckBox
-    Friend WithEvents disableScriptingJavaCheck As CheckBox
     Friend WithEvents disableActiveScripting As CheckBox
-    Friend WithEvents clearCacheOnCheck As CheckBox
-    Friend WithEvents disableCompatibilityCheck As CheckBox
-    Friend WithEvents eighthGroupBox As GroupBox
     Friend WithEvents enableThirdParty As CheckBox
     Friend WithEvents enableDoNotTrack As CheckBox
-    Friend WithEvents fourteenthGroupBox As GroupBox
-    Friend WithEvents disableScriptDebugCheck As CheckBox
-    Friend WithEvents showHttpErrorCheck As CheckBox
     Friend WithEvents useSoftwareRendering As CheckBox
-    Friend WithEvents enableSmoothCheck As CheckBox
-    Friend WithEvents enableDomCheck As CheckBox
-    Friend WithEvents enableAutoImCheck As CheckBox
-    Friend WithEvents checkExecSignCheck As CheckBox
-    Friend WithEvents allowRunningExecCheck As CheckBox
     Friend WithEvents enableSmartScreen As CheckBox
     Friend WithEvents disableYouHaveNewAlert As CheckBox
 End Class

@@ -6,34 +6,21 @@ Partial Class App1
     Friend WithEvents PicturesThisPc As System.Windows.Forms.CheckBox
     Friend WithEvents MusicThisPc As System.Windows.Forms.CheckBox
     Friend WithEvents SfcScan As ButtonExtended.CommandLink
-    Friend WithEvents RecoveryLink As ButtonExtended.CommandLink
-    Friend WithEvents SystemRestoreLink As ButtonExtended.CommandLink
     Friend WithEvents DesktopContextMenu As System.Windows.Forms.TabPage
-    Friend WithEvents DesktopGroup As System.Windows.Forms.GroupBox
     Friend WithEvents WdFullScan As System.Windows.Forms.CheckBox
     Friend WithEvents WdQuickScan As System.Windows.Forms.CheckBox
     Friend WithEvents WdSettings As System.Windows.Forms.CheckBox
     Friend WithEvents WdUpdate As System.Windows.Forms.CheckBox
     Friend WithEvents WdOpen As System.Windows.Forms.CheckBox
     Friend WithEvents DefenderCombo As System.Windows.Forms.ComboBox
-    Friend WithEvents DefenderLabel As System.Windows.Forms.Label
-    Friend WithEvents DismLink As ButtonExtended.CommandLink
-    Friend WithEvents ContextMenuGroup As System.Windows.Forms.GroupBox
     Friend WithEvents AddMoveTo As System.Windows.Forms.CheckBox
     Friend WithEvents AddCopyTo As System.Windows.Forms.CheckBox
     Friend WithEvents AddOpenCommand As System.Windows.Forms.CheckBox
     Friend WithEvents AddTakeOwnership As System.Windows.Forms.CheckBox
-    Friend WithEvents DriveGroup As System.Windows.Forms.GroupBox
-    Friend WithEvents DriveLabel As System.Windows.Forms.Label
     Friend WithEvents DrivesCombo As System.Windows.Forms.ComboBox
-    Friend WithEvents RemoveLink As ButtonExtended.CommandLink
-    Friend WithEvents AddLink As ButtonExtended.CommandLink
-    Friend WithEvents PositionLabel As System.Windows.Forms.Label
     Friend WithEvents PositionCombo As System.Windows.Forms.ComboBox
-    Friend WithEvents ExtraLink As ButtonExtended.CommandLink
     Friend WithEvents OtherContextMenus As System.Windows.Forms.TabPage
     Friend WithEvents PrivacyTab As System.Windows.Forms.TabPage
-    Friend WithEvents ReservedLink As ButtonExtended.CommandLink
     Friend WithEvents Logo As System.Windows.Forms.PictureBox
     Friend WithEvents ModOneNote As System.Windows.Forms.CheckBox
     Friend WithEvents ModSettings As System.Windows.Forms.CheckBox

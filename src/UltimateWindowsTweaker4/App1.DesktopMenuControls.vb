@@ -29,7 +29,6 @@ Partial Public Class App1
 
     Friend WithEvents LinkLabel6 As System.Windows.Forms.LinkLabel
 
-    Friend WithEvents Label48 As System.Windows.Forms.Label
 
     ''' <summary>
     ''' Unlike the tweak check boxes around it, this is a Button, so it has no on/off state of its

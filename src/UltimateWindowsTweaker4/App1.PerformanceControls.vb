@@ -4,14 +4,12 @@ Partial Class App1
     Friend WithEvents label13 As System.Windows.Forms.Label
     Friend WithEvents topMarginBar As System.Windows.Forms.TrackBar
     Friend WithEvents label12 As System.Windows.Forms.Label
-    Friend WithEvents applyButton2 As System.Windows.Forms.Button
     Friend WithEvents label11 As System.Windows.Forms.Label
     Friend WithEvents minThumbnailBar As System.Windows.Forms.TrackBar
     Friend WithEvents maxThumbnailBar As System.Windows.Forms.TrackBar
     Friend WithEvents openFileDialog1 As System.Windows.Forms.OpenFileDialog
     Friend WithEvents performanceTab As System.Windows.Forms.TabPage
     Friend WithEvents firstBar As System.Windows.Forms.TrackBar
-    Friend WithEvents firstBarLabel As System.Windows.Forms.Label
     Friend WithEvents secondBar As System.Windows.Forms.TrackBar
     Friend WithEvents label25 As System.Windows.Forms.Label
     Friend WithEvents thirdBar As System.Windows.Forms.TrackBar
@@ -20,9 +18,7 @@ Partial Class App1
     Friend WithEvents restartShellAutoCheck As System.Windows.Forms.CheckBox
     Friend WithEvents alwaysUnloadDllsCheck As New System.Windows.Forms.CheckBox
     Friend WithEvents disableAutomaticFolderViewCheck As System.Windows.Forms.CheckBox
-    Friend WithEvents explorerGroupBox As System.Windows.Forms.GroupBox
     Friend WithEvents comboBox1 As System.Windows.Forms.ComboBox
-    Friend WithEvents explorerLabel As System.Windows.Forms.Label
     Friend WithEvents removeActionCenterCheck As System.Windows.Forms.CheckBox
     Friend WithEvents groupBox11 As System.Windows.Forms.GroupBox
     Friend WithEvents disableUpdatingGroupCheck As System.Windows.Forms.CheckBox

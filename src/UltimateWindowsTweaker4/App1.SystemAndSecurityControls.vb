@@ -17,18 +17,12 @@ Partial Public Class App1
     Friend WithEvents UsernameLabel As System.Windows.Forms.Label
     Friend WithEvents UserAccountsPage As System.Windows.Forms.TabPage
     Friend WithEvents ActionButton As System.Windows.Forms.Button
-    Friend WithEvents MainGroupBox As System.Windows.Forms.GroupBox
     Friend WithEvents PrimaryOptionCheckBox As System.Windows.Forms.CheckBox
     Friend WithEvents SecondaryOptionCheckBox As System.Windows.Forms.CheckBox
     Friend WithEvents FirstOptionCheckBox As System.Windows.Forms.CheckBox
-    Friend WithEvents SecondaryGroupBox As System.Windows.Forms.GroupBox
-    Friend WithEvents DescriptionLabel As System.Windows.Forms.Label
     Friend WithEvents NotesRichTextBox As System.Windows.Forms.RichTextBox
     Friend WithEvents InputTextBox As System.Windows.Forms.TextBox
-    Friend WithEvents DetailLabel As System.Windows.Forms.Label
-    Friend WithEvents DetailValueLabel As System.Windows.Forms.Label
     Friend WithEvents SecurityPage As System.Windows.Forms.TabPage
-    Friend WithEvents SecurityGroupBox As System.Windows.Forms.GroupBox
     Friend WithEvents DisableRegistryEditing As System.Windows.Forms.CheckBox
     Friend WithEvents DisableCommandPrompt As System.Windows.Forms.CheckBox
     Friend WithEvents DisableWinKeyShortcuts As System.Windows.Forms.CheckBox
@@ -36,21 +30,14 @@ Partial Public Class App1
     Friend WithEvents DisableControlPanel As System.Windows.Forms.CheckBox
     Friend WithEvents DisableSystemRestore As System.Windows.Forms.CheckBox
     Friend WithEvents TaskbarPage As System.Windows.Forms.TabPage
-    Friend WithEvents TaskbarGroupBox As System.Windows.Forms.GroupBox
     Friend WithEvents ClockForever As System.Windows.Forms.CheckBox
     Friend WithEvents TaskbarCheckBox As System.Windows.Forms.CheckBox
     Friend WithEvents TaskbarButtons As System.Windows.Forms.CheckBox
     Friend WithEvents NetworkIcon As System.Windows.Forms.CheckBox
     Friend WithEvents VolumeIcon As System.Windows.Forms.CheckBox
     Friend WithEvents NotifyArea As System.Windows.Forms.CheckBox
-    Friend WithEvents NotificationGroupBox As System.Windows.Forms.GroupBox
-    Friend WithEvents MarginGroupBox As System.Windows.Forms.GroupBox
-    Friend WithEvents DelayLabel As System.Windows.Forms.Label
     Friend WithEvents DelayTrackBar As System.Windows.Forms.TrackBar
-    Friend WithEvents RightMarginLabel As System.Windows.Forms.Label
     Friend WithEvents RightMarginTrackBar As System.Windows.Forms.TrackBar
-    Friend WithEvents LeftMarginLabel As System.Windows.Forms.Label
     Friend WithEvents LeftMarginTrackBar As System.Windows.Forms.TrackBar
-    Friend WithEvents BottomMarginLabel As System.Windows.Forms.Label
     Friend WithEvents BottomMarginTrackBar As System.Windows.Forms.TrackBar
 End Class

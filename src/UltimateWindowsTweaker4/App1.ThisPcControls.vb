@@ -1,13 +1,10 @@
 Partial Class App1
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents RemoteDesktopCheckBox As CheckBox
     Friend WithEvents ResmonComboBox As ComboBox
     Friend WithEvents ResmonCheckBox As CheckBox
     Friend WithEvents SnippingComboBox As ComboBox
     Friend WithEvents SnippingCheckBox As CheckBox
-    Friend WithEvents SnippingCaptionLabel As Label
-    Friend WithEvents ResmonCaptionLabel As Label
     Friend WithEvents TaskmgrComboBox As ComboBox
     Friend WithEvents TaskmgrCheckBox As CheckBox
     Friend WithEvents SystemRestoreComboBox As ComboBox
@@ -24,7 +21,6 @@ Partial Class App1
     Friend WithEvents RecycleBinThisPcCheckBox As CheckBox
     Friend WithEvents ControlPanelThisPcCheckBox As CheckBox
     Friend WithEvents PersonalizationThisPcCheckBox As CheckBox
-    Friend WithEvents ClearClipboardCaptionLabel As Label
     Friend WithEvents ClearClipboardCheckBox As CheckBox
     Friend WithEvents ClearClipboardComboBox As ComboBox
     Friend WithEvents RestartDesktopCheckBox As CheckBox
@@ -49,6 +45,5 @@ Partial Class App1
     Friend WithEvents UniversalAppsTabPage As TabPage
     Friend WithEvents SideUnnamedLinkLabel As LinkLabel
     Friend WithEvents ModNewsCheckBox As CheckBox
-    Friend WithEvents ModNewsCaptionLabel As Label
     Friend WithEvents NewsComboBox As ComboBox
 End Class
